@@ -1,0 +1,642 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ds_Kyuyo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class DaichoMaster2Row
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Sikyu_Value5() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.Sikyu_Value5Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'Sikyu_Value5' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.Sikyu_Value5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Sikyu_Value6() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.Sikyu_Value6Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'Sikyu_Value6' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.Sikyu_Value6Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Sikyu_Value7() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.Sikyu_Value7Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'Sikyu_Value7' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.Sikyu_Value7Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Total_Sikyu_Value() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.Total_Sikyu_ValueColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'Total_Sikyu_Value' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.Total_Sikyu_ValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Koujyo_Value1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.Koujyo_Value1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'Koujyo_Value1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.Koujyo_Value1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Koujyo_Value2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.Koujyo_Value2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'Koujyo_Value2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.Koujyo_Value2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Koujyo_Value3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.Koujyo_Value3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'Koujyo_Value3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.Koujyo_Value3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Koujyo_Value4() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.Koujyo_Value4Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'Koujyo_Value4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.Koujyo_Value4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Koujyo_Value5() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.Koujyo_Value5Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'Koujyo_Value5' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.Koujyo_Value5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Koujyo_Value6() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.Koujyo_Value6Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'Koujyo_Value6' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.Koujyo_Value6Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Koujyo_Value7() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.Koujyo_Value7Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'Koujyo_Value7' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.Koujyo_Value7Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Total_Koujyo_Value() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.Total_Koujyo_ValueColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'Total_Koujyo_Value' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.Total_Koujyo_ValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SashihikiShikyugaku() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.SashihikiShikyugakuColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'SashihikiShikyugaku' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.SashihikiShikyugakuColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FuyouSinzoku() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.FuyouSinzokuColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'FuyouSinzoku' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.FuyouSinzokuColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property GensenKind() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.GensenKindColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'GensenKind' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.GensenKindColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SyakaiHoken() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.SyakaiHokenColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'SyakaiHoken' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.SyakaiHokenColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property HyoujyunHousyu() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.HyoujyunHousyuColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'HyoujyunHousyu' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.HyoujyunHousyuColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property KaigoHoken() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.KaigoHokenColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'KaigoHoken' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.KaigoHokenColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property KoyouHoken() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.KoyouHokenColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'KoyouHoken' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.KoyouHokenColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property BankName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.BankNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'BankName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.BankNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SitenName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.SitenNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'SitenName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.SitenNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property YokinKind() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.YokinKindColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'YokinKind' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.YokinKindColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property KozuaNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.KozuaNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'KozuaNo' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.KozuaNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Furigana() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.FuriganaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'Furigana' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.FuriganaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Name() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDaichoMaster2.NameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'DaichoMaster2' にある列 'Name' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDaichoMaster2.NameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsColumnNoNull() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.ColumnNoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetColumnNoNull()
+            Me(Me.tableDaichoMaster2.ColumnNoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSikyu_Value1Null() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.Sikyu_Value1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSikyu_Value1Null()
+            Me(Me.tableDaichoMaster2.Sikyu_Value1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSikyu_Value2Null() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.Sikyu_Value2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSikyu_Value2Null()
+            Me(Me.tableDaichoMaster2.Sikyu_Value2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSikyu_Value3Null() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.Sikyu_Value3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSikyu_Value3Null()
+            Me(Me.tableDaichoMaster2.Sikyu_Value3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSikyu_Value4Null() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.Sikyu_Value4Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSikyu_Value4Null()
+            Me(Me.tableDaichoMaster2.Sikyu_Value4Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSikyu_Value5Null() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.Sikyu_Value5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSikyu_Value5Null()
+            Me(Me.tableDaichoMaster2.Sikyu_Value5Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSikyu_Value6Null() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.Sikyu_Value6Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSikyu_Value6Null()
+            Me(Me.tableDaichoMaster2.Sikyu_Value6Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSikyu_Value7Null() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.Sikyu_Value7Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSikyu_Value7Null()
+            Me(Me.tableDaichoMaster2.Sikyu_Value7Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsTotal_Sikyu_ValueNull() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.Total_Sikyu_ValueColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetTotal_Sikyu_ValueNull()
+            Me(Me.tableDaichoMaster2.Total_Sikyu_ValueColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsKoujyo_Value1Null() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.Koujyo_Value1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetKoujyo_Value1Null()
+            Me(Me.tableDaichoMaster2.Koujyo_Value1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsKoujyo_Value2Null() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.Koujyo_Value2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetKoujyo_Value2Null()
+            Me(Me.tableDaichoMaster2.Koujyo_Value2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsKoujyo_Value3Null() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.Koujyo_Value3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetKoujyo_Value3Null()
+            Me(Me.tableDaichoMaster2.Koujyo_Value3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsKoujyo_Value4Null() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.Koujyo_Value4Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetKoujyo_Value4Null()
+            Me(Me.tableDaichoMaster2.Koujyo_Value4Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsKoujyo_Value5Null() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.Koujyo_Value5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetKoujyo_Value5Null()
+            Me(Me.tableDaichoMaster2.Koujyo_Value5Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsKoujyo_Value6Null() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.Koujyo_Value6Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetKoujyo_Value6Null()
+            Me(Me.tableDaichoMaster2.Koujyo_Value6Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsKoujyo_Value7Null() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.Koujyo_Value7Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetKoujyo_Value7Null()
+            Me(Me.tableDaichoMaster2.Koujyo_Value7Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsTotal_Koujyo_ValueNull() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.Total_Koujyo_ValueColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetTotal_Koujyo_ValueNull()
+            Me(Me.tableDaichoMaster2.Total_Koujyo_ValueColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSashihikiShikyugakuNull() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.SashihikiShikyugakuColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSashihikiShikyugakuNull()
+            Me(Me.tableDaichoMaster2.SashihikiShikyugakuColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsFuyouSinzokuNull() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.FuyouSinzokuColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetFuyouSinzokuNull()
+            Me(Me.tableDaichoMaster2.FuyouSinzokuColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsGensenKindNull() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.GensenKindColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetGensenKindNull()
+            Me(Me.tableDaichoMaster2.GensenKindColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSyakaiHokenNull() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.SyakaiHokenColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSyakaiHokenNull()
+            Me(Me.tableDaichoMaster2.SyakaiHokenColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsHyoujyunHousyuNull() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.HyoujyunHousyuColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetHyoujyunHousyuNull()
+            Me(Me.tableDaichoMaster2.HyoujyunHousyuColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsKaigoHokenNull() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.KaigoHokenColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetKaigoHokenNull()
+            Me(Me.tableDaichoMaster2.KaigoHokenColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsKoyouHokenNull() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.KoyouHokenColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetKoyouHokenNull()
+            Me(Me.tableDaichoMaster2.KoyouHokenColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsBankNameNull() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.BankNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetBankNameNull()
+            Me(Me.tableDaichoMaster2.BankNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSitenNameNull() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.SitenNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSitenNameNull()
+            Me(Me.tableDaichoMaster2.SitenNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsYokinKindNull() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.YokinKindColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetYokinKindNull()
+            Me(Me.tableDaichoMaster2.YokinKindColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsKozuaNoNull() As Boolean
+            Return Me.IsNull(Me.tableDaichoMaster2.KozuaNoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetKozuaNoNull()
+            Me(Me.tableDaichoMaster2.KozuaNoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+End Class
