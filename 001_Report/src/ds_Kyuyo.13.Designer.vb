@@ -579,7 +579,7 @@ Partial Public Class ds_Kyuyo
         Public Event DaichoMaster9RowDeleted As DaichoMaster9RowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub AddDaichoMaster9Row(ByVal row As DaichoMaster9Row)
+        Public Overloads Sub AddDaichoMaster9Row(ByVal row As DaichoMaster9Row)
             Me.Rows.Add(row)
         End Sub
         
