@@ -44,7 +44,7 @@ Namespace CrystalReports.Engine
             If String.IsNullOrEmpty(folder) Then folder = Path.GetTempPath()
             Dim file As String = Path.Combine(folder, Me.GetType().Name & ".txt")
             For i As Integer = 1 To nCopies
-                System.IO.File.AppendAllText(file, ToText(), Encoding.UTF8)
+                System.IO.File.AppendAllText(file, ToText(), New UTF8Encoding(False))
             Next
         End Sub
 
