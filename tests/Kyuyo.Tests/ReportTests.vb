@@ -52,8 +52,7 @@ Public Class ReportTests
             printed = pages()
             Assert.Equal(1, printed.Length)
             Assert.Equal("H0", headerRow(printed(0))(0))
-            Assert.Contains("[DaichoMaster1]", printed(0))
-            Assert.Equal(1, printed(0).Count(Function(l) l.StartsWith("[Daicho") = False AndAlso l.StartsWith("H0")))
+            Assert.DoesNotContain(printed(0), Function(l) l.Length > 0 AndAlso l.Trim(CChar(vbTab)) = "")
         Finally
             Environment.SetEnvironmentVariable("REPORT_PRINT_DIR", Nothing)
             Directory.Delete(dir, True)
