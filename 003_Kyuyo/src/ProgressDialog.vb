@@ -64,7 +64,8 @@ Public Class ProgressDialog : Implements IDisposable
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub Dispose() Implements System.IDisposable.Dispose
-        m_form.Invoke(New MethodInvoker(AddressOf m_form.Dispose))
+        ' Run disposes the form once it closes, so only a form still open is disposed here.
+        If m_form IsNot Nothing AndAlso Not m_form.IsDisposed Then m_form.Invoke(New MethodInvoker(AddressOf m_form.Dispose))
     End Sub
 
 #Region "thread"

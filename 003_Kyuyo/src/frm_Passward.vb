@@ -79,14 +79,14 @@ Public Class frm_Passward
             Pass_ALLflg = 1
             Passward = Pass
             Select Case calledPass
-                Case PASS_CALLED.TATSUJINYAme
+                Case PASS_CALLED.OTHER
                     frm_Menu.ShowDialog()
                 Case PASS_CALLED.TATSUJIN
-                    frm_TatsujinLink.ShowDialog()
+                    'frm_TatsujinLink.ShowDialog()
                 Case PASS_CALLED.YAYOI
-                    frm_YayoiLink.ShowDialog()
+                    'frm_YayoiLink.ShowDialog()
                 Case PASS_CALLED.BACKUP
-                    frm_Backup.ShowDialog()
+                    'frm_Backup.ShowDialog()
             End Select
             Me.Close()
             Exit Sub
@@ -99,14 +99,14 @@ Public Class frm_Passward
                         Pass_ALLflg = 0
                         Passward = Pass
                         Select Case calledPass
-                            Case PASS_CALLED.TATSUJINYAme
+                            Case PASS_CALLED.OTHER
                                 frm_Menu.ShowDialog()
                             Case PASS_CALLED.TATSUJIN
-                                frm_TatsujinLink.ShowDialog()
+                                'frm_TatsujinLink.ShowDialog()
                             Case PASS_CALLED.YAYOI
-                                frm_YayoiLink.ShowDialog()
+                                'frm_YayoiLink.ShowDialog()
                             Case PASS_CALLED.BACKUP
-                                frm_Backup.ShowDialog()
+                                'frm_Backup.ShowDialog()
                         End Select
                         Me.Close()
                         Exit Sub

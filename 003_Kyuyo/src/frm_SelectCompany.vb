@@ -175,7 +175,7 @@ Public Class frm_SelectCompany
 
             strDGVRow(DGV_COLUMN.CODE) = Library.CommonHenkan.DecryptString(currentRow(0))
             ' Quotes are stripped after decryption, so quotes inside the decrypted text are
-            ' removed as well. The abbreviation keeps its quotes.
+            ' removed as well.
             strDGVRow(DGV_COLUMN.CODE) = strDGVRow(DGV_COLUMN.CODE).Replace("""", "")
 
             ' CSV field 0 holds the code, field 5 the name and field 6 the abbreviation. A data
@@ -184,6 +184,7 @@ Public Class frm_SelectCompany
             strDGVRow(DGV_COLUMN.NAME) = strDGVRow(DGV_COLUMN.NAME).Replace("""", "")
 
             strDGVRow(DGV_COLUMN.ABBREV) = Library.CommonHenkan.DecryptString(currentRow(6))
+            strDGVRow(DGV_COLUMN.ABBREV) = strDGVRow(DGV_COLUMN.ABBREV).Replace("""", "")
             '-- Gridに編集文字を出力
             Me.dgv_Company.Rows.Add(strDGVRow)
 

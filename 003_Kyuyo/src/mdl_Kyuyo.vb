@@ -73,8 +73,6 @@ Module mdl_Kyuyo
             If System.IO.Directory.Exists(Foldar_Pass) Then
             Else
                 System.IO.Directory.CreateDirectory(Foldar_Pass)
-                Dim sw As FileStream = System.IO.File.Create(fullpass)
-                sw.Close()
             End If
             'ファイルが存在しない場合は新規作成
             If System.IO.File.Exists(fullpass) = False Then
@@ -86,7 +84,7 @@ Module mdl_Kyuyo
                 Try
 
                     Dim csvcont As New Library.CsvControl(Foldar_Pass & "\" & Company_FileName)
-                    csvcont.Write(data)
+                    csvcont.Write(Library.CommonHenkan.EncryptString(data))
 
                 Catch ex As Exception
                     ' A failed write is only shown, and the menu still opens.
