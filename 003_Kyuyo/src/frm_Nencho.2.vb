@@ -7,17 +7,6 @@ Partial Public Class frm_Nencho
 
 #Region "Const Definition"
 
-    ''' <summary>
-    ''' 入力ステータス
-    ''' </summary>
-    Enum INPUT_STATUS
-        ''' <summary>
-        ''' ERR tells the close handler to skip its prompts once.
-        ''' </summary>
-        INPUT = 0
-        ERR = 1
-        [EXIT] = 2
-    End Enum
 #End Region
 
 #Region "Public Constructor"
@@ -466,7 +455,7 @@ Partial Public Class frm_Nencho
         ' These settings are made before ShowDialog because the modal call blocks until the
         ' employee screen is closed.
         frm_Employee.calledForm = frm_Employee.CALLED_FORM.FRM_NENCHO
-        frm_Employee.showGroup = KOJIN_KIND.TAISYOKU
+        frm_Employee.showGroup = KOJIN_KIND.ALL
         ' The record index is the scroll offset plus the button's row: with the scrollbar at 10,
         ' the fourth button (Code 3) opens record 13.
         frm_Employee.f_subShowData(m_strData(hsb_input.Value + Code, 1))

@@ -301,8 +301,7 @@ Partial Public Class frm_Nencho
         Dim l_blnNencho As Boolean = False
 
 
-        ' Unlike the salary scan, a bonus file with no row or only zero amounts ends the scan with
-        ' False. Amounts from earlier bonus files stay in the buffer.
+        ' As in the salary scan, a bonus file with no row or only zero amounts is skipped.
         For l_intFileCnt = 0 To m_dtSyouyoTable.GetUpperBound(0) - 1
 
 
@@ -317,7 +316,7 @@ Partial Public Class frm_Nencho
 
             '条件によるデータ無し
             If l_drData Is Nothing Or l_drData.Length = 0 Then
-                Return False
+                Continue For
             End If
 
             'データの計算-一カ月分
@@ -328,7 +327,7 @@ Partial Public Class frm_Nencho
             ToDecimal(l_drData(0)(SYOUYO_CSV.KOUSEI)) = 0 And _
             ToDecimal(l_drData(0)(SYOUYO_CSV.KOYOU)) = 0 _
             Then
-                Return False
+                Continue For
             End If
 
             l_blnNencho = True

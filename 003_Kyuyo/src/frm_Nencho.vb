@@ -26,16 +26,6 @@ Partial Public Class frm_Nencho
     Friend WithEvents tsLbl_info As System.Windows.Forms.ToolStripStatusLabel
 
 #Region "定数定義"
-    ''' <summary>
-    ''' 入力モード
-    ''' </summary>
-    Private Enum INPUT_STATUS
-        ''' <summary>編集モード</summary>
-        ADD_MODE = 0
-        ''' <summary>編集モード</summary>
-        EDIT_MODE = 1
-    End Enum
-
 #End Region
 
 #Region "変数定義"
@@ -50,7 +40,7 @@ Partial Public Class frm_Nencho
     Private m_blnChanged As Boolean
 
     ''' <summary>削除フラグ</summary>
-    Private m_blnDeleteFlg() As Boolean
+    Private m_blnDeleteFlg(50) As Boolean
 
     '会社用ディレクトリパス
     ''' <summary>会社の格納されているフォルダへのパス</summary>
@@ -86,7 +76,7 @@ Partial Public Class frm_Nencho
     Private m_dtSyouyoTable() As DataTable
 
     ''' <summary>画面内テキストボックスデータ</summary>
-    Private m_strData(,) As String
+    Private m_strData(50, CSV_DATA.MAX_ELEMENT) As String
 
 #End Region
 
