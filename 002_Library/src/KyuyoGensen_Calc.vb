@@ -263,7 +263,7 @@ Public Class KyuyoGensen_Calc
                     If "*" = m_dtOtu_K.Rows(i)(CSV_KYUYO_OTU.VALUE).ToString Then
                         decSa = p_decKazei - CDec(m_dtOtu_K.Rows(i)(CSV_KYUYO_OTU.MORE))            '差額
                         decTax = decSa * (CDec(m_dtOtu_K.Rows(i)(CSV_KYUYO_OTU.RATE).ToString) / 100D) '202円は0.02の割合
-                        decGensen = CDec(m_dtOtu_K.Rows(336)(CSV_KYUYO_OTU.VALUE)) + decTax
+                        decGensen = CDec(m_dtOtu_K.Rows(i - 1)(CSV_KYUYO_OTU.VALUE)) + decTax
                     Else
                         decGensen = CDec(m_dtOtu_K.Rows(i)(CSV_KYUYO_OTU.VALUE))
                     End If

@@ -53,7 +53,7 @@ Public Class YenDenomination
                     ' 金種前提：2,000円の枚数
                     ' 1,000円の枚数
                     moneyCnt.count_2k = Math.Floor((money Mod 5000) / 2000)
-                    moneyCnt.count_1k = Math.Floor((money Mod 2000) / 1000)
+                    moneyCnt.count_1k = Math.Floor(((money Mod 5000) Mod 2000) / 1000)
 
                 Else
 
