@@ -33,19 +33,19 @@ Public Class frm_Menu
     'End Sub
 
     '源泉徴収簿
-    'Private Sub cmd_GensenChosyuBo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_GensenChosyuBo.Click
-    '    frm_GensenChosyuBo.ShowDialog()
-    'End Sub
+    Private Sub cmd_GensenChosyuBo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_GensenChosyuBo.Click
+        frm_GensenChosyuBo.ShowDialog()
+    End Sub
 
     '源泉徴収票(簡易)
-    'Private Sub cmd_GensenChosyuHyo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_GensenChosyuHyo.Click
-    '    frm_GensenChosyuHyo.ShowDialog()
-    'End Sub
+    Private Sub cmd_GensenChosyuHyo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_GensenChosyuHyo.Click
+        frm_GensenChosyuHyo.ShowDialog()
+    End Sub
 
     '源泉徴収票
-    'Private Sub cmd_GensenChosyuHyo_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_GensenChosyuHyo_2.Click
-    '    frm_GensenChosyuHyo_2.ShowDialog()
-    'End Sub
+    Private Sub cmd_GensenChosyuHyo_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_GensenChosyuHyo_2.Click
+        frm_GensenChosyuHyo_2.ShowDialog()
+    End Sub
 
     '金種表(給与)
     'Private Sub cmd_Kinsyu_Kyuyo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Kinsyu_Kyuyo.Click
