@@ -99,6 +99,8 @@ Public Class ProgressDialog : Implements IDisposable
         AddHandler m_form.cmdCancel.Click, AddressOf cmdCancel_Click
         AddHandler m_form.Closing, AddressOf form_Closing
         AddHandler m_form.Activated, AddressOf form_Activated
+        ' Without a window manager (Mono under Xvfb) a window is never activated; Shown still marks it on screen.
+        AddHandler m_form.Shown, AddressOf form_Activated
 
         If m_parentForm Is Nothing Then
             m_form.StartPosition = FormStartPosition.CenterParent
