@@ -593,7 +593,12 @@ Public Class frm_GensenChosyuHyo
                     Cmd.Dispose()
                     adapter.Dispose()
 
-                    Kyuyo_Data_Count = Kyuyo_Data_Count + 1
+                    ' A month with no row for this employee gives its slot to the next month.
+                    If Kyuyo_table(kyuyo_index - 1).Rows.Count = 0 Then
+                        kyuyo_index = kyuyo_index - 1
+                    Else
+                        Kyuyo_Data_Count = Kyuyo_Data_Count + 1
+                    End If
 
                 Catch ex As Exception
                     Call showMessage("ERR0017", Me.Text)
@@ -684,7 +689,11 @@ Public Class frm_GensenChosyuHyo
                     Cmd.Dispose()
                     adapter.Dispose()
 
-                    Syouyo_DataCount = Syouyo_DataCount + 1
+                    If Syouyo_table(counter1 - 1).Rows.Count = 0 Then
+                        counter1 = counter1 - 1
+                    Else
+                        Syouyo_DataCount = Syouyo_DataCount + 1
+                    End If
 
                 Catch ex As Exception
                     Call showMessage("ERR0020", Me.Text)
@@ -750,7 +759,7 @@ Public Class frm_GensenChosyuHyo
 
                     da.SelectCommand = Cmd
 
-                    ds.Clear()
+                    ds1.Clear()
                     da.Fill(ds1, "Nentyou_table")
                     Nentyou_table = ds1.Tables("Nentyou_table")
                     Nentyo_ari = 0
@@ -824,9 +833,9 @@ Public Class frm_GensenChosyuHyo
                     ' read.
                     KyuyoData_nothingCount = 0
                 Else
-                    ' An employee whose first stored month has no matching rows gets no work row,
-                    ' but the arrays and counters are still cleared for the next one.
-                    If Kyuyo_table(0).Rows.Count = 0 Then
+                    ' An employee with no salary or bonus row in the year gets no work row, but the
+                    ' arrays and counters are still cleared for the next one.
+                    If Kyuyo_Data_Count = 0 And Syouyo_DataCount = 0 Then
                         Kyuyo_Data_Count = 0
                         Syouyo_DataCount = 0
                         KyuyoData_nothingCount = 0
@@ -995,18 +1004,17 @@ Public Class frm_GensenChosyuHyo
 
             Next
 
-            If Nentyo_ari = 0 Then
-                For taishoku_i = 0 To Nentyou_table.Rows.Count - 1
-                    If ShainCD = Nentyou_table.Rows(taishoku_i)("社員コード") Then
-                        ' The year-end 年税額 replaces the summed monthly and bonus income tax rather
-                        ' than adding to it, and if several rows carry the same code, the last one
-                        ' wins. This block is only reached when at least one bonus file was read.
-                        ' It matches on ShainCD, which p_KojinJyouhou sets earlier.
-                        Syotokuzei = Nentyou_table.Rows(taishoku_i)("年税額")
-                    End If
-                Next
-            End If
+        End If
 
+        If Nentyo_ari = 0 Then
+            For taishoku_i = 0 To Nentyou_table.Rows.Count - 1
+                If ShainCD = Nentyou_table.Rows(taishoku_i)("社員コード") Then
+                    ' The year-end 年税額 replaces the summed monthly and bonus income tax rather
+                    ' than adding to it, and if several rows carry the same code, the last one
+                    ' wins. It matches on ShainCD, which p_KojinJyouhou sets earlier.
+                    Syotokuzei = Nentyou_table.Rows(taishoku_i)("年税額")
+                End If
+            Next
         End If
 
 
