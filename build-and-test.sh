@@ -6,7 +6,7 @@ export MONO_IOMAP=all LANG=ja_JP.UTF-8
 dotnet build Kyuyo.sln -c Release -nologo -v q || exit 1
 RUNNER="$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)"
 OUT="$(mktemp)"
-xvfb-run -a mono "$RUNNER" tests/Kyuyo.Tests/bin/Release/net48/Kyuyo.Tests.dll -noshadow -noappdomain 2>&1 | tee "$OUT"
+xvfb-run -a mono "$RUNNER" tests/Kyuyo.Tests/bin/Release/net48/Kyuyo.Tests.dll -noshadow 2>&1 | tee "$OUT"
 RC=${PIPESTATUS[0]}
 TOTAL=$(grep -oP 'Total: \K[0-9]+' "$OUT" | tail -1); FAILED=$(grep -oP 'Failed: \K[0-9]+' "$OUT" | tail -1)
 TOTAL=${TOTAL:-0}; FAILED=${FAILED:-0}
