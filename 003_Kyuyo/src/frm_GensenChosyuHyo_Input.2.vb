@@ -16,7 +16,6 @@ Partial Public Class frm_GensenChosyuHyo_Input
 
 #Region "メンバー変数"
     Private m_dtEmployee As New DataTable
-    Private m_udtEmployee As Employee
     Private m_dsKyuyo As New DataSet
     Private m_dsSyouyo As New DataSet
     Private m_dtGensen As New DataTable
@@ -25,13 +24,6 @@ Partial Public Class frm_GensenChosyuHyo_Input
     Private m_blnValidKey As Boolean = False
     Private m_blnCriticalError As Boolean = False
 
-#End Region
-
-#Region "列挙体"
-    Enum DML_MODE
-        INPUT
-        DELETE
-    End Enum
 #End Region
 
     Public Sub New()

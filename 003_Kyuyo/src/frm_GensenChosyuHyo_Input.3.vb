@@ -549,6 +549,34 @@ Partial Public Class frm_GensenChosyuHyo_Input
 
     End Sub
     ''' <summary>
+    ''' 源泉徴収データを表示
+    ''' </summary>
+    ''' <remarks></remarks>
+    Private Sub ShowGensenData()
+        Dim drGensen() As DataRow = New DataRow() {}
+
+        ' Without a G file the table has no columns, and the employee has no saved row.
+        If m_dtGensen.Columns.Contains("社員コード") Then
+            drGensen = m_dtGensen.Select("社員コード = '" & txt_empCode.Text & "'")
+        End If
+
+        If drGensen.Length > 0 Then
+            ' The inverse of SetGensenRow: box cnt+1 from column 3+cnt, the previous employer's
+            ' amounts from columns 44 to 46.
+            For cnt = 0 To m_txtCtrl.GetUpperBound(0) - 1
+                m_txtCtrl(cnt + 1).Text = CommonLibrary.ToZeroSuppress(drGensen(0).Item(3 + cnt).ToString)
+            Next
+            frm_Zensyoku.Payment = CommonLibrary.ToDecimal(drGensen(0).Item(CSV_GENSEN.ZEN_PAYMENT))
+            frm_Zensyoku.Hoken = CommonLibrary.ToDecimal(drGensen(0).Item(CSV_GENSEN.ZEN_HOKEN))
+            frm_Zensyoku.Zeigaku = CommonLibrary.ToDecimal(drGensen(0).Item(CSV_GENSEN.ZEN_ZEIGAKU))
+            ' ShowCurrency shows the saved social insurance, not the month files' total.
+            m_udtCurrency.syakai = CommonLibrary.ToDecimal(drGensen(0).Item(CSV_GENSEN.SYAKAI))
+        End If
+
+        '控除後の支給金額
+        m_udtCurrency.koujyoGo = m_calc.GetKyuyoSyotokugoKoujyo(m_udtCurrency.totalPayment + frm_Zensyoku.Payment)
+    End Sub
+    ''' <summary>
     ''' 生年月日の表示
     ''' </summary>
     ''' <remarks></remarks>

@@ -156,7 +156,7 @@ Partial Public Class frm_GensenChosyuHyo_Input
                 '----------------------------------
                 '明細データファイルの存在チェック
                 '----------------------------------
-                strMeisaiFileName = CommonLibrary.GetCSVFileName(CSV_KIND.MEISAI, txt_Year.Text, intMonth)
+                strMeisaiFileName = CommonLibrary.GetCSVFileName(CSV_KIND.KYUYO, txt_Year.Text, intMonth)
 
                 If My.Computer.FileSystem.FileExists(Me.m_strDataDirectory + strMeisaiFileName) Then
 
@@ -181,7 +181,7 @@ Partial Public Class frm_GensenChosyuHyo_Input
                 '-----------------------------------
                 '月次データファイルの存在チェック
                 '-----------------------------------
-                strTukiFileName = CommonLibrary.GetCSVFileName(CSV_KIND.TSUKI, txt_Year.Text, intMonth)
+                strTukiFileName = CommonLibrary.GetCSVFileName(CSV_KIND.SYOUYO, txt_Year.Text, intMonth)
 
                 If My.Computer.FileSystem.FileExists(Me.m_strDataDirectory + strTukiFileName) Then
 

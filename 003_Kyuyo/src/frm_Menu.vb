@@ -28,9 +28,9 @@ Public Class frm_Menu
     'End Sub
 
     '源泉徴収票入力
-    'Private Sub cmd_GensenChosyuHyo_Input_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_GensenChosyuHyo_Input.Click
-    '    frm_GensenChosyuHyo_Input.ShowDialog()
-    'End Sub
+    Private Sub cmd_GensenChosyuHyo_Input_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_GensenChosyuHyo_Input.Click
+        frm_GensenChosyuHyo_Input.ShowDialog()
+    End Sub
 
     '源泉徴収簿
     'Private Sub cmd_GensenChosyuBo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_GensenChosyuBo.Click

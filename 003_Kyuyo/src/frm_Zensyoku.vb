@@ -97,7 +97,7 @@ Friend Class frm_Zensyoku
         Select Case sender.Name
 
             Case cmd_Fix.Name  '//確定ボタン
-                Call FixedInput()
+                If Not FixedInput() Then Exit Sub
 
         End Select
 
@@ -231,13 +231,13 @@ Friend Class frm_Zensyoku
     '==============================
     ' 入力値確定
     '------------------------------
-    Private Sub FixedInput()
+    Private Function FixedInput() As Boolean
 
         ' Checks run in tab order, and the first failure keeps focus, so only one message
-        ' appears. Nothing is stored unless all three pass.
-        If IsError(txt_payment) Then Exit Sub
-        If IsError(txt_hoken) Then Exit Sub
-        If IsError(txt_zeigaku) Then Exit Sub
+        ' appears. Nothing is stored unless all three pass; the dialog then stays open.
+        If IsError(txt_payment) Then Return False
+        If IsError(txt_hoken) Then Return False
+        If IsError(txt_zeigaku) Then Return False
 
         m_payment = ToDecimal(ToZeroSuppress(txt_payment.Text))
         m_hoken = ToDecimal(ToZeroSuppress(txt_hoken.Text))
@@ -245,8 +245,9 @@ Friend Class frm_Zensyoku
 
 
         Me.Changed = False
+        Return True
 
-    End Sub
+    End Function
 
 #End Region
 
