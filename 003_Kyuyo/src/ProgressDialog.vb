@@ -64,8 +64,10 @@ Public Class ProgressDialog : Implements IDisposable
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub Dispose() Implements System.IDisposable.Dispose
-        ' Run disposes the form once it closes, so only a form still open is disposed here.
-        If m_form IsNot Nothing AndAlso Not m_form.IsDisposed Then m_form.Invoke(New MethodInvoker(AddressOf m_form.Dispose))
+        ' Run disposes the form once it closes, so a form still open is closed here (ending its
+        ' modal loop, which re-enables the other windows) and its thread waited for.
+        If m_form IsNot Nothing AndAlso Not m_closing Then Close(0)
+        If m_subThread IsNot Nothing Then m_subThread.Join()
     End Sub
 
 #Region "thread"
@@ -99,6 +101,8 @@ Public Class ProgressDialog : Implements IDisposable
         AddHandler m_form.cmdCancel.Click, AddressOf cmdCancel_Click
         AddHandler m_form.Closing, AddressOf form_Closing
         AddHandler m_form.Activated, AddressOf form_Activated
+        ' Without a window manager (Mono under Xvfb) a window is never activated; Shown still marks it on screen.
+        AddHandler m_form.Shown, AddressOf form_Activated
 
         If m_parentForm Is Nothing Then
             m_form.StartPosition = FormStartPosition.CenterParent
