@@ -554,6 +554,9 @@ Partial Public Class frm_GensenChosyuHyo_Input
     ''' <remarks></remarks>
     Private Sub ShowGensenData()
         Dim drGensen() As DataRow = New DataRow() {}
+        ' The amount boxes, shown with commas as after their input (eveCurrencyLostFocus).
+        Dim txtCurrency() As TextBox = {txt_totalKoujyo, txt_nenZeigaku, txt_haiguKoujyo, txt_syakai, txt_seimei, txt_quake, _
+            txt_jyutakuKariireKoujyo, txt_jyutakuKariireKanou, txt_kokuminNenkin, txt_haiguSyotoku, txt_kojinNenkin, txt_sonpo}
 
         ' Without a G file the table has no columns, and the employee has no saved row.
         If m_dtGensen.Columns.Contains("社員コード") Then
@@ -565,6 +568,9 @@ Partial Public Class frm_GensenChosyuHyo_Input
             ' amounts from columns 44 to 46.
             For cnt = 0 To m_txtCtrl.GetUpperBound(0) - 1
                 m_txtCtrl(cnt + 1).Text = CommonLibrary.ToZeroSuppress(drGensen(0).Item(3 + cnt).ToString)
+                If Array.IndexOf(txtCurrency, m_txtCtrl(cnt + 1)) >= 0 Then
+                    m_txtCtrl(cnt + 1).Text = CommonLibrary.AddComma(m_txtCtrl(cnt + 1).Text)
+                End If
             Next
             frm_Zensyoku.Payment = CommonLibrary.ToDecimal(drGensen(0).Item(CSV_GENSEN.ZEN_PAYMENT))
             frm_Zensyoku.Hoken = CommonLibrary.ToDecimal(drGensen(0).Item(CSV_GENSEN.ZEN_HOKEN))

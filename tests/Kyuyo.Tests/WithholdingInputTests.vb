@@ -1,0 +1,320 @@
+Imports System.Reflection
+Imports Library
+
+''' <summary>
+''' The withholding slip input (frm_GensenChosyuHyo_Input) and its previous-employer dialog
+''' (frm_Zensyoku), driven through their own handlers on the test data folder. Message boxes and
+''' the dialog are answered by a timer that runs inside their modal loop; each shown message is recorded.
+''' </summary>
+Public Class WithholdingInputTests
+    Implements IDisposable
+
+    Private Const COMPANY As String = "0050"
+
+    ''' <summary>The data folder of the test settings (Data_Path of Kyuyo.Tests.dll.config).</summary>
+    Private ReadOnly m_dir As String = xmlEdit.ReadConfig("Data_Path")
+    Private ReadOnly m_comDir As String = m_dir & COMPANY & Path.DirectorySeparatorChar
+    Private ReadOnly m_answers As New Queue(Of DialogResult)
+    Private ReadOnly m_dialog As New Queue(Of Action(Of Form))
+    Private ReadOnly m_shown As New List(Of String)
+    Private WithEvents m_timer As New Timer With {.Interval = 50}
+    Private m_form As Kyuyo.frm_GensenChosyuHyo_Input
+
+    Public Sub New()
+        Common.strCompanyCode = COMPANY
+        Directory.CreateDirectory(m_comDir)
+        WriteData(m_dir, "Jigyosho.csv", Common.CSV_DATA_TEMP,
+            {"事業所コード", COMPANY, "事業所名", "株式会社源泉", "住所1", "東京都港区1-1", "住所2", "源泉ビル", "電話番号", "03-1111-2222", "処理年月", "202412"})
+        WriteData(m_comDir, "Jyugyoin.csv", Common.CSV_EMPLOYEE_HEADER,
+            {"社員コード", "0001", "氏名", "山田太郎", "フリガナ", "ﾔﾏﾀﾞﾀﾛｳ", "住所1", "東京都港区2-2", "生年月日", "19850412"},
+            {"社員コード", "0002", "氏名", "佐藤花子", "フリガナ", "ｻﾄｳﾊﾅｺ", "住所1", "東京都港区3-3", "生年月日", "19920105", "退職年月日", "20240930"})
+        ' Pay: 12 x (310,000 - 10,000 commuting) + 2 x 500,000 bonus = 4,600,000
+        ' Insurance: 12 x 44,310 + 2 x 73,700 = 679,120; tax: 12 x 6,750 + 2 x 20,000 = 121,000
+        For month As Integer = 1 To 12
+            WriteData(m_comDir, CommonLibrary.GetCSVFileName(CSV_KIND.KYUYO, 2024, month), Common.CSV_KYUYO_HEADER_DATA,
+                {"事業所コード", COMPANY, "支給日", String.Format("2024/{0:00}/25", month), "社員コード", "0002", "総支給額", "200000", "通勤手当", "5000",
+                 "健康保険", "9000", "厚生年金", "18000", "雇用保険", "1200", "所得税", "3000"},
+                {"事業所コード", COMPANY, "支給日", String.Format("2024/{0:00}/25", month), "社員コード", "0001", "総支給額", "310000", "通勤手当", "10000",
+                 "健康保険", "15000", "厚生年金", "27450", "雇用保険", "1860", "所得税", "6750", "住民税", "12000"})
+        Next
+        For Each month As Integer In {7, 12}
+            WriteData(m_comDir, CommonLibrary.GetCSVFileName(CSV_KIND.SYOUYO, 2024, month), Common.CSV_SYOUYO_HEADER_DATA,
+                {"事業所コード", COMPANY, "支給日", String.Format("2024/{0:00}/10", month), "社員コード", "0001", "総支給額", "500000", "通勤手当", "0",
+                 "健康保険", "24950", "厚生年金", "45750", "雇用保険", "3000", "所得税", "20000"})
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If m_form IsNot Nothing AndAlso Not m_form.IsDisposed Then
+            m_answers.Enqueue(DialogResult.No)
+            m_answers.Enqueue(DialogResult.OK)
+            m_form.Close()
+            m_form.Dispose()
+        End If
+        m_timer.Stop()
+        m_timer.Dispose()
+        File.Delete(m_dir & "Jigyosho.csv")
+        Directory.Delete(m_comDir, True)
+    End Sub
+
+    ''' <summary>
+    ''' Answers the open message box with the next queued answer (Cancel when none is queued), or
+    ''' runs the next queued step on the open 前職 dialog.
+    ''' </summary>
+    Private Sub m_timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles m_timer.Tick
+        For Each f As Form In Application.OpenForms
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Dim fi As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                m_shown.Add(If(fi Is Nothing, "", CStr(fi.GetValue(f))))
+                f.DialogResult = If(m_answers.Count > 0, m_answers.Dequeue(), DialogResult.Cancel)
+                Exit Sub
+            End If
+        Next
+        For Each f As Form In Application.OpenForms
+            If f.GetType().Name = "frm_Zensyoku" AndAlso f.Visible AndAlso m_dialog.Count > 0 Then
+                ' Posted, so the dialog's own handlers run in its loop after this tick returns.
+                Dim stepOn As Action(Of Form) = m_dialog.Dequeue()
+                f.BeginInvoke(New MethodInvoker(Sub() stepOn(f)))
+                Exit Sub
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Writes a data file with the Library's writer (csvReader.EncryptWrite): the header's columns,
+    ''' each row given as name, value pairs; other columns stay empty.
+    ''' </summary>
+    Private Shared Sub WriteData(ByVal folder As String, ByVal fileName As String, ByVal header As String, ByVal ParamArray rows As String()())
+        Dim dt As New DataTable
+        For Each name As String In header.Split(","c)
+            dt.Columns.Add(name.Trim().Trim(""""c))
+        Next
+        For Each r As String() In rows
+            Dim dr As DataRow = dt.NewRow()
+            For i As Integer = 0 To r.Length - 1 Step 2
+                dr(r(i)) = r(i + 1)
+            Next
+            dt.Rows.Add(dr)
+        Next
+        Using csv As New csvReader(folder)
+            csv.EncryptWrite(fileName, dt, header)
+        End Using
+    End Sub
+
+    ''' <summary>G_2024.csv decrypted and read as the form reads it.</summary>
+    Private Function ReadGensen() As DataTable
+        Using csv As New csvReader(m_comDir)
+            Try
+                TempCreate.csvRead(m_comDir & "G_2024.csv", m_comDir)
+                Assert.StartsWith(Common.CSV_GENSEN_HEADER & vbCrLf, File.ReadAllText(Common.TempFilePass, Text.Encoding.GetEncoding("Shift_JIS")).Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf))
+                csv.Open()
+                Return csv.ExecuteReader("SELECT * FROM TEMP.csv ORDER BY 社員コード")
+            Finally
+                TempCreate.TempDelete()
+            End Try
+        End Using
+    End Function
+
+    Private Sub OpenForm()
+        m_timer.Start()
+        m_form = New Kyuyo.frm_GensenChosyuHyo_Input()
+        m_form.Show()
+        Application.DoEvents()
+    End Sub
+
+    Private Function Box(ByVal name As String) As TextBox
+        Return CType(m_form.Controls.Find(name, True)(0), TextBox)
+    End Function
+
+    Private Function Lbl(ByVal name As String) As String
+        Return m_form.Controls.Find(name, True)(0).Text
+    End Function
+
+    Private Sub Click(ByVal name As String)
+        CType(m_form.Controls.Find(name, True)(0), Button).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Types an employee code and presses Enter there (the form's KeyDown handler).</summary>
+    Private Sub EnterCode(ByVal code As String)
+        Box("txt_empCode").Text = code
+        m_form.GetType().GetMethod("eveKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m_form, New Object() {Box("txt_empCode"), New KeyEventArgs(Keys.Enter)})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Queues the 前職 dialog steps: type the three amounts, then 確定.</summary>
+    Private Sub QueueZensyoku(ByVal payment As String, ByVal hoken As String, ByVal zeigaku As String)
+        m_dialog.Enqueue(Sub(f)
+                             f.Controls.Find("txt_payment", True)(0).Text = payment
+                             f.Controls.Find("txt_hoken", True)(0).Text = hoken
+                             f.Controls.Find("txt_zeigaku", True)(0).Text = zeigaku
+                             CType(f.Controls.Find("cmd_Fix", True)(0), Button).PerformClick()
+                         End Sub)
+    End Sub
+
+    ''' <summary>Employee 0001 with deductions, dependants, a memo line and the previous employer's amounts, written with 書込.</summary>
+    Private Sub EnterAndWriteYamada()
+        EnterCode("1")
+        Box("txt_totalKoujyo").Text = "1,250,000"
+        Box("txt_nenZeigaku").Text = "98,500"
+        Box("txt_valid").Text = "*"
+        Box("txt_fuyouOther").Text = "2"
+        Box("txt_seimei").Text = "40,000"
+        Box("txt_quake").Text = "20000"
+        Box("txt_memo1").Text = "前職 株式会社甲 令和6年3月退職"
+        QueueZensyoku("500000", "70000", "15000")
+        Click("cmd_zensyoku")
+        m_answers.Enqueue(DialogResult.OK)
+        Click("cmd_Write")
+    End Sub
+
+    Private Shared Function Msg(ByVal code As String) As String
+        Return Message.GetMessage(code)
+    End Function
+
+    <Fact>
+    Public Sub ChooseEmployee_YearsPayInsuranceAndTaxComeFromSalaryAndBonusFiles()
+        OpenForm()
+        Assert.Equal("2024", Box("txt_Year").Text)
+        Assert.Equal("株式会社源泉", Lbl("lbl_comName"))
+
+        EnterCode("1")
+
+        Assert.Equal("0001", Box("txt_empCode").Text)
+        Assert.Equal("山田太郎", Lbl("lbl_empName"))
+        Assert.Equal("*", Lbl("lbl_syowa"))
+        Assert.Equal("60", Lbl("lbl_jyukyuYear"))
+        Assert.Equal("4,600,000", Lbl("lbl_payment"))
+        Assert.Equal("679,120", Box("txt_syakai").Text)
+        Assert.Equal("121,000", Lbl("lbl_gensen"))
+        ' 4,600,000 x 80% - 440,000 (年末調整等のための給与所得控除後の給与等の金額)
+        Assert.Equal("3,240,000", Lbl("lbl_koujyoGo"))
+        Assert.False(Box("txt_seimei").ReadOnly)
+        Assert.Empty(m_shown)
+
+        ' The retired employee: her own files only, and the retirement date.
+        m_answers.Enqueue(DialogResult.OK)
+        Click("cmd_Clear")
+        EnterCode("2")
+        Assert.Equal("2,340,000", Lbl("lbl_payment"))
+        Assert.Equal("36,000", Lbl("lbl_gensen"))
+        Assert.Equal("*", Lbl("lbl_taisyoku"))
+        Assert.Equal("09", Lbl("lbl_taisyokuMonth"))
+    End Sub
+
+    <Fact>
+    Public Sub EnterDeductionsAndPreviousEmployer_WriteAddsTheRowToTheYearFile()
+        OpenForm()
+        EnterCode("1")
+        Box("txt_seimei").Text = "40,000"
+        QueueZensyoku("500000", "70000", "15000")
+        Click("cmd_zensyoku")
+
+        ' The figures follow the previous employer's amounts; the entered premium stays.
+        Assert.Equal("5,100,000", Lbl("lbl_payment"))
+        Assert.Equal("136,000", Lbl("lbl_gensen"))
+        Assert.Equal("3,640,000", Lbl("lbl_koujyoGo"))
+        Assert.Equal("40,000", Box("txt_seimei").Text)
+        Assert.Empty(m_dialog)
+
+        m_answers.Enqueue(DialogResult.OK)
+        Click("cmd_Clear")
+        EnterAndWriteYamada()
+
+        Assert.Equal(New String() {Msg("INF0006"), Msg("INF0002")}, m_shown.ToArray())
+        Assert.Equal("", Box("txt_empCode").Text)
+        Dim dt As DataTable = ReadGensen()
+        Assert.Equal(1, dt.Rows.Count)
+        Assert.Equal(47, dt.Columns.Count)
+        Dim r As DataRow = dt.Rows(0)
+        Assert.Equal({COMPANY, "0001", "2024", "1250000", "98500", "*"}, {r(0), r(1), r(2), r(3), r(4), r(5)}.Select(Function(v) v.ToString()).ToArray())
+        Assert.Equal("2", r("扶養その他").ToString())
+        Assert.Equal("679120", r("社会保険料等").ToString())
+        Assert.Equal("40000", r("生命保険").ToString())
+        Assert.Equal("20000", r("地震保険").ToString())
+        Assert.Equal("前職 株式会社甲 令和6年3月退職", r("摘要1").ToString())
+        Assert.Equal("0", r("配偶者特別控除").ToString())
+        Assert.Equal({"500000", "70000", "15000"}, {r(44), r(45), r(46)}.Select(Function(v) v.ToString()).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub ChooseSavedEmployeeAgain_RowIsShown_DeleteTakesItOutOfTheFile()
+        OpenForm()
+        EnterAndWriteYamada()
+        EnterCode("2")
+        Box("txt_sonpo").Text = "5000"
+        m_answers.Enqueue(DialogResult.OK)
+        Click("cmd_Write")
+        Assert.Equal(2, ReadGensen().Rows.Count)
+
+        EnterCode("1")
+        ' The first box has the focus and shows its digits for editing.
+        Assert.Equal("1250000", Box("txt_totalKoujyo").Text)
+        Assert.Equal("98,500", Box("txt_nenZeigaku").Text)
+        Assert.Equal("*", Box("txt_valid").Text)
+        Assert.Equal("2", Box("txt_fuyouOther").Text)
+        Assert.Equal("40,000", Box("txt_seimei").Text)
+        Assert.Equal("前職 株式会社甲 令和6年3月退職", Box("txt_memo1").Text)
+        Assert.Equal("", Box("txt_haiguKoujyo").Text)
+        Assert.Equal("679,120", Box("txt_syakai").Text)
+        ' The previous employer's amounts come back with the row.
+        Assert.Equal("5,100,000", Lbl("lbl_payment"))
+        Assert.Equal("136,000", Lbl("lbl_gensen"))
+        Assert.Equal("3,640,000", Lbl("lbl_koujyoGo"))
+
+        m_answers.Enqueue(DialogResult.OK)
+        Click("cmd_Clear")
+        CType(m_form.Controls.Find("opt_Delete", True)(0), RadioButton).Checked = True
+        EnterCode("1")
+        Assert.True(Box("txt_seimei").ReadOnly)
+        Assert.Equal("40,000", Box("txt_seimei").Text)
+        m_answers.Enqueue(DialogResult.OK)
+        Click("cmd_Write")
+
+        Assert.Equal(Msg("INF0003"), m_shown.Last())
+        Dim dt As DataTable = ReadGensen()
+        Assert.Equal(1, dt.Rows.Count)
+        Assert.Equal("0002", dt.Rows(0)("社員コード"))
+        Assert.Equal("5000", dt.Rows(0)("旧長期損害保険料").ToString())
+
+        ' The last row deleted: the year file goes.
+        EnterCode("2")
+        m_answers.Enqueue(DialogResult.OK)
+        Click("cmd_Write")
+        Assert.False(File.Exists(m_comDir & "G_2024.csv"))
+    End Sub
+
+    <Fact>
+    Public Sub Mistakes_UnknownCodeNonNumericAmountsAndPreviousEmployerCheckKeepsTheDialogOpen()
+        OpenForm()
+        EnterCode("9999")
+        EnterCode("12a")
+        Assert.Equal(New String() {Msg("ERR0012"), Msg("ERR0001")}, m_shown.ToArray())
+        Assert.True(Box("txt_seimei").ReadOnly)
+        Assert.Equal("", Lbl("lbl_empName"))
+
+        ' 書込 with a premium that is not a number: the message, and no file.
+        m_shown.Clear()
+        EnterCode("1")
+        Box("txt_seimei").Text = "4万"
+        m_answers.Enqueue(DialogResult.OK)
+        Click("cmd_Write")
+        Assert.Equal(New String() {Msg("INF0002"), Msg("ERR0001")}, m_shown.ToArray())
+        Assert.False(File.Exists(m_comDir & "G_2024.csv"))
+
+        ' 前職: a wrong amount is reported and the dialog stays open with the input; then corrected.
+        m_shown.Clear()
+        Dim stillOpen As Boolean = False
+        QueueZensyoku("50万", "70000", "15000")
+        m_dialog.Enqueue(Sub(f)
+                             stillOpen = f.Visible AndAlso f.Controls.Find("txt_payment", True)(0).Text = "50万"
+                             f.Controls.Find("txt_payment", True)(0).Text = "500000"
+                             CType(f.Controls.Find("cmd_Fix", True)(0), Button).PerformClick()
+                         End Sub)
+        Click("cmd_zensyoku")
+        Assert.True(stillOpen)
+        Assert.Equal(New String() {Msg("ERR0001")}, m_shown.ToArray())
+        Assert.Equal("5,100,000", Lbl("lbl_payment"))
+    End Sub
+
+End Class
