@@ -19,6 +19,7 @@ Public Class WithholdingInputTests
     Private ReadOnly m_shown As New List(Of String)
     Private WithEvents m_timer As New Timer With {.Interval = 50}
     Private m_form As Kyuyo.frm_GensenChosyuHyo_Input
+    Private m_zensyoku As Form
 
     Public Sub New()
         Common.strCompanyCode = COMPANY
@@ -45,6 +46,8 @@ Public Class WithholdingInputTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ' The dialog's default instance is owned by the input form: disposed here, not by the finalizer.
+        If m_zensyoku IsNot Nothing Then m_zensyoku.Dispose()
         If m_form IsNot Nothing AndAlso Not m_form.IsDisposed Then
             m_answers.Enqueue(DialogResult.No)
             m_answers.Enqueue(DialogResult.OK)
@@ -74,6 +77,7 @@ Public Class WithholdingInputTests
             If f.GetType().Name = "frm_Zensyoku" AndAlso f.Visible AndAlso m_dialog.Count > 0 Then
                 ' Posted, so the dialog's own handlers run in its loop after this tick returns.
                 Dim stepOn As Action(Of Form) = m_dialog.Dequeue()
+                m_zensyoku = f
                 f.BeginInvoke(New MethodInvoker(Sub() stepOn(f)))
                 Exit Sub
             End If
