@@ -94,9 +94,9 @@ Public Class frm_Kinsyu
         '初期処理チェック
         If fncInitCheck() Then
             ' fncInitCheck returns True on failure, the opposite of the CSV readers below.
-            ' Disposing inside Load closes the form before it is shown.
+            ' Closing inside Load ends the form before it is shown.
             m_blnErr = True
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
 
@@ -116,7 +116,7 @@ Public Class frm_Kinsyu
                 .TabStop = False
             End With
             Me.ActiveControl = cmd_Print
-        ElseIf m_csvKind = CSV_KIND.SHOUYO Then
+        ElseIf m_csvKind = CSV_KIND.SYOUYO Then
             With txt_Year
                 .Enabled = True
                 .ReadOnly = False
@@ -146,12 +146,12 @@ Public Class frm_Kinsyu
             ' The readers return True on success. ElseIf means the employee list is read only when
             ' the company read succeeded.
             m_blnErr = True
-            Me.Dispose()
+            Me.Close()
 
         '社員リスト
         ElseIf Not fncReadCSVEmployee() Then
             m_blnErr = True
-            Me.Dispose()
+            Me.Close()
         End If
 
         txtWareki.Text = Nothing
@@ -210,7 +210,7 @@ Public Class frm_Kinsyu
     '==========================================================
     Private Sub key_Down(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = Keys.Enter Then
-            If m_csvKind = CSV_KIND.SHOUYO Then
+            If m_csvKind = CSV_KIND.SYOUYO Then
                 Select Case DirectCast(sender, System.Windows.Forms.Control).Name
 
                     ' This, together with load, is the only place txtWareki is refreshed. The
@@ -238,7 +238,7 @@ Public Class frm_Kinsyu
             ' 処理種別が給与以外の場合、賞与に設定
             If value <> CSV_KIND.KYUYO Then
                 ' Any kind other than salary is treated as bonus.
-                m_csvKind = CSV_KIND.SHOUYO
+                m_csvKind = CSV_KIND.SYOUYO
             Else
                 m_csvKind = CSV_KIND.KYUYO
             End If
@@ -588,7 +588,7 @@ Public Class frm_Kinsyu
 
         ' Only bonus takes a typed year and month. Salary uses the values filled from the company
         ' CSV at load.
-        If m_csvKind = CSV_KIND.SHOUYO Then     '賞与
+        If m_csvKind = CSV_KIND.SYOUYO Then     '賞与
 
             ' 処理年月をセット
             If fncCheckYear() Then Return False
@@ -679,7 +679,7 @@ Public Class frm_Kinsyu
             ' bonus entered for a later month. The suffix is appended after a full-width space.
             If m_csvKind = CSV_KIND.KYUYO Then     '給与
                 drPrintData(DATA_COLUMN.PROC_DATE) += "　給与"
-            ElseIf m_csvKind = CSV_KIND.SHOUYO Then     '賞与
+            ElseIf m_csvKind = CSV_KIND.SYOUYO Then     '賞与
                 drPrintData(DATA_COLUMN.PROC_DATE) += "　賞与"
             End If
 

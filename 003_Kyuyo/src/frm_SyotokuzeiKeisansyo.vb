@@ -87,8 +87,8 @@ Public Class frm_SyotokuzeiKeisansyo
         Call p_ScreenLock()         '画面コントロールの使用制限
         '半年指定時の月のセットアップ
         cboHantoshi.Items.Clear()
-        cboHantoshi.Items.Add("１月～６月")
-        cboHantoshi.Items.Add("７月～１２月")
+        cboHantoshi.Items.Add("1月～6月")
+        cboHantoshi.Items.Add("7月～12月")
         '環境変数の取得
         Try
             Foldar_Pass = xmlEdit.ReadConfig("Data_Path")              'データフォルダPath取得
@@ -1001,8 +1001,8 @@ Public Class frm_SyotokuzeiKeisansyo
                     Case 2
                         Max_GyoCount = Kyuyo_DataCount + 4
                         Call p_Create_WorkKaraoke(Max_GyoCount)
-                    Case 3
-                        Max_GyoCount = Kyuyo_DataCount + 5
+                    Case Else
+                        Max_GyoCount = Kyuyo_DataCount + Syouyo_DataCount + 2
                         Call p_Create_WorkKaraoke(Max_GyoCount)
                 End Select
                 Dim szWork_Date As String                       '計算用テンポラリ(支給日)
@@ -1087,8 +1087,8 @@ Syouyo_Jyoumon:
                     Case 2
                         Max_GyoCount = 3
                         Call p_Create_WorkKaraoke(Max_GyoCount)
-                    Case 3
-                        Max_GyoCount = 4
+                    Case Else
+                        Max_GyoCount = Syouyo_DataCount + 1
                         Call p_Create_WorkKaraoke(Max_GyoCount)
                 End Select
                 Try

@@ -407,7 +407,7 @@ Public Class frm_TinginSyuukei
         pattern = "K*"
         '' ディレクトリ内のファイル名を取得する
         '' (ディレクトリが存在しない場合は例外が発生する)
-        filePaths = Directory.GetFiles(M_FILE_Pass, pattern)
+        filePaths = Directory.GetFiles(Path.GetFullPath(M_FILE_Pass), pattern)
 
         '' ファイル数を取得
         iFileCount = filePaths.Length
@@ -507,10 +507,8 @@ Public Class frm_TinginSyuukei
             Nextyear = str.Substring(0, 4)
             Nextmonth = str.Substring(5, 2)
 
-            ' The lowercase k_ still finds K_ files because Windows file names are
-            ' case-insensitive. Csv_FileName keeps this spelling, but later code only reads
-            ' characters 2-5 and 7-8 of it.
-            EmployeeFileNm = "k_" & Nextyear & "_" & Nextmonth & ".csv"
+            ' Later code only reads characters 2-5 and 7-8 of the names kept in Csv_FileName.
+            EmployeeFileNm = "K_" & Nextyear & "_" & Nextmonth & ".csv"
             'レコードのカウント
             Count = Count + 1
             j = j + 1
@@ -522,11 +520,11 @@ Public Class frm_TinginSyuukei
         Dim SEmployeeFileNm As String
         SEmployeeFileNm = "S*"
 
-        ReDim Syouyo_FileName(5)
+        ReDim Syouyo_FileName(11)
 
         '' ディレクトリ内のファイル名を取得する
         '' (ディレクトリが存在しない場合は例外が発生する)
-        filePaths = Directory.GetFiles(M_FILE_Pass, SEmployeeFileNm)
+        filePaths = Directory.GetFiles(Path.GetFullPath(M_FILE_Pass), SEmployeeFileNm)
 
         '' ファイル数を取得
         Kensu = filePaths.Length
@@ -641,8 +639,8 @@ Public Class frm_TinginSyuukei
             Gyo_MaxRowCount = 1
         ElseIf Kyuyo_Data_Count = 0 And Syouyo_DataCount = 2 Then
             Gyo_MaxRowCount = 2
-        ElseIf Kyuyo_Data_Count = 0 And Syouyo_DataCount = 3 Then
-            Gyo_MaxRowCount = 3
+        ElseIf Kyuyo_Data_Count = 0 And Syouyo_DataCount >= 3 Then
+            Gyo_MaxRowCount = Syouyo_DataCount
         End If
 
         If Kyuyo_Data_Count > 0 Then
@@ -651,12 +649,11 @@ Public Class frm_TinginSyuukei
                 Gyo_MaxRowCount = Kyuyo_Data_Count
             ElseIf Syouyo_DataCount = 1 Then
                 ' Example: 12 salary months and 2 bonuses give 12 + 2 + 1 = 15, so rows 0-11 are
-                ' salary, 12 is empty, 13-14 are bonus and 15 is empty. Only bonus counts up to 3
-                ' are mapped to a row count here.
+                ' salary, 12 is empty, 13-14 are bonus and 15 is empty.
                 Gyo_MaxRowCount = Kyuyo_Data_Count + Syouyo_DataCount + 1
             ElseIf Syouyo_DataCount = 2 Then
                 Gyo_MaxRowCount = Kyuyo_Data_Count + Syouyo_DataCount + 1
-            ElseIf Syouyo_DataCount = 3 Then
+            ElseIf Syouyo_DataCount >= 3 Then
                 Gyo_MaxRowCount = Kyuyo_Data_Count + Syouyo_DataCount + 1
             End If
 
@@ -1284,6 +1281,9 @@ Public Class frm_TinginSyuukei
                                     MM = Syouyo_FileName(2).Substring(4, 2)
                                 End If
 
+                            Else
+                                YYYY = Syouyo_FileName(i - Kyuyo_Data_Count - 1).Substring(0, 4)
+                                MM = Syouyo_FileName(i - Kyuyo_Data_Count - 1).Substring(4, 2)
                             End If
 
                             'タイトル作成
@@ -1337,6 +1337,9 @@ Public Class frm_TinginSyuukei
                                 MM = Syouyo_FileName(2).Substring(4, 2)
 
                             End If
+                        Else
+                            YYYY = Syouyo_FileName(i).Substring(0, 4)
+                            MM = Syouyo_FileName(i).Substring(4, 2)
                         End If
 
                         'タイトル作成

@@ -24,7 +24,7 @@ Public Class frm_santeiKiso
     ''' <summary>
     ''' Rows are filled by these ordinals, so this order must match the column order in
     ''' subSetTableColumn. The MONTH, KISO_DAY and TOTAL_PAYMENT groups must each stay consecutive,
-    ''' because fncSumming3Month adds a dataset table index to the first member of each group.
+    ''' because fncSumming3Month adds a month index to the first member of each group.
     ''' </summary>
     Private Enum PRINT_COLUMN
         COMPANY_NAME
@@ -139,13 +139,13 @@ Public Class frm_santeiKiso
     End Sub
 
     ''' <summary>
-    ''' If the startup checks fail, the form disposes itself before any CSV is read.
+    ''' If the startup checks fail, the form closes itself before any CSV is read.
     ''' </summary>
     Private Sub frm_Kinsyu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         If fncInitCheck() Then
             m_blnErr = True
-            Me.Dispose()
+            Me.Close()
             Return
         End If
 
@@ -389,7 +389,7 @@ Public Class frm_santeiKiso
         Dim p_strTmp As String
 
         Try
-            p_strTmp = CommonLibrary.GetCSVFileName(Common.CSV_KIND.MEISAI, txt_objYear.Text, txt_objMonth1.Text)
+            p_strTmp = CommonLibrary.GetCSVFileName(Common.CSV_KIND.KYUYO, txt_objYear.Text, txt_objMonth1.Text)
             If Not My.Computer.FileSystem.FileExists(m_strDataDirectory & p_strTmp) Then
                 Return False
             Else
@@ -490,13 +490,13 @@ Public Class frm_santeiKiso
                 m_dtPrintData.Rows(p_intValidCnt).Item(PRINT_COLUMN.MACHINE_DATE) = String.Format("{0:yyyy/MM/dd}", Now())
 
                 '標準報酬額
-                m_dtPrintData.Rows(p_intValidCnt).Item(4) = p_Calc.fncGetHousyu(Housyu_Calc.HOUSYU_KIND.KENKO, m_dtEmployeeTable.Rows(p_intEmp_Cnt).Item(EMPLOYEE_CSV.HOUSYU).ToString)
+                m_dtPrintData.Rows(p_intValidCnt).Item(4) = p_Calc.fncGetHousyu(Housyu_Calc.HOUSYU_KIND.KENPO, m_dtEmployeeTable.Rows(p_intEmp_Cnt).Item(EMPLOYEE_CSV.HOUSYU).ToString)
                 m_dtPrintData.Rows(p_intValidCnt).Item(5) = p_Calc.fncGetHousyu(Housyu_Calc.HOUSYU_KIND.KOUSEI, m_dtEmployeeTable.Rows(p_intEmp_Cnt).Item(EMPLOYEE_CSV.HOUSYU).ToString)
                 '給与支給額の取得及び和
                 fncSumming3Month(p_intValidCnt, p_intEmp_Cnt)
                 '月額から健保・厚生の等級を取得
                 If Not String.IsNullOrEmpty(m_dtPrintData.Rows(p_intValidCnt).Item(PRINT_COLUMN.AVERAGE).ToString) Then
-                    m_dtPrintData.Rows(p_intValidCnt).Item(PRINT_COLUMN.GETUGAKU_KENKO) = p_Calc.fncGetHousyu(Housyu_Calc.HOUSYU_KIND.KENKO, m_dtPrintData.Rows(p_intValidCnt).Item(PRINT_COLUMN.AVERAGE).ToString)
+                    m_dtPrintData.Rows(p_intValidCnt).Item(PRINT_COLUMN.GETUGAKU_KENKO) = p_Calc.fncGetHousyu(Housyu_Calc.HOUSYU_KIND.KENPO, m_dtPrintData.Rows(p_intValidCnt).Item(PRINT_COLUMN.AVERAGE).ToString)
                     m_dtPrintData.Rows(p_intValidCnt).Item(PRINT_COLUMN.GETUGAKU_KOUSEI) = p_Calc.fncGetHousyu(Housyu_Calc.HOUSYU_KIND.KOUSEI, m_dtPrintData.Rows(p_intValidCnt).Item(PRINT_COLUMN.AVERAGE).ToString)
                 End If
 
@@ -720,8 +720,7 @@ Public Class frm_santeiKiso
 
     ''' <summary>
     ''' Fills one print row from every month table that holds the employee. The column offset is the
-    ''' table's index in m_dsMeisai, which is its position among the files that exist, not the month
-    ''' number.
+    ''' month's index in m_strFileList, found through the table's name (its file name).
     ''' </summary>
     Private Function fncSumming3Month(ByVal validCnt As Integer, ByVal p_intEmp_Cnt As Integer) As Boolean
 
@@ -744,13 +743,14 @@ Public Class frm_santeiKiso
                 Continue For
             End If
 
+            Dim p_intMonth As Integer = Array.IndexOf(m_strFileList, m_dsMeisai.Tables(p_intTbl).TableName)
             '対象月の取得
-            m_dtPrintData.Rows(validCnt).Item(PRINT_COLUMN.TAISYOU_MONTH1 + p_intTbl) = fncSetTaisyoMonth(m_txtTaisyoMonth(p_intTbl).Text)
+            m_dtPrintData.Rows(validCnt).Item(PRINT_COLUMN.TAISYOU_MONTH1 + p_intMonth) = fncSetTaisyoMonth(m_txtTaisyoMonth(p_intMonth).Text)
             '基礎日
-            m_dtPrintData.Rows(validCnt).Item(PRINT_COLUMN.KISO_DAY1 + p_intTbl) = fncSetKisoDay(m_txtKisoDay(p_intTbl).Text)
+            m_dtPrintData.Rows(validCnt).Item(PRINT_COLUMN.KISO_DAY1 + p_intMonth) = fncSetKisoDay(m_txtKisoDay(p_intMonth).Text)
             '給与支給額の取得及び和
             '１．支給額
-            m_dtPrintData.Rows(validCnt).Item(PRINT_COLUMN.TOTAL_PAYMENT1 + p_intTbl) = p_drMonth(0).Item(MEISAI_CSV.TOTAL_PAYMENT).ToString
+            m_dtPrintData.Rows(validCnt).Item(PRINT_COLUMN.TOTAL_PAYMENT1 + p_intMonth) = p_drMonth(0).Item(MEISAI_CSV.TOTAL_PAYMENT).ToString
             '２．和
             m_dtPrintData.Rows(validCnt).Item(PRINT_COLUMN.SUMMARY) += CDec(p_drMonth(0).Item(MEISAI_CSV.TOTAL_PAYMENT).ToString)
             '並び用
@@ -939,6 +939,7 @@ Public Class frm_santeiKiso
                         p_dt = p_Reader.ExecuteReader("SELECT 社員コード, 総支給額 " _
                                              & " FROM TEMP.csv " _
                                              & " ORDER BY 社員コード ASC")
+                        p_dt.TableName = p_strCsvName
                         m_dsMeisai.Tables.Add(p_dt)
                         TempCreate.TempDelete()
                         p_ProgressDialog.Value += 1
