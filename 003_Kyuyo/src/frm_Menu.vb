@@ -48,31 +48,31 @@ Public Class frm_Menu
     'End Sub
 
     '金種表(給与)
-    'Private Sub cmd_Kinsyu_Kyuyo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Kinsyu_Kyuyo.Click
-    '    frm_Kinsyu.MeisaiMode = CSV_KIND.KYUYO
-    '    frm_Kinsyu.ShowDialog()
-    'End Sub
+    Private Sub cmd_Kinsyu_Kyuyo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Kinsyu_Kyuyo.Click
+        frm_Kinsyu.MeisaiMode = CSV_KIND.KYUYO
+        frm_Kinsyu.ShowDialog()
+    End Sub
 
     '金種表(賞与)
-    'Private Sub cmd_Kinsyu_Syouyo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Kinsyu_Syouyo.Click
-    '    frm_Kinsyu.MeisaiMode = CSV_KIND.SYOUYO
-    '    frm_Kinsyu.ShowDialog()
-    'End Sub
+    Private Sub cmd_Kinsyu_Syouyo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Kinsyu_Syouyo.Click
+        frm_Kinsyu.MeisaiMode = CSV_KIND.SYOUYO
+        frm_Kinsyu.ShowDialog()
+    End Sub
 
     '所得税徴収高計算
-    'Private Sub cmd_SyotokuzeiKeisansyo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_SyotokuzeiKeisansyo.Click
-    '    frm_SyotokuzeiKeisansyo.ShowDialog()
-    'End Sub
+    Private Sub cmd_SyotokuzeiKeisansyo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_SyotokuzeiKeisansyo.Click
+        frm_SyotokuzeiKeisansyo.ShowDialog()
+    End Sub
 
     '賃金集計
-    'Private Sub cmd_TinginSyuukei_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_TinginSyuukei.Click
-    '    frm_TinginSyuukei.ShowDialog()
-    'End Sub
+    Private Sub cmd_TinginSyuukei_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_TinginSyuukei.Click
+        frm_TinginSyuukei.ShowDialog()
+    End Sub
 
     '算定基礎届
-    'Private Sub cmd_santeiKiso_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_santeiKiso.Click
-    '    frm_santeiKiso.ShowDialog()
-    'End Sub
+    Private Sub cmd_santeiKiso_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_santeiKiso.Click
+        frm_santeiKiso.ShowDialog()
+    End Sub
 
     ' The password form routes by calledPass. A new instance is shown, because after company
     ' selection the default instance of frm_Passward is still open under this menu.
