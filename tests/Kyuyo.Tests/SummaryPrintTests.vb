@@ -76,7 +76,7 @@ Public Class SummaryPrintTests
     <Fact>
     Public Sub Kinsyu_Bonus_PreviewsTypedMonth()
         Using frm As New frm_Kinsyu, dlg As New ModalAnswerer
-            SetMode(frm, Common.CSV_KIND.SYOUYO)
+            frm.MeisaiMode = Common.CSV_KIND.SYOUYO
             frm.Show()
             Assert.Equal("", Box(frm, "txt_Year").Text)
             Box(frm, "txt_Year").Text = "2024"
@@ -94,7 +94,7 @@ Public Class SummaryPrintTests
     <Fact>
     Public Sub Kinsyu_Bonus_RejectsMonthBeforeProcessingMonthOrWithoutFile()
         Using frm As New frm_Kinsyu, dlg As New ModalAnswerer
-            SetMode(frm, Common.CSV_KIND.SYOUYO)
+            frm.MeisaiMode = Common.CSV_KIND.SYOUYO
             frm.Show()
             Box(frm, "txt_Year").Text = "2024"
             Box(frm, "txt_Month").Text = "03"
@@ -320,10 +320,6 @@ Public Class SummaryPrintTests
 
     Private Shared Sub Click(ByVal frm As Form, ByVal name As String)
         DirectCast(frm.Controls.Find(name, True)(0), Button).PerformClick()
-    End Sub
-
-    Private Shared Sub SetMode(ByVal frm As frm_Kinsyu, ByVal kind As Common.CSV_KIND)
-        GetType(frm_Kinsyu).GetProperty("MeisaiMode", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(frm, kind, Nothing)
     End Sub
 
     Private Shared Function Cells(ByVal row As Dictionary(Of String, String), ByVal ParamArray names() As String) As String()
