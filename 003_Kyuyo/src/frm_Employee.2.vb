@@ -265,14 +265,14 @@ Partial Public Class frm_Employee
 
         ' From the menu the whole record is always editable, whatever group the caller requested.
         If m_calledForm = CALLED_FORM.FRM_MENU Then
-            m_showGroup = KOJIN_KIND.BASIC
+            m_showGroup = KOJIN_KIND.ALL
         End If
 
         ' Each case opens only the groups for that kind of edit. BUSHO enables grp_Kazei only for
         ' FRM_SYOUYO and disables grpJyumin only for FRM_NENCHO.
         Select Case m_showGroup
 
-            Case KOJIN_KIND.BASIC
+            Case KOJIN_KIND.ALL
                 grpTaisyoku.Enabled = True
                 grp_Kojin.Enabled = True
                 grp_Furikomi.Enabled = True
@@ -286,7 +286,7 @@ Partial Public Class frm_Employee
                 Me.ActiveControl = opt_Update
                 cmd_Clear.Enabled = True
 
-            Case KOJIN_KIND.BUSHO
+            Case KOJIN_KIND.KOJIN
                 If (m_calledForm = CALLED_FORM.FRM_SYOUYO) Then
                     grp_Kazei.Enabled = True
                 Else
@@ -306,7 +306,7 @@ Partial Public Class frm_Employee
                 Me.ActiveControl = txt_Name
                 txt_Name.SelectAll()
 
-            Case KOJIN_KIND.BANK
+            Case KOJIN_KIND.FURIKOMI
                 grp_Furikomi.Enabled = True
                 grp_Hoken.Enabled = False
                 grp_Kojin.Enabled = False
@@ -334,7 +334,7 @@ Partial Public Class frm_Employee
             ' An unknown group falls back to BASIC and runs once more. The BASIC case does not
             ' recurse, so there is at most one extra call.
             Case Else
-                m_showGroup = KOJIN_KIND.BASIC
+                m_showGroup = KOJIN_KIND.ALL
                 subShowGroup()
         End Select
 

@@ -129,7 +129,7 @@ Partial Public Class frm_Employee
                         If m_calledForm = CALLED_FORM.FRM_NENCHO Then
                             txtWareki.Text = fncIsWareki()
                             cmd_Fix.Focus()
-                        ElseIf m_showGroup = KOJIN_KIND.KOJIN_ALL Then
+                        ElseIf m_showGroup = KOJIN_KIND.KOJIN Then
                             txtWareki.Text = fncIsWareki()
                             txt_6Month.Focus()
                             txt_6Month.SelectAll()
@@ -177,7 +177,7 @@ Partial Public Class frm_Employee
                         If Not String.IsNullOrEmpty(txt_Kouza.Text) Then
                             txt_Kouza.Text = String.Format("{0:0000000}", CInt(txt_Kouza.Text))
                         End If
-                        If m_showGroup = KOJIN_KIND.KOJIN_FLG Then
+                        If m_showGroup = KOJIN_KIND.FURIKOMI Then
                             cmd_Fix.Focus()
                         Else
                             cmb_Syakai.Focus()
@@ -234,7 +234,7 @@ Partial Public Class frm_Employee
                     cmb_KoyouKubun.Focus()
                     cmb_KoyouKubun.SelectAll()
                 Case cmb_KoyouKubun.Name
-                    If m_showGroup = KOJIN_KIND.KOJIN_INCOMEFLG Then
+                    If m_showGroup = KOJIN_KIND.HOKEN Then
                         cmd_Fix.Focus()
                     Else
                         txt_6Month.Focus()
@@ -260,7 +260,7 @@ Partial Public Class frm_Employee
                         ' And binds tighter than Or, so this reads as (FRM_SYOUYO And KOJIN_ALL)
                         ' Or KOJIN_NORMAL. KOJIN_NORMAL moves on to txt_Kazei whatever form called
                         ' this one.
-                        If m_calledForm = CALLED_FORM.FRM_SYOUYO And m_showGroup = KOJIN_KIND.KOJIN_ALL Or m_showGroup = KOJIN_KIND.KOJIN_NORMAL Then
+                        If m_calledForm = CALLED_FORM.FRM_SYOUYO And m_showGroup = KOJIN_KIND.KOJIN Or m_showGroup = KOJIN_KIND.ALL Then
                             txt_Kazei.Focus()
                             txt_Kazei.SelectAll()
                         Else

@@ -189,7 +189,7 @@ Partial Public Class frm_Employee
         ' Checked only after the company folder is found. The form closes itself here as well as
         ' returning True.
         If (Not My.Computer.FileSystem.FileExists(strCompanyFile)) Then
-            Call message.showMessage("ER0003", Me.Text)
+            Call message.showMessage("ERR0003", Me.Text)
             Call Me.Close()
             m_blnError = True
             Return True
@@ -456,7 +456,7 @@ Partial Public Class frm_Employee
         Dim index As Integer
 
         ' 現在のレコードを探してindexに設定する
-        If Not IsFind(m_strData, CSV_EMPLOYEE.NO, CInt(KillSpace(txt_No.Text)), index) Then
+        If Not IsFind(m_strData, CSV_EMPLOYEE.NO, txt_No.Text, index) Then
             ' 見つけられなければ 新規に index は空きレコードを指す
             IsFind(m_strData, CSV_EMPLOYEE.NO, String.Empty, index)
         End If
@@ -465,33 +465,33 @@ Partial Public Class frm_Employee
         m_strData(index, CSV_EMPLOYEE.NO) = String.Format("{0:0000}", CInt(KillSpace(txt_No.Text)))
         m_strData(index, CSV_EMPLOYEE.NAME) = TrimSpace(txt_Name.Text)
         m_strData(index, CSV_EMPLOYEE.FURIGANA) = TrimSpace(txt_furigana.Text)
-        m_strData(index, CSV_EMPLOYEE.DEPARTMENT) = TrimSpace(txt_buka.Text)
-        m_strData(index, CSV_EMPLOYEE.POST) = TrimSpace(txt_Yaku.Text)
-        m_strData(index, CSV_EMPLOYEE.ADDRESS_1) = TrimSpace(txt_address1.Text)
-        m_strData(index, CSV_EMPLOYEE.ADDRESS_2) = TrimSpace(txt_address2.Text)
+        m_strData(index, CSV_EMPLOYEE.BUKA) = TrimSpace(txt_buka.Text)
+        m_strData(index, CSV_EMPLOYEE.YAKU) = TrimSpace(txt_Yaku.Text)
+        m_strData(index, CSV_EMPLOYEE.ADDRESS1) = TrimSpace(txt_address1.Text)
+        m_strData(index, CSV_EMPLOYEE.ADDRESS2) = TrimSpace(txt_address2.Text)
         ' The enum is stored as its number string. The grid and the form decode it back from that
         ' number.
-        m_strData(index, CSV_EMPLOYEE.SEX) = CStr(IIf(opt_Male.Checked, GENDER_KIND.Male, GENDER_KIND.Female))
+        m_strData(index, CSV_EMPLOYEE.GENDER) = CStr(IIf(opt_Male.Checked, GENDER_KIND.Male, GENDER_KIND.Female))
         m_strData(index, CSV_EMPLOYEE.BANK) = TrimSpace(txt_bank.Text)
-        m_strData(index, CSV_EMPLOYEE.BRANCH) = TrimSpace(txt_siten.Text)
-        m_strData(index, CSV_EMPLOYEE.ACCOUNT_KIND) = CStr(IIf(opt_Normal.Checked, YOKIN_KIND.Normal, YOKIN_KIND.Deposit))
+        m_strData(index, CSV_EMPLOYEE.SITEN) = TrimSpace(txt_siten.Text)
+        m_strData(index, CSV_EMPLOYEE.YOKIN) = CStr(IIf(opt_Normal.Checked, YOKIN_KIND.Normal, YOKIN_KIND.TOUZA))
         If Not String.IsNullOrEmpty(txt_Kouza.Text) Then
             ' Zero-padded to 7 digits, e.g. "123" is stored as "0000123". An empty entry stays
             ' empty.
-            m_strData(index, CSV_EMPLOYEE.ACCOUNT) = String.Format("{0:0000000}", CInt(txt_Kouza.Text))
+            m_strData(index, CSV_EMPLOYEE.KOUZA) = String.Format("{0:0000000}", CInt(txt_Kouza.Text))
         Else
-            m_strData(index, CSV_EMPLOYEE.ACCOUNT) = String.Empty
+            m_strData(index, CSV_EMPLOYEE.KOUZA) = String.Empty
         End If
-        m_strData(index, CSV_EMPLOYEE.ZEI_KIND) = CStr(cmb_Gensen.SelectedValue)
-        m_strData(index, CSV_EMPLOYEE.SYAKAI_KIND) = CStr(cmb_Syakai.SelectedValue)
-        m_strData(index, CSV_EMPLOYEE.KAIGO_KIND) = CStr(cmb_Kaigo.SelectedValue)
-        m_strData(index, CSV_EMPLOYEE.KOYOU_KIND) = CStr(cmb_Koyou.SelectedValue)
-        m_strData(index, CSV_EMPLOYEE.KOYOU_KUBUN_KIND) = CStr(cmb_KoyouKubun.SelectedValue)
-        m_strData(index, CSV_EMPLOYEE.ROUSAI_KUBUN_KIND) = CStr(cmb_RousaiKubun.SelectedValue)
+        m_strData(index, CSV_EMPLOYEE.GENSEN) = CStr(cmb_Gensen.SelectedValue)
+        m_strData(index, CSV_EMPLOYEE.SYAKAI) = CStr(cmb_Syakai.SelectedValue)
+        m_strData(index, CSV_EMPLOYEE.KAIGO) = CStr(cmb_Kaigo.SelectedValue)
+        m_strData(index, CSV_EMPLOYEE.KOYOU) = CStr(cmb_Koyou.SelectedValue)
+        m_strData(index, CSV_EMPLOYEE.KOYOU_KUBUN) = CStr(cmb_KoyouKubun.SelectedValue)
+        m_strData(index, CSV_EMPLOYEE.ROUSAI_KUBUN) = CStr(cmb_RousaiKubun.SelectedValue)
         m_strData(index, CSV_EMPLOYEE.FUYOU) = txt_Fuyou.Text
         m_strData(index, CSV_EMPLOYEE.HOUSYU) = CStr(AddComma(txt_Housyu.Text))
-        m_strData(index, CSV_EMPLOYEE.ROUMU_PRICE_6M) = CStr(AddComma(txt_6Month.Text))
-        m_strData(index, CSV_EMPLOYEE.ROUMU_PRICE_NOT_6M) = CStr(AddComma(txt_Not6Month.Text))
+        m_strData(index, CSV_EMPLOYEE.SIX_MONTH) = CStr(AddComma(txt_6Month.Text))
+        m_strData(index, CSV_EMPLOYEE.NOT_SIX_MONTH) = CStr(AddComma(txt_Not6Month.Text))
         ' The postal code is stored without its hyphen, e.g. "123-4567" -> "1234567". The grid
         ' adds it back only for 7 characters.
         Dim tmpStr As String = KillSpace(txt_Postal.Text.Replace("-", String.Empty))
@@ -504,16 +504,16 @@ Partial Public Class frm_Employee
         ' Dates are stored as digits only, e.g. "2001/04/05" -> "20010405".
         tmpStr = KillSpace(txt_Birth.Text.Replace("/", String.Empty))
         If String.Empty = tmpStr Then
-            m_strData(index, CSV_EMPLOYEE.BIRTHDAY) = String.Empty
+            m_strData(index, CSV_EMPLOYEE.BIRTH) = String.Empty
         Else
-            m_strData(index, CSV_EMPLOYEE.BIRTHDAY) = tmpStr
+            m_strData(index, CSV_EMPLOYEE.BIRTH) = tmpStr
         End If
 
         tmpStr = KillSpace(txt_Taisyoku.Text.Replace("/", String.Empty))
         If String.Empty = tmpStr Then
-            m_strData(index, CSV_EMPLOYEE.RETIRING_DAY) = String.Empty
+            m_strData(index, CSV_EMPLOYEE.TAISYOKU) = String.Empty
         Else
-            m_strData(index, CSV_EMPLOYEE.RETIRING_DAY) = tmpStr
+            m_strData(index, CSV_EMPLOYEE.TAISYOKU) = tmpStr
         End If
         m_strData(index, CSV_EMPLOYEE.KAZEI) = CStr(AddComma(txt_Kazei.Text))
 
@@ -553,17 +553,17 @@ Partial Public Class frm_Employee
                 dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.NO).Value = m_strData(index1, CSV_EMPLOYEE.NO)
                 dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.NAME).Value = m_strData(index1, CSV_EMPLOYEE.NAME)
                 dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.FURIGANA).Value = m_strData(index1, CSV_EMPLOYEE.FURIGANA)
-                dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.DEPARTMENT).Value = m_strData(index1, CSV_EMPLOYEE.DEPARTMENT)
-                dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.POST).Value = m_strData(index1, CSV_EMPLOYEE.POST)
-                dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.ADDRESS_1).Value = m_strData(index1, CSV_EMPLOYEE.ADDRESS_1)
-                dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.ADDRESS_2).Value = m_strData(index1, CSV_EMPLOYEE.ADDRESS_2)
+                dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.BUKA).Value = m_strData(index1, CSV_EMPLOYEE.BUKA)
+                dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.YAKU).Value = m_strData(index1, CSV_EMPLOYEE.YAKU)
+                dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.ADDRESS1).Value = m_strData(index1, CSV_EMPLOYEE.ADDRESS1)
+                dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.ADDRESS2).Value = m_strData(index1, CSV_EMPLOYEE.ADDRESS2)
                 dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.BANK).Value = m_strData(index1, CSV_EMPLOYEE.BANK)
-                dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.BRANCH).Value = m_strData(index1, CSV_EMPLOYEE.BRANCH)
-                dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.ACCOUNT).Value = m_strData(index1, CSV_EMPLOYEE.ACCOUNT)
+                dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.SITEN).Value = m_strData(index1, CSV_EMPLOYEE.SITEN)
+                dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.KOUZA).Value = m_strData(index1, CSV_EMPLOYEE.KOUZA)
                 dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.FUYOU).Value = m_strData(index1, CSV_EMPLOYEE.FUYOU)
                 dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.HOUSYU).Value = AddComma(m_strData(index1, CSV_EMPLOYEE.HOUSYU))
-                dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.ROUMU_PRICE_6M).Value = AddComma(m_strData(index1, CSV_EMPLOYEE.ROUMU_PRICE_6M))
-                dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.ROUMU_PRICE_NOT_6M).Value = AddComma(m_strData(index1, CSV_EMPLOYEE.ROUMU_PRICE_NOT_6M))
+                dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.SIX_MONTH).Value = AddComma(m_strData(index1, CSV_EMPLOYEE.SIX_MONTH))
+                dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.NOT_SIX_MONTH).Value = AddComma(m_strData(index1, CSV_EMPLOYEE.NOT_SIX_MONTH))
                 dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.KAZEI).Value = AddComma(m_strData(index1, CSV_EMPLOYEE.KAZEI))
                 If m_strData(index1, CSV_EMPLOYEE.POSTAL).Length = 7 Then
                     dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.POSTAL).Value = m_strData(index1, CSV_EMPLOYEE.POSTAL).Insert(3, "-")
@@ -571,56 +571,56 @@ Partial Public Class frm_Employee
                 ' Insert at 6 runs before insert at 4 so the first hyphen does not shift the
                 ' second position, e.g. "20010405" -> "200104/05" -> "2001/04/05". Values not
                 ' exactly 8 characters leave the cell blank.
-                If m_strData(index1, CSV_EMPLOYEE.BIRTHDAY).Length = 8 Then
-                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.BIRTHDAY).Value = m_strData(index1, CSV_EMPLOYEE.BIRTHDAY).Insert(6, "/").Insert(4, "/")
+                If m_strData(index1, CSV_EMPLOYEE.BIRTH).Length = 8 Then
+                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.BIRTH).Value = m_strData(index1, CSV_EMPLOYEE.BIRTH).Insert(6, "/").Insert(4, "/")
                 End If
-                If m_strData(index1, CSV_EMPLOYEE.RETIRING_DAY).Length = 8 Then
-                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.RETIRING_DAY).Value = m_strData(index1, CSV_EMPLOYEE.RETIRING_DAY).Insert(6, "/").Insert(4, "/")
+                If m_strData(index1, CSV_EMPLOYEE.TAISYOKU).Length = 8 Then
+                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.TAISYOKU).Value = m_strData(index1, CSV_EMPLOYEE.TAISYOKU).Insert(6, "/").Insert(4, "/")
                 End If
 
                 ' Sex code 0 is shown as male and anything else as female. subShowData reads 1 as
                 ' female, so GENDER_KIND must keep these values.
-                If 0 = CDbl(m_strData(index1, CSV_EMPLOYEE.SEX)) Then
-                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.SEX).Value = "1:男"
+                If 0 = CDbl(m_strData(index1, CSV_EMPLOYEE.GENDER)) Then
+                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.GENDER).Value = "1:男"
                 Else
-                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.SEX).Value = "2:女"
+                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.GENDER).Value = "2:女"
                 End If
 
                 ' Account kind 0 is shown as ordinary and anything else as current. subShowData
                 ' reads 1 as current, matching YOKIN_KIND.
-                If 0 = CDbl(m_strData(index1, CSV_EMPLOYEE.ACCOUNT_KIND)) Then
-                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.ACCOUNT_KIND).Value = "0:普通"
+                If 0 = CDbl(m_strData(index1, CSV_EMPLOYEE.YOKIN)) Then
+                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.YOKIN).Value = "0:普通"
                 Else
-                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.ACCOUNT_KIND).Value = "1:当座"
+                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.YOKIN).Value = "1:当座"
                 End If
                 ' 社会保険
-                If IsFind(strSyakaiHoken_Data, DATA_KIND.Code, m_strData(index1, CSV_EMPLOYEE.SYAKAI_KIND), index2) Then
-                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.SYAKAI_KIND).Value = strSyakaiHoken_Data(index2, DATA_KIND.Name)
+                If IsFind(strSyakaiHoken_Data, DATA_KIND.ID, m_strData(index1, CSV_EMPLOYEE.SYAKAI), index2) Then
+                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.SYAKAI).Value = strSyakaiHoken_Data(index2, DATA_KIND.DATA)
                 End If
 
                 '介護保険 
-                If IsFind(strKaigoHoken_Data, DATA_KIND.Code, m_strData(index1, CSV_EMPLOYEE.KAIGO_KIND), index2) Then
-                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.KAIGO_KIND).Value = strKaigoHoken_Data(index2, DATA_KIND.Name)
+                If IsFind(strKaigoHoken_Data, DATA_KIND.ID, m_strData(index1, CSV_EMPLOYEE.KAIGO), index2) Then
+                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.KAIGO).Value = strKaigoHoken_Data(index2, DATA_KIND.DATA)
                 End If
 
                 ' 雇用保険
-                If IsFind(strKoyouHoken_Data, DATA_KIND.Code, m_strData(index1, CSV_EMPLOYEE.KOYOU_KIND), index2) Then
-                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.KOYOU_KIND).Value = strKoyouHoken_Data(index2, DATA_KIND.Name)
+                If IsFind(strKoyouHoken_Data, DATA_KIND.ID, m_strData(index1, CSV_EMPLOYEE.KOYOU), index2) Then
+                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.KOYOU).Value = strKoyouHoken_Data(index2, DATA_KIND.DATA)
                 End If
 
                 ' 源泉徴収
-                If IsFind(strGensenKind_Data, DATA_KIND.Code, m_strData(index1, CSV_EMPLOYEE.ZEI_KIND), index2) Then
-                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.ZEI_KIND).Value = strGensenKind_Data(index2, DATA_KIND.Name)
+                If IsFind(strGensenKind_Data, DATA_KIND.ID, m_strData(index1, CSV_EMPLOYEE.GENSEN), index2) Then
+                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.GENSEN).Value = strGensenKind_Data(index2, DATA_KIND.DATA)
                 End If
 
                 '労災区分
-                If IsFind(strRousaiKbn_Data, DATA_KIND.Code, m_strData(index1, CSV_EMPLOYEE.ROUSAI_KUBUN_KIND), index2) Then
-                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.ROUSAI_KUBUN_KIND).Value = strRousaiKbn_Data(index2, DATA_KIND.Name)
+                If IsFind(strRousaiKbn_Data, DATA_KIND.ID, m_strData(index1, CSV_EMPLOYEE.ROUSAI_KUBUN), index2) Then
+                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.ROUSAI_KUBUN).Value = strRousaiKbn_Data(index2, DATA_KIND.DATA)
                 End If
 
                 '雇用区分
-                If IsFind(strKoyouKbn_Data, DATA_KIND.Code, m_strData(index1, CSV_EMPLOYEE.KOYOU_KUBUN_KIND), index2) Then
-                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.KOYOU_KUBUN_KIND).Value = strKoyouKbn_Data(index2, DATA_KIND.Name)
+                If IsFind(strKoyouKbn_Data, DATA_KIND.ID, m_strData(index1, CSV_EMPLOYEE.KOYOU_KUBUN), index2) Then
+                    dgv_Data.Rows(rowCounter1).Cells(CSV_EMPLOYEE.KOYOU_KUBUN).Value = strKoyouKbn_Data(index2, DATA_KIND.DATA)
                 End If
 
                 rowCounter1 += 1
@@ -677,13 +677,13 @@ Partial Public Class frm_Employee
         txt_No.Text = m_strData(index, CSV_EMPLOYEE.NO)
         txt_Name.Text = m_strData(index, CSV_EMPLOYEE.NAME)
         txt_furigana.Text = m_strData(index, CSV_EMPLOYEE.FURIGANA)
-        txt_buka.Text = m_strData(index, CSV_EMPLOYEE.DEPARTMENT)
-        txt_Yaku.Text = m_strData(index, CSV_EMPLOYEE.POST)
-        txt_address1.Text = m_strData(index, CSV_EMPLOYEE.ADDRESS_1)
-        txt_address2.Text = m_strData(index, CSV_EMPLOYEE.ADDRESS_2)
+        txt_buka.Text = m_strData(index, CSV_EMPLOYEE.BUKA)
+        txt_Yaku.Text = m_strData(index, CSV_EMPLOYEE.YAKU)
+        txt_address1.Text = m_strData(index, CSV_EMPLOYEE.ADDRESS1)
+        txt_address2.Text = m_strData(index, CSV_EMPLOYEE.ADDRESS2)
         txt_Postal.Text = PostalFormat(m_strData(index, CSV_EMPLOYEE.POSTAL))
-        txt_Birth.Text = DateFormat(m_strData(index, CSV_EMPLOYEE.BIRTHDAY))
-        txt_Taisyoku.Text = DateFormat(m_strData(index, CSV_EMPLOYEE.RETIRING_DAY))
+        txt_Birth.Text = DateFormat(m_strData(index, CSV_EMPLOYEE.BIRTH))
+        txt_Taisyoku.Text = DateFormat(m_strData(index, CSV_EMPLOYEE.TAISYOKU))
 
         If txt_Birth.Text <> "" Then
 
@@ -696,8 +696,8 @@ Partial Public Class frm_Employee
         End If
 
         ' An empty code leaves the option buttons as subClearText set them.
-        If Not String.IsNullOrEmpty(m_strData(index, CSV_EMPLOYEE.SEX)) Then
-            If 1 = CDbl(m_strData(index, CSV_EMPLOYEE.SEX)) Then
+        If Not String.IsNullOrEmpty(m_strData(index, CSV_EMPLOYEE.GENDER)) Then
+            If 1 = CDbl(m_strData(index, CSV_EMPLOYEE.GENDER)) Then
                 opt_Female.Checked = True
             Else
                 opt_Male.Checked = True
@@ -705,23 +705,23 @@ Partial Public Class frm_Employee
         End If
 
         txt_bank.Text = m_strData(index, CSV_EMPLOYEE.BANK)
-        txt_siten.Text = m_strData(index, CSV_EMPLOYEE.BRANCH)
-        txt_Kouza.Text = m_strData(index, CSV_EMPLOYEE.ACCOUNT)
+        txt_siten.Text = m_strData(index, CSV_EMPLOYEE.SITEN)
+        txt_Kouza.Text = m_strData(index, CSV_EMPLOYEE.KOUZA)
 
-        If Not String.IsNullOrEmpty(m_strData(index, CSV_EMPLOYEE.ACCOUNT_KIND)) Then
-            If 1 = CDbl(m_strData(index, CSV_EMPLOYEE.ACCOUNT_KIND)) Then
+        If Not String.IsNullOrEmpty(m_strData(index, CSV_EMPLOYEE.YOKIN)) Then
+            If 1 = CDbl(m_strData(index, CSV_EMPLOYEE.YOKIN)) Then
                 opt_touza.Checked = True
             Else
                 opt_Normal.Checked = True
             End If
         End If
 
-        cmb_Gensen.SelectedValue = m_strData(index, CSV_EMPLOYEE.ZEI_KIND)
-        cmb_Syakai.SelectedValue = m_strData(index, CSV_EMPLOYEE.SYAKAI_KIND)
-        cmb_Kaigo.SelectedValue = m_strData(index, CSV_EMPLOYEE.KAIGO_KIND)
-        cmb_Koyou.SelectedValue = m_strData(index, CSV_EMPLOYEE.KOYOU_KIND)
-        cmb_KoyouKubun.SelectedValue = m_strData(index, CSV_EMPLOYEE.KOYOU_KUBUN_KIND)
-        cmb_RousaiKubun.SelectedValue = m_strData(index, CSV_EMPLOYEE.ROUSAI_KUBUN_KIND)
+        cmb_Gensen.SelectedValue = m_strData(index, CSV_EMPLOYEE.GENSEN)
+        cmb_Syakai.SelectedValue = m_strData(index, CSV_EMPLOYEE.SYAKAI)
+        cmb_Kaigo.SelectedValue = m_strData(index, CSV_EMPLOYEE.KAIGO)
+        cmb_Koyou.SelectedValue = m_strData(index, CSV_EMPLOYEE.KOYOU)
+        cmb_KoyouKubun.SelectedValue = m_strData(index, CSV_EMPLOYEE.KOYOU_KUBUN)
+        cmb_RousaiKubun.SelectedValue = m_strData(index, CSV_EMPLOYEE.ROUSAI_KUBUN)
 
         ' Empty amounts are shown as "0" rather than blank.
         If String.IsNullOrEmpty(m_strData(index, CSV_EMPLOYEE.FUYOU)) Then
@@ -742,16 +742,16 @@ Partial Public Class frm_Employee
             txt_Housyu.Text = CStr(AddComma(m_strData(index, CSV_EMPLOYEE.HOUSYU)))
         End If
 
-        If String.IsNullOrEmpty(m_strData(index, CSV_EMPLOYEE.ROUMU_PRICE_6M)) Then
+        If String.IsNullOrEmpty(m_strData(index, CSV_EMPLOYEE.SIX_MONTH)) Then
             txt_6Month.Text = CStr(0D)
         Else
-            txt_6Month.Text = CStr(AddComma(m_strData(index, CSV_EMPLOYEE.ROUMU_PRICE_6M)))
+            txt_6Month.Text = CStr(AddComma(m_strData(index, CSV_EMPLOYEE.SIX_MONTH)))
         End If
 
-        If String.IsNullOrEmpty(m_strData(index, CSV_EMPLOYEE.ROUMU_PRICE_NOT_6M)) Then
+        If String.IsNullOrEmpty(m_strData(index, CSV_EMPLOYEE.NOT_SIX_MONTH)) Then
             txt_Not6Month.Text = CStr(0D)
         Else
-            txt_Not6Month.Text = CStr(AddComma(m_strData(index, CSV_EMPLOYEE.ROUMU_PRICE_NOT_6M)))
+            txt_Not6Month.Text = CStr(AddComma(m_strData(index, CSV_EMPLOYEE.NOT_SIX_MONTH)))
         End If
 
         ' A found record counts as a valid key, so subSetMask will allow editing.

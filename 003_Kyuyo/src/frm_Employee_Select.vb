@@ -293,7 +293,7 @@ Public Class frm_Employee_Select
             Jyugyoin_Table = dsTmp.Tables("Jyugyoin_Table")
             dsTmp.Dispose()
 
-            Filecount = mdl_Kyuyo.Jigyosho_table.Rows.Count
+            Filecount = Jyugyoin_Table.Rows.Count
 
             Return Jyugyoin_Table
 

@@ -12,10 +12,10 @@ Public Class frm_Menu
     'End Sub
 
     '従業員
-    'Private Sub cmd_Employee_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Employee.Click
-    '    frm_Employee.calledForm = frm_Employee.CALLED_FORM.FRM_MENU
-    '    frm_Employee.ShowDialog()
-    'End Sub
+    Private Sub cmd_Employee_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Employee.Click
+        frm_Employee.calledForm = frm_Employee.CALLED_FORM.FRM_MENU
+        frm_Employee.ShowDialog()
+    End Sub
 
     '賞与
     'Private Sub cmd_Syouyo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Syouyo.Click
