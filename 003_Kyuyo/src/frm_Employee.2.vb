@@ -250,7 +250,7 @@ Partial Public Class frm_Employee
         End Select
 
         ' Runs last, so its per-group Enabled settings override the grp_Kazei value set above. For
-        ' example, FRM_KYUYO with m_showGroup BASIC ends with grp_Kazei enabled again.
+        ' example, FRM_KYUYO with m_showGroup ALL ends with grp_Kazei enabled again.
         subShowGroup()
 
     End Sub
@@ -268,7 +268,7 @@ Partial Public Class frm_Employee
             m_showGroup = KOJIN_KIND.ALL
         End If
 
-        ' Each case opens only the groups for that kind of edit. BUSHO enables grp_Kazei only for
+        ' Each case opens only the groups for that kind of edit. KOJIN enables grp_Kazei only for
         ' FRM_SYOUYO and disables grpJyumin only for FRM_NENCHO.
         Select Case m_showGroup
 
@@ -331,7 +331,7 @@ Partial Public Class frm_Employee
                 cmd_Clear.Enabled = False
                 cmb_Syakai.Focus()
                 Me.ActiveControl = cmb_Syakai
-            ' An unknown group falls back to BASIC and runs once more. The BASIC case does not
+            ' An unknown group falls back to ALL and runs once more. The ALL case does not
             ' recurse, so there is at most one extra call.
             Case Else
                 m_showGroup = KOJIN_KIND.ALL

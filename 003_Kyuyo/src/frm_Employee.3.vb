@@ -257,8 +257,8 @@ Partial Public Class frm_Employee
                         txt_Not6Month.Focus()
                         txt_Not6Month.SelectAll()
                     Else
-                        ' And binds tighter than Or, so this reads as (FRM_SYOUYO And KOJIN_ALL)
-                        ' Or KOJIN_NORMAL. KOJIN_NORMAL moves on to txt_Kazei whatever form called
+                        ' And binds tighter than Or, so this reads as (FRM_SYOUYO And KOJIN)
+                        ' Or ALL. ALL moves on to txt_Kazei whatever form called
                         ' this one.
                         If m_calledForm = CALLED_FORM.FRM_SYOUYO And m_showGroup = KOJIN_KIND.KOJIN Or m_showGroup = KOJIN_KIND.ALL Then
                             txt_Kazei.Focus()
