@@ -390,22 +390,9 @@ Public Class ModalAnswerer
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly Previews As New List(Of String)
     Private WithEvents m_timer As New Timer With {.Interval = 50}
-    Private ReadOnly m_progressTimer As Threading.Timer
 
     Public Sub New()
         m_timer.Start()
-        ' ProgressDialog waits on its own thread's form being activated, which a display without a
-        ' window manager does not do: raise Activated for it.
-        m_progressTimer = New Threading.Timer(AddressOf ActivateProgress, Nothing, 100, 100)
-    End Sub
-
-    Private Sub ActivateProgress(ByVal state As Object)
-        For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-            If TypeOf frm Is frm_Progress AndAlso frm.IsHandleCreated Then
-                Dim f As Form = frm
-                f.BeginInvoke(New MethodInvoker(Sub() GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {EventArgs.Empty})))
-            End If
-        Next
     End Sub
 
     Private Sub m_timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles m_timer.Tick
@@ -424,7 +411,6 @@ Public Class ModalAnswerer
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        m_progressTimer.Dispose()
         m_timer.Stop()
         m_timer.Dispose()
     End Sub
