@@ -64,8 +64,10 @@ Public Class ProgressDialog : Implements IDisposable
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub Dispose() Implements System.IDisposable.Dispose
-        ' Run disposes the form once it closes, so only a form still open is disposed here.
-        If m_form IsNot Nothing AndAlso Not m_form.IsDisposed Then m_form.Invoke(New MethodInvoker(AddressOf m_form.Dispose))
+        ' Run disposes the form once it closes, so a form still open is closed here (ending its
+        ' modal loop, which re-enables the other windows) and its thread waited for.
+        If m_form IsNot Nothing AndAlso Not m_closing Then Close(0)
+        If m_subThread IsNot Nothing Then m_subThread.Join()
     End Sub
 
 #Region "thread"
