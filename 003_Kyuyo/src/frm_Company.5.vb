@@ -220,7 +220,7 @@ Partial Public Class frm_Company
         End If
         '999.9未満
         If CType(txt.Text, Decimal) >= 999.9 Then
-            Return fc_Check_Error(txt, "ERR0010")
+            Return fc_Check_Error(txt, "ERR0009")
         End If
 
         Return True

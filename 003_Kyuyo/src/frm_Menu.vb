@@ -7,9 +7,9 @@ Imports Library.Common
 Public Class frm_Menu
 
     '会社
-    'Private Sub cmd_Company_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Company.Click
-    '    frm_Company.ShowDialog()
-    'End Sub
+    Private Sub cmd_Company_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Company.Click
+        frm_Company.ShowDialog()
+    End Sub
 
     '従業員
     'Private Sub cmd_Employee_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Employee.Click
