@@ -15,8 +15,11 @@ Public Class CompanyTests
     Private ReadOnly m_shown As New List(Of String)
     Private WithEvents m_timer As New Timer With {.Interval = 50}
     Private m_form As Kyuyo.frm_Company
+    Private m_folders As String()
 
     Public Sub New()
+        Directory.CreateDirectory(m_dir)
+        m_folders = Directory.GetDirectories(m_dir)
         Common.strCompanyCode = "0001"
         Common.Pass_ALLflg = 0
         WriteCompanies(CompanyRow("0001", "株式会社一号", "pass01"), CompanyRow("0002", "二号商店", "pass02"))
@@ -32,7 +35,10 @@ Public Class CompanyTests
         m_timer.Stop()
         m_timer.Dispose()
         File.Delete(m_dir & "Jigyosho.csv")
-        If Directory.Exists(m_dir & "0012") Then Directory.Delete(m_dir & "0012", True)
+        ' Company folders made by the saves.
+        For Each d As String In Directory.GetDirectories(m_dir)
+            If Array.IndexOf(m_folders, d) < 0 Then Directory.Delete(d, True)
+        Next
     End Sub
 
     ''' <summary>Answers the open message box with the next queued answer (Cancel when none is queued).</summary>
@@ -56,7 +62,6 @@ Public Class CompanyTests
 
     ''' <summary>Writes the company file as the program's writers do: encrypted header, each quoted field encrypted.</summary>
     Private Sub WriteCompanies(ByVal ParamArray rows As String()())
-        Directory.CreateDirectory(m_dir)
         Dim sb As New StringBuilder(CommonHenkan.EncryptString(Common.CSV_DATA_TEMP) & vbCrLf)
         For Each r As String() In rows
             sb.Append(String.Join(",", Array.ConvertAll(r, Function(v) CommonHenkan.EncryptString("""" & v & """"))) & vbCrLf)
@@ -160,7 +165,8 @@ Public Class CompanyTests
         Assert.Equal("住宅手当", r(21))
         Assert.Equal("202404", r(36))
         Assert.Equal("abc123", r(37))
-        Assert.True(Directory.Exists(m_dir & "0012"))
+        ' The folder as the employee, bonus and year-end forms look for it.
+        Assert.True(Directory.Exists(m_dir & "0012\"))
         ' The other companies are written back unchanged.
         Assert.Equal(CompanyRow("0001", "株式会社一号", "pass01"), rows.Find(Function(x) x(0) = "0001"))
     End Sub
