@@ -250,7 +250,7 @@ Partial Public Class frm_Employee
         End Select
 
         ' Runs last, so its per-group Enabled settings override the grp_Kazei value set above. For
-        ' example, FRM_KYUYO with m_showGroup BASIC ends with grp_Kazei enabled again.
+        ' example, FRM_KYUYO with m_showGroup ALL ends with grp_Kazei enabled again.
         subShowGroup()
 
     End Sub
@@ -265,14 +265,14 @@ Partial Public Class frm_Employee
 
         ' From the menu the whole record is always editable, whatever group the caller requested.
         If m_calledForm = CALLED_FORM.FRM_MENU Then
-            m_showGroup = KOJIN_KIND.BASIC
+            m_showGroup = KOJIN_KIND.ALL
         End If
 
-        ' Each case opens only the groups for that kind of edit. BUSHO enables grp_Kazei only for
+        ' Each case opens only the groups for that kind of edit. KOJIN enables grp_Kazei only for
         ' FRM_SYOUYO and disables grpJyumin only for FRM_NENCHO.
         Select Case m_showGroup
 
-            Case KOJIN_KIND.BASIC
+            Case KOJIN_KIND.ALL
                 grpTaisyoku.Enabled = True
                 grp_Kojin.Enabled = True
                 grp_Furikomi.Enabled = True
@@ -286,7 +286,7 @@ Partial Public Class frm_Employee
                 Me.ActiveControl = opt_Update
                 cmd_Clear.Enabled = True
 
-            Case KOJIN_KIND.BUSHO
+            Case KOJIN_KIND.KOJIN
                 If (m_calledForm = CALLED_FORM.FRM_SYOUYO) Then
                     grp_Kazei.Enabled = True
                 Else
@@ -306,7 +306,7 @@ Partial Public Class frm_Employee
                 Me.ActiveControl = txt_Name
                 txt_Name.SelectAll()
 
-            Case KOJIN_KIND.BANK
+            Case KOJIN_KIND.FURIKOMI
                 grp_Furikomi.Enabled = True
                 grp_Hoken.Enabled = False
                 grp_Kojin.Enabled = False
@@ -331,10 +331,10 @@ Partial Public Class frm_Employee
                 cmd_Clear.Enabled = False
                 cmb_Syakai.Focus()
                 Me.ActiveControl = cmb_Syakai
-            ' An unknown group falls back to BASIC and runs once more. The BASIC case does not
+            ' An unknown group falls back to ALL and runs once more. The ALL case does not
             ' recurse, so there is at most one extra call.
             Case Else
-                m_showGroup = KOJIN_KIND.BASIC
+                m_showGroup = KOJIN_KIND.ALL
                 subShowGroup()
         End Select
 
