@@ -3,13 +3,16 @@ Imports Library
 
 ''' <summary>
 ''' The withholding slip input (frm_GensenChosyuHyo_Input) and its previous-employer dialog
-''' (frm_Zensyoku), driven through their own handlers on the test data folder. Message boxes and
-''' the dialog are answered by a timer that runs inside their modal loop; each shown message is recorded.
+''' (frm_Zensyoku), driven through their own handlers on company 0001's year 2024 as the withholding
+''' print tests make it (WithholdingPrintTests.MakeYear): 0001 paid all year with bonuses in July and
+''' December, 0002 from April with the same bonuses, 0003 January to June (retired 2024/06/30); G_2024
+''' holds slips for 0001 and 0002. Message boxes and the dialog are answered by a timer that runs
+''' inside their modal loop; each shown message is recorded.
 ''' </summary>
 Public Class WithholdingInputTests
     Implements IDisposable
 
-    Private Const COMPANY As String = "0050"
+    Private Const COMPANY As String = "0001"
 
     ''' <summary>The data folder of the test settings (Data_Path of Kyuyo.Tests.dll.config).</summary>
     Private ReadOnly m_dir As String = xmlEdit.ReadConfig("Data_Path")
@@ -23,26 +26,8 @@ Public Class WithholdingInputTests
 
     Public Sub New()
         Common.strCompanyCode = COMPANY
-        Directory.CreateDirectory(m_comDir)
-        WriteData(m_dir, "Jigyosho.csv", Common.CSV_DATA_TEMP,
-            {"事業所コード", COMPANY, "事業所名", "株式会社源泉", "住所1", "東京都港区1-1", "住所2", "源泉ビル", "電話番号", "03-1111-2222", "処理年月", "202412"})
-        WriteData(m_comDir, "Jyugyoin.csv", Common.CSV_EMPLOYEE_HEADER,
-            {"社員コード", "0001", "氏名", "山田太郎", "フリガナ", "ﾔﾏﾀﾞﾀﾛｳ", "住所1", "東京都港区2-2", "生年月日", "19850412"},
-            {"社員コード", "0002", "氏名", "佐藤花子", "フリガナ", "ｻﾄｳﾊﾅｺ", "住所1", "東京都港区3-3", "生年月日", "19920105", "退職年月日", "20240930"})
-        ' Pay: 12 x (310,000 - 10,000 commuting) + 2 x 500,000 bonus = 4,600,000
-        ' Insurance: 12 x 44,310 + 2 x 73,700 = 679,120; tax: 12 x 6,750 + 2 x 20,000 = 121,000
-        For month As Integer = 1 To 12
-            WriteData(m_comDir, CommonLibrary.GetCSVFileName(CSV_KIND.KYUYO, 2024, month), Common.CSV_KYUYO_HEADER_DATA,
-                {"事業所コード", COMPANY, "支給日", String.Format("2024/{0:00}/25", month), "社員コード", "0002", "総支給額", "200000", "通勤手当", "5000",
-                 "健康保険", "9000", "厚生年金", "18000", "雇用保険", "1200", "所得税", "3000"},
-                {"事業所コード", COMPANY, "支給日", String.Format("2024/{0:00}/25", month), "社員コード", "0001", "総支給額", "310000", "通勤手当", "10000",
-                 "健康保険", "15000", "厚生年金", "27450", "雇用保険", "1860", "所得税", "6750", "住民税", "12000"})
-        Next
-        For Each month As Integer In {7, 12}
-            WriteData(m_comDir, CommonLibrary.GetCSVFileName(CSV_KIND.SYOUYO, 2024, month), Common.CSV_SYOUYO_HEADER_DATA,
-                {"事業所コード", COMPANY, "支給日", String.Format("2024/{0:00}/10", month), "社員コード", "0001", "総支給額", "500000", "通勤手当", "0",
-                 "健康保険", "24950", "厚生年金", "45750", "雇用保険", "3000", "所得税", "20000"})
-        Next
+        If Directory.Exists(m_comDir) Then Directory.Delete(m_comDir, True)
+        WithholdingPrintTests.MakeYear(m_dir)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -82,27 +67,6 @@ Public Class WithholdingInputTests
                 Exit Sub
             End If
         Next
-    End Sub
-
-    ''' <summary>
-    ''' Writes a data file with the Library's writer (csvReader.EncryptWrite): the header's columns,
-    ''' each row given as name, value pairs; other columns stay empty.
-    ''' </summary>
-    Private Shared Sub WriteData(ByVal folder As String, ByVal fileName As String, ByVal header As String, ByVal ParamArray rows As String()())
-        Dim dt As New DataTable
-        For Each name As String In header.Split(","c)
-            dt.Columns.Add(name.Trim().Trim(""""c))
-        Next
-        For Each r As String() In rows
-            Dim dr As DataRow = dt.NewRow()
-            For i As Integer = 0 To r.Length - 1 Step 2
-                dr(r(i)) = r(i + 1)
-            Next
-            dt.Rows.Add(dr)
-        Next
-        Using csv As New csvReader(folder)
-            csv.EncryptWrite(fileName, dt, header)
-        End Using
     End Sub
 
     ''' <summary>G_2024.csv decrypted and read as the form reads it.</summary>
@@ -156,115 +120,104 @@ Public Class WithholdingInputTests
                          End Sub)
     End Sub
 
-    ''' <summary>Employee 0001 with deductions, dependants, a memo line and the previous employer's amounts, written with 書込.</summary>
-    Private Sub EnterAndWriteYamada()
-        EnterCode("1")
+    Private Shared Function Msg(ByVal code As String) As String
+        Return Message.GetMessage(code)
+    End Function
+
+
+    <Fact>
+    Public Sub ChooseEmployee_YearsPayInsuranceAndTaxComeFromSalaryAndBonusFiles()
+        OpenForm()
+        Assert.Equal("2024", Box("txt_Year").Text)
+        Assert.Equal("テスト商事", Lbl("lbl_comName"))
+
+        ' 0002: 9 x (220,000 - 10,000 commuting) + 300,000 + 350,000 bonus
+        EnterCode("2")
+        Assert.Equal("0002", Box("txt_empCode").Text)
+        Assert.Equal("佐藤 花子", Lbl("lbl_empName"))
+        Assert.Equal("*", Lbl("lbl_heisei"))
+        Assert.Equal("02", Lbl("lbl_jyukyuYear"))
+        Assert.Equal("2,540,000", Lbl("lbl_payment"))
+        ' 9 x 3,620 + 16,000 + 19,000
+        Assert.Equal("67,580", Lbl("lbl_gensen"))
+        ' 2,540,000 x 70% - 80,000 (年末調整等のための給与所得控除後の給与等の金額)
+        Assert.Equal("1,698,000", Lbl("lbl_koujyoGo"))
+        Assert.Empty(m_shown)
+
+        ' 0003, salary files only, retired: 6 x 240,000; insurance 6 x (12,000 + 22,875 + 1,500)
+        m_answers.Enqueue(DialogResult.OK)
+        Click("cmd_Clear")
+        EnterCode("3")
+        Assert.Equal("1,440,000", Lbl("lbl_payment"))
+        Assert.Equal("218,250", Box("txt_syakai").Text)
+        Assert.Equal("30,780", Lbl("lbl_gensen"))
+        Assert.Equal("890,000", Lbl("lbl_koujyoGo"))
+        Assert.Equal("*", Lbl("lbl_taisyoku"))
+        Assert.Equal("06", Lbl("lbl_taisyokuMonth"))
+        Assert.False(Box("txt_seimei").ReadOnly)
+    End Sub
+
+    <Fact>
+    Public Sub EnterDeductionsAndPreviousEmployer_WriteAddsTheRowToTheYearFile()
+        OpenForm()
+        EnterCode("3")
         Box("txt_totalKoujyo").Text = "1,250,000"
-        Box("txt_nenZeigaku").Text = "98,500"
-        Box("txt_valid").Text = "*"
+        Box("txt_nenZeigaku").Text = "28,500"
+        Box("txt_valid").Text = "○"
         Box("txt_fuyouOther").Text = "2"
         Box("txt_seimei").Text = "40,000"
         Box("txt_quake").Text = "20000"
         Box("txt_memo1").Text = "前職 株式会社甲 令和6年3月退職"
         QueueZensyoku("500000", "70000", "15000")
         Click("cmd_zensyoku")
-        m_answers.Enqueue(DialogResult.OK)
-        Click("cmd_Write")
-    End Sub
-
-    Private Shared Function Msg(ByVal code As String) As String
-        Return Message.GetMessage(code)
-    End Function
-
-    <Fact>
-    Public Sub ChooseEmployee_YearsPayInsuranceAndTaxComeFromSalaryAndBonusFiles()
-        OpenForm()
-        Assert.Equal("2024", Box("txt_Year").Text)
-        Assert.Equal("株式会社源泉", Lbl("lbl_comName"))
-
-        EnterCode("1")
-
-        Assert.Equal("0001", Box("txt_empCode").Text)
-        Assert.Equal("山田太郎", Lbl("lbl_empName"))
-        Assert.Equal("*", Lbl("lbl_syowa"))
-        Assert.Equal("60", Lbl("lbl_jyukyuYear"))
-        Assert.Equal("4,600,000", Lbl("lbl_payment"))
-        Assert.Equal("679,120", Box("txt_syakai").Text)
-        Assert.Equal("121,000", Lbl("lbl_gensen"))
-        ' 4,600,000 x 80% - 440,000 (年末調整等のための給与所得控除後の給与等の金額)
-        Assert.Equal("3,240,000", Lbl("lbl_koujyoGo"))
-        Assert.False(Box("txt_seimei").ReadOnly)
-        Assert.Empty(m_shown)
-
-        ' The retired employee: her own files only, and the retirement date.
-        m_answers.Enqueue(DialogResult.OK)
-        Click("cmd_Clear")
-        EnterCode("2")
-        Assert.Equal("2,340,000", Lbl("lbl_payment"))
-        Assert.Equal("36,000", Lbl("lbl_gensen"))
-        Assert.Equal("*", Lbl("lbl_taisyoku"))
-        Assert.Equal("09", Lbl("lbl_taisyokuMonth"))
-    End Sub
-
-    <Fact>
-    Public Sub EnterDeductionsAndPreviousEmployer_WriteAddsTheRowToTheYearFile()
-        OpenForm()
-        EnterCode("1")
-        Box("txt_seimei").Text = "40,000"
-        QueueZensyoku("500000", "70000", "15000")
-        Click("cmd_zensyoku")
 
         ' The figures follow the previous employer's amounts; the entered premium stays.
-        Assert.Equal("5,100,000", Lbl("lbl_payment"))
-        Assert.Equal("136,000", Lbl("lbl_gensen"))
-        Assert.Equal("3,640,000", Lbl("lbl_koujyoGo"))
-        Assert.Equal("40,000", Box("txt_seimei").Text)
         Assert.Empty(m_dialog)
+        Assert.Equal("1,940,000", Lbl("lbl_payment"))
+        Assert.Equal("45,780", Lbl("lbl_gensen"))
+        Assert.Equal("1,278,000", Lbl("lbl_koujyoGo"))
+        Assert.Equal("40,000", Box("txt_seimei").Text)
 
         m_answers.Enqueue(DialogResult.OK)
-        Click("cmd_Clear")
-        EnterAndWriteYamada()
+        Click("cmd_Write")
 
-        Assert.Equal(New String() {Msg("INF0006"), Msg("INF0002")}, m_shown.ToArray())
+        Assert.Equal(New String() {Msg("INF0002")}, m_shown.ToArray())
         Assert.Equal("", Box("txt_empCode").Text)
         Dim dt As DataTable = ReadGensen()
-        Assert.Equal(1, dt.Rows.Count)
+        Assert.Equal(3, dt.Rows.Count)
         Assert.Equal(47, dt.Columns.Count)
-        Dim r As DataRow = dt.Rows(0)
-        Assert.Equal({COMPANY, "0001", "2024", "1250000", "98500", "*"}, {r(0), r(1), r(2), r(3), r(4), r(5)}.Select(Function(v) v.ToString()).ToArray())
+        Dim r As DataRow = dt.Rows(2)
+        Assert.Equal({COMPANY, "0003", "2024", "1250000", "28500", "○"}, {r(0), r(1), r(2), r(3), r(4), r(5)}.Select(Function(v) v.ToString()).ToArray())
         Assert.Equal("2", r("扶養その他").ToString())
-        Assert.Equal("679120", r("社会保険料等").ToString())
+        Assert.Equal("218250", r("社会保険料等").ToString())
         Assert.Equal("40000", r("生命保険").ToString())
         Assert.Equal("20000", r("地震保険").ToString())
         Assert.Equal("前職 株式会社甲 令和6年3月退職", r("摘要1").ToString())
         Assert.Equal("0", r("配偶者特別控除").ToString())
         Assert.Equal({"500000", "70000", "15000"}, {r(44), r(45), r(46)}.Select(Function(v) v.ToString()).ToArray())
+        ' The other slips are written back as they were.
+        Assert.Equal("前職 株式会社前田", dt.Rows(0)("摘要1").ToString())
+        Assert.Equal("400000", dt.Rows(0)(44).ToString())
     End Sub
 
     <Fact>
     Public Sub ChooseSavedEmployeeAgain_RowIsShown_DeleteTakesItOutOfTheFile()
         OpenForm()
-        EnterAndWriteYamada()
-        EnterCode("2")
-        Box("txt_sonpo").Text = "5000"
-        m_answers.Enqueue(DialogResult.OK)
-        Click("cmd_Write")
-        Assert.Equal(2, ReadGensen().Rows.Count)
-
         EnterCode("1")
         ' The first box has the focus and shows its digits for editing.
-        Assert.Equal("1250000", Box("txt_totalKoujyo").Text)
-        Assert.Equal("98,500", Box("txt_nenZeigaku").Text)
-        Assert.Equal("*", Box("txt_valid").Text)
-        Assert.Equal("2", Box("txt_fuyouOther").Text)
+        Assert.Equal("1480000", Box("txt_totalKoujyo").Text)
+        Assert.Equal("98,000", Box("txt_nenZeigaku").Text)
+        Assert.Equal("○", Box("txt_valid").Text)
+        Assert.Equal("1", Box("txt_fuyouSP").Text)
         Assert.Equal("40,000", Box("txt_seimei").Text)
-        Assert.Equal("前職 株式会社甲 令和6年3月退職", Box("txt_memo1").Text)
+        Assert.Equal("5,000", Box("txt_quake").Text)
+        Assert.Equal("前職 株式会社前田", Box("txt_memo1").Text)
         Assert.Equal("", Box("txt_haiguKoujyo").Text)
-        Assert.Equal("679,120", Box("txt_syakai").Text)
-        ' The previous employer's amounts come back with the row.
-        Assert.Equal("5,100,000", Lbl("lbl_payment"))
-        Assert.Equal("136,000", Lbl("lbl_gensen"))
-        Assert.Equal("3,640,000", Lbl("lbl_koujyoGo"))
+        ' The previous employer's amounts come back with the row: 4,640,000 + 400,000 and
+        ' 174,280 + 8,000; 5,040,000 x 80% - 440,000.
+        Assert.Equal("5,040,000", Lbl("lbl_payment"))
+        Assert.Equal("182,280", Lbl("lbl_gensen"))
+        Assert.Equal("3,592,000", Lbl("lbl_koujyoGo"))
 
         m_answers.Enqueue(DialogResult.OK)
         Click("cmd_Clear")
@@ -279,7 +232,7 @@ Public Class WithholdingInputTests
         Dim dt As DataTable = ReadGensen()
         Assert.Equal(1, dt.Rows.Count)
         Assert.Equal("0002", dt.Rows(0)("社員コード"))
-        Assert.Equal("5000", dt.Rows(0)("旧長期損害保険料").ToString())
+        Assert.Equal("980000", dt.Rows(0)("所得控除合計").ToString())
 
         ' The last row deleted: the year file goes.
         EnterCode("2")
@@ -290,6 +243,7 @@ Public Class WithholdingInputTests
 
     <Fact>
     Public Sub Mistakes_UnknownCodeNonNumericAmountsAndPreviousEmployerCheckKeepsTheDialogOpen()
+        File.Delete(m_comDir & "G_2024.csv")
         OpenForm()
         EnterCode("9999")
         EnterCode("12a")
@@ -299,7 +253,7 @@ Public Class WithholdingInputTests
 
         ' 書込 with a premium that is not a number: the message, and no file.
         m_shown.Clear()
-        EnterCode("1")
+        EnterCode("3")
         Box("txt_seimei").Text = "4万"
         m_answers.Enqueue(DialogResult.OK)
         Click("cmd_Write")
@@ -318,7 +272,7 @@ Public Class WithholdingInputTests
         Click("cmd_zensyoku")
         Assert.True(stillOpen)
         Assert.Equal(New String() {Msg("ERR0001")}, m_shown.ToArray())
-        Assert.Equal("5,100,000", Lbl("lbl_payment"))
+        Assert.Equal("1,940,000", Lbl("lbl_payment"))
     End Sub
 
 End Class
