@@ -53,7 +53,7 @@ Public Class frm_Backup
         Catch ex As Exception
             ' If any setting cannot be read, the error is shown and the form closes before the
             ' user can start a backup.
-            Call showMessage("ERR0011", Me.Text)
+            Call Message.showMessage("ERR0011", Me.Text)
             Close_flg = 1
             Me.Close()
         End Try
@@ -127,7 +127,7 @@ Public Class frm_Backup
                 My.Computer.FileSystem.CopyDirectory(Foldar_Pass, Back_FilePath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
 
                 'メッセージ表示
-                Call showMessage("INF0010", Me.Text)
+                Call Message.showMessage("INF0010", Me.Text)
                 Close_flg = 1
                 Me.Close()
 

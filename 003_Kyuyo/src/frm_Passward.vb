@@ -82,11 +82,11 @@ Public Class frm_Passward
                 Case PASS_CALLED.OTHER
                     frm_Menu.ShowDialog()
                 Case PASS_CALLED.TATSUJIN
-                    'frm_TatsujinLink.ShowDialog()
+                    frm_TatsujinLink.ShowDialog()
                 Case PASS_CALLED.YAYOI
-                    'frm_YayoiLink.ShowDialog()
+                    frm_YayoiLink.ShowDialog()
                 Case PASS_CALLED.BACKUP
-                    'frm_Backup.ShowDialog()
+                    frm_Backup.ShowDialog()
             End Select
             Me.Close()
             Exit Sub
@@ -102,11 +102,11 @@ Public Class frm_Passward
                             Case PASS_CALLED.OTHER
                                 frm_Menu.ShowDialog()
                             Case PASS_CALLED.TATSUJIN
-                                'frm_TatsujinLink.ShowDialog()
+                                frm_TatsujinLink.ShowDialog()
                             Case PASS_CALLED.YAYOI
-                                'frm_YayoiLink.ShowDialog()
+                                frm_YayoiLink.ShowDialog()
                             Case PASS_CALLED.BACKUP
-                                'frm_Backup.ShowDialog()
+                                frm_Backup.ShowDialog()
                         End Select
                         Me.Close()
                         Exit Sub

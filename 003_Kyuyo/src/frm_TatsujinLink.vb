@@ -429,7 +429,7 @@ Public Class frm_TatsujinLink
 
         Dim cnt As Integer
         For cnt = 1 To Me.MAX_MONTH
-            strFileName = CommonLibrary.GetCSVFileName(CSV_KIND.CSV_KYUYO, Me.txt_Year.Text, cnt)
+            strFileName = CommonLibrary.GetCSVFileName(CSV_KIND.KYUYO, Me.txt_Year.Text, cnt)
             '//  ファイル存在チェック
             If My.Computer.FileSystem.FileExists(Me.m_strDataDirectory + strFileName) Then
                 ' A single salary or bonus file for the year is enough to continue.
@@ -441,7 +441,7 @@ Public Class frm_TatsujinLink
             End If
 
             '//賞与明細ファイル存在チェック
-            strFileName = CommonLibrary.GetCSVFileName(CSV_KIND.CSV_SYOYO, Me.txt_Year.Text, cnt)
+            strFileName = CommonLibrary.GetCSVFileName(CSV_KIND.SYOUYO, Me.txt_Year.Text, cnt)
             '//  ファイル存在チェック
             If My.Computer.FileSystem.FileExists(Me.m_strDataDirectory + strFileName) Then
                 bolIsFile = True
@@ -560,11 +560,11 @@ Public Class frm_TatsujinLink
                 Me.m_dtTatsujinEmployee.Rows.Add(Me.m_dtTatsujinEmployee.NewRow)
 
                 '// 性別編集
-                If CDbl(Me.m_dtEmployeeTable.Rows(empCnt).Item(EMPLOYEE_CSV.GENDER).ToString) = Common.GENDER_MAN Then
+                If CDbl(Me.m_dtEmployeeTable.Rows(empCnt).Item(EMPLOYEE_CSV.GENDER).ToString) = GENDER_KIND.MALE Then
                     ' A blank or non-numeric gender makes CDbl throw, and the Catch then fails the
                     ' whole export. Numbers other than the two constants leave the gender empty.
                     Me.m_dtTatsujinEmployee.Rows(empCnt).Item(TATSUJIN_EMP_CSV.GENDER) = "男性"
-                ElseIf CDbl(Me.m_dtEmployeeTable.Rows(empCnt).Item(EMPLOYEE_CSV.GENDER).ToString) = Common.GENDER_WOMAN Then
+                ElseIf CDbl(Me.m_dtEmployeeTable.Rows(empCnt).Item(EMPLOYEE_CSV.GENDER).ToString) = GENDER_KIND.FEMALE Then
                     Me.m_dtTatsujinEmployee.Rows(empCnt).Item(TATSUJIN_EMP_CSV.GENDER) = "女性"
                 Else
                     Me.m_dtTatsujinEmployee.Rows(empCnt).Item(TATSUJIN_EMP_CSV.GENDER) = String.Empty
@@ -697,10 +697,10 @@ Public Class frm_TatsujinLink
 
             For EmpCnt As Integer = 0 To Me.m_dtEmployeeTable.Rows.Count - 1
                 '//  達人リンク用給与データを作成する
-                Me.subOnSetTatsujinMeisai(CSV_KIND.CSV_KYUYO, EmpCnt, writeDtCnt)
+                Me.subOnSetTatsujinMeisai(CSV_KIND.KYUYO, EmpCnt, writeDtCnt)
                 ' Fixes the output order: for each employee in code order, one row per salary file
                 ' in month order, then one row per bonus file.
-                Me.subOnSetTatsujinMeisai(CSV_KIND.CSV_SYOYO, EmpCnt, writeDtCnt)
+                Me.subOnSetTatsujinMeisai(CSV_KIND.SYOUYO, EmpCnt, writeDtCnt)
             Next
 
         Catch ex As Exception
@@ -720,9 +720,9 @@ Public Class frm_TatsujinLink
         Dim ds As DataSet = Nothing
 
         Select Case kind
-            Case CSV_KIND.CSV_KYUYO
+            Case CSV_KIND.KYUYO
                 ds = Me.m_dsKyuyoMeisai
-            Case CSV_KIND.CSV_SYOYO
+            Case CSV_KIND.SYOUYO
                 ds = Me.m_dsSyouyoMeisai
         End Select
 
@@ -736,9 +736,8 @@ Public Class frm_TatsujinLink
                 '//  明細が取れた場合設定処理を行う
                 Me.m_dtTatsujinMeisai.Rows.Add(Me.m_dtTatsujinMeisai.NewRow)
                 ' meisaiCnt is the table's position in the DataSet, which follows the packed file
-                ' list, so the MONTH column gets that position plus one. With salary files for
-                ' months 4 and 5 only, they are written as 1 and 2. Only the first row with the
-                ' employee's code is used; further rows with the same code in one file are
+                ' list; the MONTH column takes the month from that file's name. Only the first row
+                ' with the employee's code is used; further rows with the same code in one file are
                 ' ignored.
                 Me.subSetTatsujinMeisaiRow(drTemp(0), writeRow, meisaiCnt, kind)
                 writeRow += 1
@@ -755,7 +754,8 @@ Public Class frm_TatsujinLink
         Dim ex As New Exception("データ設定失敗")
 
         '// 明細回数
-        Me.m_dtTatsujinMeisai.Rows(writeRow).Item(TATSUJIN_MEISAI_CSV.MONTH) = meisaiCnt + 1
+        Dim strFileName As String = If(kind = CSV_KIND.KYUYO, Me.m_strKyuyoMeisaiList(meisaiCnt), Me.m_strSyouyoMeisaiList(meisaiCnt))
+        Me.m_dtTatsujinMeisai.Rows(writeRow).Item(TATSUJIN_MEISAI_CSV.MONTH) = CInt(strFileName.Substring(7, 2))
 
 
         '///　その他空白設定項目
@@ -763,10 +763,10 @@ Public Class frm_TatsujinLink
         Me.m_dtTatsujinMeisai.Rows(writeRow).Item(TATSUJIN_MEISAI_CSV.SYOZOKU_CODE) = String.Format("{0:0000000000}", 0)
 
         Select Case kind
-            Case CSV_KIND.CSV_KYUYO
+            Case CSV_KIND.KYUYO
                 '// 支給区分
                 Me.m_dtTatsujinMeisai.Rows(writeRow).Item(TATSUJIN_MEISAI_CSV.KIND) = 1
-            Case CSV_KIND.CSV_SYOYO
+            Case CSV_KIND.SYOUYO
                 '// 支給区分(賞与)
                 Me.m_dtTatsujinMeisai.Rows(writeRow).Item(TATSUJIN_MEISAI_CSV.KIND) = 2
         End Select
@@ -909,14 +909,14 @@ Public Class frm_TatsujinLink
 
         Try
 
-            ' Both paths are relative to the process's current directory; m_strUserSelectDir plays
-            ' no part here. Failures are caught and reported only through the return value.
-            If My.Computer.FileSystem.FileExists(".\" + Me.m_strTatsujinEmployee) Then
-                My.Computer.FileSystem.DeleteFile(".\" + Me.m_strTatsujinEmployee)
+            ' Both files are in the folder the user chose. Failures are caught and reported only
+            ' through the return value.
+            If My.Computer.FileSystem.FileExists(Me.m_strUserSelectDir + Me.m_strTatsujinEmployee) Then
+                My.Computer.FileSystem.DeleteFile(Me.m_strUserSelectDir + Me.m_strTatsujinEmployee)
             End If
 
-            If My.Computer.FileSystem.FileExists(".\" + Me.m_strTatsujinMeisai) Then
-                My.Computer.FileSystem.DeleteFile(".\" + Me.m_strTatsujinMeisai)
+            If My.Computer.FileSystem.FileExists(Me.m_strUserSelectDir + Me.m_strTatsujinMeisai) Then
+                My.Computer.FileSystem.DeleteFile(Me.m_strUserSelectDir + Me.m_strTatsujinMeisai)
             End If
 
         Catch ex As Exception
@@ -1022,16 +1022,16 @@ Public Class frm_TatsujinLink
             '// 給与データを取得する(全データ)
             If Me.m_dsKyuyoMeisai IsNot Nothing Then Me.m_dsKyuyoMeisai.Tables.Clear()
 
-            ' Table i holds the file at list index i; subOnSetTatsujinMeisai relies on this for
+            ' Table i holds the file at list index i; subSetTatsujinMeisaiRow relies on this for
             ' the MONTH value.
             For MeisaiCntK As Integer = 0 To intMeisaiMaxK
-                Me.m_dsKyuyoMeisai.Tables.Add(Me.subOnReadCSVMeisai(Me.m_strKyuyoMeisaiList(MeisaiCntK), CSV_KIND.CSV_KYUYO))
+                Me.m_dsKyuyoMeisai.Tables.Add(Me.subOnReadCSVMeisai(Me.m_strKyuyoMeisaiList(MeisaiCntK), CSV_KIND.KYUYO))
             Next
 
             '// 賞与データを取得する
             If Me.m_dsSyouyoMeisai IsNot Nothing Then Me.m_dsSyouyoMeisai.Tables.Clear()
             For MeisaiCntS As Integer = 0 To intMeisaiMaxS
-                Me.m_dsSyouyoMeisai.Tables.Add(Me.subOnReadCSVMeisai(Me.m_strSyouyoMeisaiList(MeisaiCntS), CSV_KIND.CSV_SYOYO))
+                Me.m_dsSyouyoMeisai.Tables.Add(Me.subOnReadCSVMeisai(Me.m_strSyouyoMeisaiList(MeisaiCntS), CSV_KIND.SYOUYO))
             Next
 
 
@@ -1053,9 +1053,9 @@ Public Class frm_TatsujinLink
                 Dim sql As String = "SELECT "
 
                 Select Case kind
-                    Case CSV_KIND.CSV_KYUYO
+                    Case CSV_KIND.KYUYO
                         sql += SQL_KYUYO_COLUMN
-                    Case CSV_KIND.CSV_SYOYO
+                    Case CSV_KIND.SYOUYO
                         sql += SQL_SYOUYO_COLUMN
                     Case Else
                         Throw New Exception("引数不正値")

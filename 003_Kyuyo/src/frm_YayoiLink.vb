@@ -831,13 +831,13 @@ Public Class frm_YayoiLink
     Private Function fncDeleteCSVYayoi() As Boolean
         Try
             '社員
-            If My.Computer.FileSystem.FileExists(".\" & m_strYayoiEmployee) = True Then
-                My.Computer.FileSystem.DeleteFile(".\" & m_strYayoiEmployee)
+            If My.Computer.FileSystem.FileExists(m_strUserSelectDir & m_strYayoiEmployee) = True Then
+                My.Computer.FileSystem.DeleteFile(m_strUserSelectDir & m_strYayoiEmployee)
             End If
 
             '勤・給・賞・退
-            If My.Computer.FileSystem.FileExists(".\" & m_strYayoiMeisai) = True Then
-                My.Computer.FileSystem.DeleteFile(".\" & m_strYayoiMeisai)
+            If My.Computer.FileSystem.FileExists(m_strUserSelectDir & m_strYayoiMeisai) = True Then
+                My.Computer.FileSystem.DeleteFile(m_strUserSelectDir & m_strYayoiMeisai)
             End If
 
         Catch ex As Exception
