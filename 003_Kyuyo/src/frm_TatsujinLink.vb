@@ -223,21 +223,21 @@ Public Class frm_TatsujinLink
             ' fncInitCheck returns True on failure, the reverse of the readers below, which return
             ' True on success.
             Me.m_blnErr = True
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
 
         '//	新会社管理ファイルを読み込む
         If Not Me.fncReadCSVCompany Then
             Me.m_blnErr = True
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
 
         '//	社員情報ＣＳＶファイルを読み込む
         If Not fncReadCSVEmployee() Then
             Me.m_blnErr = True
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
 

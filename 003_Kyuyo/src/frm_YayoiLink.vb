@@ -176,10 +176,10 @@ Public Class frm_YayoiLink
     Private Sub frm_YayoiLink_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' fncInitCheck returns True on failure, the reverse of the read functions, which return
-        ' False. On failure the form disposes itself from Load instead of opening.
+        ' False. On failure the form closes itself from Load instead of opening.
         If fncInitCheck() = True Then
             m_blnErr = True
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
 
@@ -410,16 +410,16 @@ Public Class frm_YayoiLink
         txt_Month.Text = String.Empty
 
         ' Runs after m_csvKind is set, since the company read fills the boxes only for salary. A
-        ' failed read disposes the form.
+        ' failed read closes the form.
         If fncReadCSVCompany() = False Then
             m_blnErr = True
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
 
         If fncReadCSVEmployee() = False Then
             m_blnErr = True
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
     End Sub

@@ -99,7 +99,8 @@ Public Class ExportTests
     ''' <summary>
     ''' Answers the windows that open while the code under test waits in a modal loop, every 100 ms: a message box
     ''' is noted as "MSG:" and its text and answered OK (or the next queued answer); a folder dialog gets the
-    ''' folder typed into it and its OK button, as a user picks a folder; any other form is noted by name and closed.
+    ''' folder typed into it and its OK button, as a user picks a folder; any other form is noted by name and closed
+    ''' (or only noted).
     ''' </summary>
     Private NotInheritable Class Answerer
         Implements IDisposable
@@ -107,12 +108,14 @@ Public Class ExportTests
         Public ReadOnly Seen As New List(Of String)
         Public ReadOnly Answers As New Queue(Of DialogResult)
         Private ReadOnly m_folder As String
+        Private ReadOnly m_closeForms As Boolean
         Private ReadOnly m_handled As New HashSet(Of Form)
         Private ReadOnly m_timer As New Timer With {.Interval = 100}
         Private ReadOnly m_own As Form()
 
-        Public Sub New(Optional ByVal folder As String = Nothing)
+        Public Sub New(Optional ByVal folder As String = Nothing, Optional ByVal closeForms As Boolean = True)
             m_folder = folder
+            m_closeForms = closeForms
             m_own = Application.OpenForms.Cast(Of Form)().ToArray()
             AddHandler m_timer.Tick, AddressOf OnTick
             m_timer.Start()
@@ -133,7 +136,7 @@ Public Class ExportTests
                     CType(f.AcceptButton, Button).PerformClick()
                 Else
                     Seen.Add(f.GetType().Name)
-                    f.Close()
+                    If m_closeForms Then f.Close()
                 End If
             Next
         End Sub
@@ -256,6 +259,29 @@ Public Class ExportTests
                 f.Close()
             Next
         Next
+    End Sub
+
+    ''' <summary>A company without an employee file: each link shows ERR0015 and closes, and the password form returns.</summary>
+    <Fact>
+    Public Sub Links_NoEmployeeFile_ShowERR0015AndClose()
+        File.Delete(DataDir & "0001/" & xmlEdit.ReadConfig("Employee_FileName"))
+        Dim callers As New Dictionary(Of Common.PASS_CALLED, String) From {
+            {Common.PASS_CALLED.TATSUJIN, "frm_TatsujinLink"}, {Common.PASS_CALLED.YAYOI, "frm_YayoiLink"}}
+        For Each c As KeyValuePair(Of Common.PASS_CALLED, String) In callers
+            Common.calledPass = c.Key
+            Dim f As New frm_Passward
+            f.Show()
+            f.txtpassward.Text = xmlEdit.ReadConfig("ALL_Passward")
+            Using answer As New Answerer(closeForms:=False)
+                f.cmd_Fix.PerformClick()
+                ' The form is on screen while its Load shows the message.
+                Assert.Equal(New String() {c.Value, Msg("ERR0015")}, answer.Seen.ToArray())
+            End Using
+            Assert.True(f.IsDisposed)
+        Next
+        ' The default instances closed in their Load are disposed here, not left to the finalizer at unload.
+        Kyuyo.My.MyProject.Forms.frm_TatsujinLink.Dispose()
+        Kyuyo.My.MyProject.Forms.frm_YayoiLink.Dispose()
     End Sub
 
     ''' <summary>
