@@ -210,20 +210,20 @@ Partial Public Class frm_Syouyo
 
             ' intCsvIndex is shared by the four lookups and overwritten by each one. When a code
             ' isn't found, the column stays empty.
-            If IsFind(strSyakaiHoken_Data, DATA_KIND.CSV_KCODE, strMasterRecord(i, CSV_SYOUYO.SYAKAI), intCsvIndex) = True Then
-                strKyuyoDaicho(intIdx, 20) = fncSubString_Semicolon(strSyakaiHoken_Data(intCsvIndex, DATA_KIND.CSV_NAME))
+            If IsFind(strSyakaiHoken_Data, DATA_KIND.ID, strMasterRecord(i, CSV_SYOUYO.SYAKAI), intCsvIndex) = True Then
+                strKyuyoDaicho(intIdx, 20) = fncSubString_Semicolon(strSyakaiHoken_Data(intCsvIndex, DATA_KIND.DATA))
             End If
 
-            If IsFind(strKaigoHoken_Data, DATA_KIND.CSV_KCODE, strMasterRecord(i, CSV_SYOUYO.KAIGO), intCsvIndex) = True Then
-                strKyuyoDaicho(intIdx, 22) = fncSubString_Semicolon(strKaigoHoken_Data(intCsvIndex, DATA_KIND.CSV_NAME))
+            If IsFind(strKaigoHoken_Data, DATA_KIND.ID, strMasterRecord(i, CSV_SYOUYO.KAIGO), intCsvIndex) = True Then
+                strKyuyoDaicho(intIdx, 22) = fncSubString_Semicolon(strKaigoHoken_Data(intCsvIndex, DATA_KIND.DATA))
             End If
 
-            If IsFind(strKoyouHoken_Data, DATA_KIND.CSV_KCODE, strMasterRecord(i, CSV_SYOUYO.KOYOU), intCsvIndex) = True Then
-                strKyuyoDaicho(intIdx, 23) = fncSubString_Semicolon(strKoyouHoken_Data(intCsvIndex, DATA_KIND.CSV_NAME))
+            If IsFind(strKoyouHoken_Data, DATA_KIND.ID, strMasterRecord(i, CSV_SYOUYO.KOYOU), intCsvIndex) = True Then
+                strKyuyoDaicho(intIdx, 23) = fncSubString_Semicolon(strKoyouHoken_Data(intCsvIndex, DATA_KIND.DATA))
             End If
 
-            If IsFind(strGensenKind_Data, DATA_KIND.CSV_KCODE, strMasterRecord(i, CSV_SYOUYO.GENSEN), intCsvIndex) = True Then
-                strKyuyoDaicho(intIdx, 19) = fncSubString_Semicolon(strGensenKind_Data(intCsvIndex, DATA_KIND.CSV_NAME))
+            If IsFind(strGensenKind_Data, DATA_KIND.ID, strMasterRecord(i, CSV_SYOUYO.GENSEN), intCsvIndex) = True Then
+                strKyuyoDaicho(intIdx, 19) = fncSubString_Semicolon(strGensenKind_Data(intCsvIndex, DATA_KIND.DATA))
             End If
 
             ' The deposit type is left blank only when bank, branch and account are all empty. One
@@ -326,7 +326,7 @@ Partial Public Class frm_Syouyo
         ' Checked only after all totals are built. When no record has an employee code, no print
         ' prompt or dialog appears.
         If blnDataExist = False Then
-            showMessage("ERR0012", Me.Text)
+            Message.showMessage("ERR0012", Me.Text)
             Exit Sub
         End If
 
@@ -367,7 +367,7 @@ Partial Public Class frm_Syouyo
 
             '0件チェック
             If Syouyo.Tables("FurikomiMaster").Rows.Count = 0 Then
-                showMessage("ERR0012", Text)
+                Message.showMessage("ERR0012", Text)
                 Exit Sub
             End If
 
@@ -375,25 +375,25 @@ Partial Public Class frm_Syouyo
 
             'CrystalReportのインスタンス作成
             Select Case MessageDialog.Show("振込一覧出力", "振込一覧表を印刷しますか？", "印刷", "プレビュー", "キャンセル")
-                Case MessageDialog.PRESS_BUTTON.Button00            '印刷
+                Case MessageDialog.PRESS_BUTTON.CMD1            '印刷
 
                     ' Prints one copy, not collated. 0 for both start and end page prints all
                     ' pages.
                     cryrep.PrintToPrinter(1, False, 0, 0)
 
-                Case MessageDialog.PRESS_BUTTON.Button01            'プレビュー
+                Case MessageDialog.PRESS_BUTTON.CMD2            'プレビュー
 
                     ' frmPre is disposed in Finally as soon as PREVIEW returns.
                     frmPre.PREVIEW(Me, cryrep, Syouyo)
 
-                Case MessageDialog.PRESS_BUTTON.Button02            'キャンセル
+                Case MessageDialog.PRESS_BUTTON.CMD3            'キャンセル
                     Exit Sub
                 Case Else
                     Exit Sub
             End Select
 
         Catch ex As Exception
-            showMessage("ERR0019", Text)
+            Message.showMessage("ERR0019", Text)
         Finally
             ' Runs on every exit path, including the early return on zero rows and after a cancel.
             Syouyo.Dispose()
@@ -421,7 +421,7 @@ Partial Public Class frm_Syouyo
 
             '0件チェック
             If Kyuyo.Rows.Count = 0 Then
-                showMessage("ERR0012", Text)
+                Message.showMessage("ERR0012", Text)
                 Exit Sub
             End If
 
@@ -429,15 +429,15 @@ Partial Public Class frm_Syouyo
 
             'CrystalReportのインスタンス作成
             Select Case MessageDialog.Show("賞与明細出力", "賞与明細を印刷しますか？", "印刷", "プレビュー", "キャンセル")
-                Case MessageDialog.PRESS_BUTTON.Button00            '印刷
+                Case MessageDialog.PRESS_BUTTON.CMD1            '印刷
 
                     cryrep.PrintToPrinter(1, False, 0, 0)
 
-                Case MessageDialog.PRESS_BUTTON.Button01            'プレビュー
+                Case MessageDialog.PRESS_BUTTON.CMD2            'プレビュー
 
                     frmPre.PREVIEW(Me, cryrep, Kyuyo)
 
-                Case MessageDialog.PRESS_BUTTON.Button02            'キャンセル
+                Case MessageDialog.PRESS_BUTTON.CMD3            'キャンセル
 
                     Exit Sub
 
@@ -448,7 +448,7 @@ Partial Public Class frm_Syouyo
             End Select
 
         Catch ex As Exception
-            showMessage("ERR0019", Text)
+            Message.showMessage("ERR0019", Text)
         Finally
 
             Kyuyo.Dispose()

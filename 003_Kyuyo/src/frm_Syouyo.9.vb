@@ -78,7 +78,7 @@ Partial Public Class frm_Syouyo
     Private Sub subReadData()
 
         'ファイル名を取得
-        m_strSyouyoFile = Library.CommonLibrary.GetCSVFileName(CSV_KIND.KIND_SYOUYO, CInt(Me.txt_Year.Text), CInt(Me.txt_Month.Text))
+        m_strSyouyoFile = Library.CommonLibrary.GetCSVFileName(CSV_KIND.SYOUYO, CInt(Me.txt_Year.Text), CInt(Me.txt_Month.Text))
 
         Select Case Me.m_inputStatus
             Case INPUT_STATUS.INPUT
@@ -414,7 +414,7 @@ Partial Public Class frm_Syouyo
         fncReadCSVCompany()
 
         '賞与データのファイル名を取得
-        m_strSyouyoFile = Library.CommonLibrary.GetCSVFileName(CSV_KIND.KIND_SYOUYO, m_strTitle(36), m_strTitle(37))
+        m_strSyouyoFile = Library.CommonLibrary.GetCSVFileName(CSV_KIND.SYOUYO, m_strTitle(36), m_strTitle(37))
 
         '計算クラスを生成する
         If Not fncReadZeigakuData() Then
@@ -438,7 +438,7 @@ Partial Public Class frm_Syouyo
 
         Try
             '計算クラスの生成
-            m_SyakaiCalc = New Library.SyakaiHoken_Calc(CDec(m_strTitle(14)), CDec(m_strTitle(16)), CDec(m_strTitle(18)), CDec(m_strTitle(20)))
+            m_SyakaiCalc = New Library.SyakaiHoken_Calc(CDec(m_strTitle(15)), CDec(m_strTitle(17)), CDec(m_strTitle(19)), CDec(m_strTitle(20)))
             m_HousyuCalc = New Library.Housyu_Calc()
             m_GensenCalc = New Library.SyouyoGensen_Calc()
 
@@ -466,7 +466,7 @@ Partial Public Class frm_Syouyo
         Dim m_csvReadFile As Library.CsvControl
 
         'ファイル名の取得
-        Dim strFileName As String = Library.CommonLibrary.GetCSVFileName(CSV_KIND.KIND_SYOUYO, Decimal.Parse(Me.txt_Year.Text), Decimal.Parse(Me.txt_Month.Text))
+        Dim strFileName As String = Library.CommonLibrary.GetCSVFileName(CSV_KIND.SYOUYO, Decimal.Parse(Me.txt_Year.Text), Decimal.Parse(Me.txt_Month.Text))
 
         'ファイルが存在しない場合はエラー
         If My.Computer.FileSystem.FileExists(m_strDataDirectory & strFileName) = False Then
