@@ -304,8 +304,8 @@ Partial Public Class frm_Syouyo
         Dim intIdx As Integer = hsb_input.Value + p_intEmp_Cnt
         If m_inputStatus = INPUT_STATUS.INPUT Then
             subDataMask(p_intEmp_Cnt)
+            subSetTekiyou(intIdx)
         End If
-        subSetTekiyou(intIdx)
 
         Dim strValue As String
         Dim i As Integer
