@@ -18,9 +18,9 @@ Public Class frm_Menu
     End Sub
 
     '賞与
-    'Private Sub cmd_Syouyo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Syouyo.Click
-    '    frm_Syouyo.ShowDialog()
-    'End Sub
+    Private Sub cmd_Syouyo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Syouyo.Click
+        frm_Syouyo.ShowDialog()
+    End Sub
 
     '年末調整
     'Private Sub cmd_Nencho_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Nencho.Click
