@@ -13,18 +13,25 @@ Public Class BonusTests
     Implements IDisposable
 
     Private Const CODE As String = "0001"
-    Private Shared s_Data As String             ' Data_Path (absolute, ends with a separator)
-    Private ReadOnly m_Data As String
+    Private ReadOnly m_Data As String           ' Data_Path (absolute, ends with a separator)
     Private ReadOnly m_PrintDir As String       ' REPORT_PRINT_DIR
+    Private ReadOnly m_SavedSettings As New Dictionary(Of String, String)
     Private m_Form As frm_Syouyo
 
     Public Sub New()
-        m_Data = DataFolder()
+        Dim testDir As String = Path.GetDirectoryName(GetType(BonusTests).Assembly.Location)
+        m_Data = Path.Combine(Path.GetTempPath(), "kyuyo_bonus_" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
         m_PrintDir = m_Data & "print"
-        For Each folder As String In {m_Data & CODE, m_PrintDir}
-            If Directory.Exists(folder) Then Directory.Delete(folder, True)
-            Directory.CreateDirectory(folder)
+        Directory.CreateDirectory(m_Data & CODE)
+        Directory.CreateDirectory(m_PrintDir)
+        For Each table As String In Directory.GetFiles(Path.Combine(testDir, "Data"), "*.csv")
+            File.Copy(table, m_Data & Path.GetFileName(table))
         Next
+        SetSetting("Data_Path", m_Data)
+        SetSetting("Company_FileName", "Jigyosho.csv")
+        SetSetting("Employee_FileName", "Jyugyoin.csv")
+        SetSetting("guide", "guide")
+        SetSetting("Message", Path.Combine(testDir, "Message.xml"))
         Environment.SetEnvironmentVariable("REPORT_PRINT_DIR", m_PrintDir)
         Common.strCompanyCode = CODE
 
@@ -49,6 +56,11 @@ Public Class BonusTests
     Public Sub Dispose() Implements IDisposable.Dispose
         If m_Form IsNot Nothing Then CloseForm()
         Environment.SetEnvironmentVariable("REPORT_PRINT_DIR", Nothing)
+        For Each pair As KeyValuePair(Of String, String) In m_SavedSettings
+            LoadedSettings().Remove(pair.Key)
+            If pair.Value IsNot Nothing Then LoadedSettings().Add(pair.Key, pair.Value)
+        Next
+        Directory.Delete(m_Data, True)
     End Sub
 
 #Region "Jobs"
@@ -329,38 +341,23 @@ Public Class BonusTests
 #Region "Data"
 
     ''' <summary>
-    ''' The data folder of this test run (a temp folder holding the shipped tax tables) and the
-    ''' settings the form reads, made once: the settings go into the config file the test domain
-    ''' reads, are loaded, and the file is put back (the loaded values stay for the run, where every
-    ''' test reading the tax tables finds them too). The folder goes when the test domain unloads.
+    ''' The appSettings the process has loaded (Mono's configuration system keeps them; the
+    ''' AppSettings collection is rebuilt from them on each read), so a test can point the forms
+    ''' at its own data folder without touching a file.
     ''' </summary>
-    Private Shared Function DataFolder() As String
-        If s_Data IsNot Nothing Then Return s_Data
-        Dim testDir As String = Path.GetDirectoryName(GetType(BonusTests).Assembly.Location)
-        Dim data As String = Path.Combine(Path.GetTempPath(), "kyuyo_bonus_" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
-        Directory.CreateDirectory(data)
-        For Each table As String In Directory.GetFiles(Path.Combine(testDir, "Data"), "*.csv")
-            File.Copy(table, data & Path.GetFileName(table))
-        Next
-        Dim configFile As String = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile
-        Dim original As String = IO.File.ReadAllText(configFile)
-        Try
-            Dim config As Configuration = ConfigurationManager.OpenMappedExeConfiguration(New ExeConfigurationFileMap With {.ExeConfigFilename = configFile}, ConfigurationUserLevel.None)
-            For Each setting As String() In {({"Data_Path", data}), ({"Company_FileName", "Jigyosho.csv"}), ({"Employee_FileName", "Jyugyoin.csv"}),
-                                             ({"guide", "guide"}), ({"Message", Path.Combine(testDir, "Message.xml")})}
-                config.AppSettings.Settings.Remove(setting(0))
-                config.AppSettings.Settings.Add(setting(0), setting(1))
-            Next
-            config.Save(ConfigurationSaveMode.Modified)
-            ConfigurationManager.RefreshSection("appSettings")
-            Assert.Equal(data, xmlEdit.ReadConfig("Data_Path"))
-        Finally
-            IO.File.WriteAllText(configFile, original)
-        End Try
-        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Directory.Delete(data, True)
-        s_Data = data
-        Return s_Data
+    Private Shared Function LoadedSettings() As KeyValueConfigurationCollection
+        Dim system As Object = GetType(ConfigurationManager).GetProperty("ConfigurationSystem", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing, Nothing)
+        Dim config As Object = system.GetType().GetProperty("Configuration", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(system, Nothing)
+        Return DirectCast(config, Configuration).AppSettings.Settings
     End Function
+
+    Private Sub SetSetting(ByVal key As String, ByVal value As String)
+        Dim settings As KeyValueConfigurationCollection = LoadedSettings()
+        m_SavedSettings(key) = If(settings(key) Is Nothing, Nothing, settings(key).Value)
+        settings.Remove(key)
+        settings.Add(key, value)
+        Assert.Equal(value, xmlEdit.ReadConfig(key))
+    End Sub
 
     ''' <summary>A data file as the program writes it: the header encrypted whole, each quoted field on its own.</summary>
     Private Shared Sub WriteFile(ByVal file As String, ByVal header As String, ByVal ParamArray rows()() As String)
