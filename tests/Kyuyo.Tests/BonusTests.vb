@@ -1,37 +1,26 @@
-Imports System.Configuration
 Imports System.Reflection
 Imports Library
 Imports Kyuyo
 
 ''' <summary>
 ''' 賞与入力 (frm_Syouyo) through the form's own handlers: a company (処理年月 2024/12) with two
-''' employees in service and one retired, written with the Library's writers into a temp data
-''' folder; the tax tables are the ones shipped with the program. Every dialog the form opens is
+''' employees in service and one retired, written with the Library's writers into the test data
+''' folder, beside the tax tables shipped with the program. Every dialog the form opens is
 ''' answered by the test (see Answering).
 ''' </summary>
 Public Class BonusTests
     Implements IDisposable
 
     Private Const CODE As String = "0001"
-    Private ReadOnly m_Data As String           ' Data_Path (absolute, ends with a separator)
-    Private ReadOnly m_PrintDir As String       ' REPORT_PRINT_DIR
-    Private ReadOnly m_SavedSettings As New Dictionary(Of String, String)
+    ''' <summary>The data folder of the test settings (Data_Path of Kyuyo.Tests.dll.config, with the shipped tax tables).</summary>
+    Private ReadOnly m_Data As String = xmlEdit.ReadConfig("Data_Path")
+    Private ReadOnly m_PrintDir As String = Path.Combine(Path.GetTempPath(), "kyuyo_bonus_" & Guid.NewGuid().ToString("N"))
     Private m_Form As frm_Syouyo
 
     Public Sub New()
-        Dim testDir As String = Path.GetDirectoryName(GetType(BonusTests).Assembly.Location)
-        m_Data = Path.Combine(Path.GetTempPath(), "kyuyo_bonus_" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
-        m_PrintDir = m_Data & "print"
+        If Directory.Exists(m_Data & CODE) Then Directory.Delete(m_Data & CODE, True)
         Directory.CreateDirectory(m_Data & CODE)
         Directory.CreateDirectory(m_PrintDir)
-        For Each table As String In Directory.GetFiles(Path.Combine(testDir, "Data"), "*.csv")
-            File.Copy(table, m_Data & Path.GetFileName(table))
-        Next
-        SetSetting("Data_Path", m_Data)
-        SetSetting("Company_FileName", "Jigyosho.csv")
-        SetSetting("Employee_FileName", "Jyugyoin.csv")
-        SetSetting("guide", "guide")
-        SetSetting("Message", Path.Combine(testDir, "Message.xml"))
         Environment.SetEnvironmentVariable("REPORT_PRINT_DIR", m_PrintDir)
         Common.strCompanyCode = CODE
 
@@ -56,11 +45,9 @@ Public Class BonusTests
     Public Sub Dispose() Implements IDisposable.Dispose
         If m_Form IsNot Nothing Then CloseForm()
         Environment.SetEnvironmentVariable("REPORT_PRINT_DIR", Nothing)
-        For Each pair As KeyValuePair(Of String, String) In m_SavedSettings
-            LoadedSettings().Remove(pair.Key)
-            If pair.Value IsNot Nothing Then LoadedSettings().Add(pair.Key, pair.Value)
-        Next
-        Directory.Delete(m_Data, True)
+        File.Delete(m_Data & "Jigyosho.csv")
+        Directory.Delete(m_Data & CODE, True)
+        Directory.Delete(m_PrintDir, True)
     End Sub
 
 #Region "Jobs"
@@ -339,25 +326,6 @@ Public Class BonusTests
 #End Region
 
 #Region "Data"
-
-    ''' <summary>
-    ''' The appSettings the process has loaded (Mono's configuration system keeps them; the
-    ''' AppSettings collection is rebuilt from them on each read), so a test can point the forms
-    ''' at its own data folder without touching a file.
-    ''' </summary>
-    Private Shared Function LoadedSettings() As KeyValueConfigurationCollection
-        Dim system As Object = GetType(ConfigurationManager).GetProperty("ConfigurationSystem", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing, Nothing)
-        Dim config As Object = system.GetType().GetProperty("Configuration", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(system, Nothing)
-        Return DirectCast(config, Configuration).AppSettings.Settings
-    End Function
-
-    Private Sub SetSetting(ByVal key As String, ByVal value As String)
-        Dim settings As KeyValueConfigurationCollection = LoadedSettings()
-        m_SavedSettings(key) = If(settings(key) Is Nothing, Nothing, settings(key).Value)
-        settings.Remove(key)
-        settings.Add(key, value)
-        Assert.Equal(value, xmlEdit.ReadConfig(key))
-    End Sub
 
     ''' <summary>A data file as the program writes it: the header encrypted whole, each quoted field on its own.</summary>
     Private Shared Sub WriteFile(ByVal file As String, ByVal header As String, ByVal ParamArray rows()() As String)
