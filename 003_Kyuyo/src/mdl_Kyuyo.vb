@@ -84,7 +84,7 @@ Module mdl_Kyuyo
                 Try
 
                     Dim csvcont As New Library.CsvControl(Foldar_Pass & "\" & Company_FileName)
-                    csvcont.Write(Library.CommonHenkan.EncryptString(data))
+                    csvcont.Write(data)
 
                 Catch ex As Exception
                     ' A failed write is only shown, and the menu still opens.

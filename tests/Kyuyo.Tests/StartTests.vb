@@ -78,7 +78,7 @@ Public Class StartTests
         Return "MSG:" & Message.GetMessage(code)
     End Function
 
-    ''' <summary>With no company file, Sub Main writes one holding the encrypted header and opens the menu; the file reads back.</summary>
+    ''' <summary>With no company file, Sub Main writes one holding the header (plain, as DecryptString passes it through) and opens the menu; the file reads back.</summary>
     <Fact>
     Public Sub Main_NoCompanyFile_WritesHeaderAndOpensMenu()
         If File.Exists(CompanyFile) Then File.Delete(CompanyFile)
