@@ -23,9 +23,9 @@ Public Class frm_Menu
     End Sub
 
     '年末調整
-    'Private Sub cmd_Nencho_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Nencho.Click
-    '    frm_Nencho.ShowDialog()
-    'End Sub
+    Private Sub cmd_Nencho_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Nencho.Click
+        frm_Nencho.ShowDialog()
+    End Sub
 
     '源泉徴収票入力
     Private Sub cmd_GensenChosyuHyo_Input_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_GensenChosyuHyo_Input.Click
