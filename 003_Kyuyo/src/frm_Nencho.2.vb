@@ -470,7 +470,10 @@ Partial Public Class frm_Nencho
             Exit Sub
         End If
 
+        ' The screen shows the buffer, so it is rebuilt from the reloaded employees, as after 書込.
+        Call subReadCSVData(False)
         Call subShowCSVData()
+        Call subInitDeleteFlg()
 
     End Sub
 
