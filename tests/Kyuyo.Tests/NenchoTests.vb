@@ -106,6 +106,53 @@ Public Class NenchoTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Job 3. 0002 excluded and saved: N_2024.csv leaves her out. 従業員 opens frm_Employee for her;
+    ''' there her retirement date is entered and written; after it closes she is no longer listed.
+    ''' </summary>
+    <Fact>
+    Public Sub Exclude_Save_ThenEmployeeScreenChange_ShowsAfterItCloses()
+        ' The employee screen reads 預金種別 as a number; its own writer stores 0 (普通) where the shared year leaves it empty.
+        Dim sjis As Encoding = Encoding.GetEncoding("Shift_JIS")
+        Dim lines As String() = File.ReadAllLines(m_folder & "Jyugyoin.csv", sjis)
+        For i As Integer = 1 To lines.Length - 1
+            Dim fields As String() = lines(i).Split(","c)
+            fields(12) = CommonHenkan.EncryptString("""0""")
+            lines(i) = String.Join(",", fields)
+        Next
+        Call New CsvControl(m_folder & "Jyugyoin.csv").Write(String.Join(vbCrLf, lines) & vbCrLf)
+
+        Using answers As New WithholdingPrintTests.DialogAnswerer
+            Dim f As New frm_Nencho
+            f.Show()
+            f.chk_Delete02.Checked = True
+            f.cmd_Save.PerformClick()
+            Assert.Equal({"0001,0001,100000,2024"}, SavedTaxes())
+            Assert.Equal({"山田 太郎", "佐藤 花子"}, {f.txt_Name01.Text, f.txt_Name02.Text})
+
+            Dim opened As String = Nothing
+            Using t As New Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       Dim emp As frm_Employee = Application.OpenForms.OfType(Of frm_Employee)().FirstOrDefault()
+                                       If emp Is Nothing OrElse Not emp.Visible OrElse opened IsNot Nothing Then Return
+                                       opened = emp.txt_No.Text & " " & emp.txt_Name.Text
+                                       emp.txt_Taisyoku.Text = "20241031"
+                                       emp.cmd_Fix.PerformClick()
+                                       ' Clicked from the message queue, so the INF0002 box is not shown inside this tick.
+                                       emp.BeginInvoke(New MethodInvoker(AddressOf emp.cmd_Write.PerformClick))
+                                   End Sub
+                t.Start()
+                f.cmd_Kojin02.PerformClick()
+            End Using
+
+            Assert.Equal("0002 佐藤 花子", opened)
+            Assert.Equal({"山田 太郎", ""}, {f.txt_Name01.Text, f.txt_Name02.Text})
+            Assert.False(f.cmd_Kojin02.Enabled)
+            f.cmd_close.PerformClick()
+            Assert.Equal({"INF0002", "INF0002", "INF0005"}.Select(Function(c) Message.GetMessage(c)), answers.Messages)
+        End Using
+    End Sub
+
     ''' <summary>Job 4. Closing with a changed tax asks INF0004: Cancel keeps the form and writes nothing, Yes saves and closes.</summary>
     <Fact>
     Public Sub Close_WithUnsavedChange_AsksInf0004_CancelStays_YesSaves()
