@@ -674,9 +674,9 @@ Public Class frm_Kinsyu
             drPrintData(DATA_COLUMN.YEN_1) = monyCnt.count_1 * 1D
 
             ' 処理年月
-            drPrintData(DATA_COLUMN.PROC_DATE) = fncFormatYYYYM(m_drCompanyData(1).ToString()) & "度"
-            ' The header month always comes from the company CSV processing month, even for a
-            ' bonus entered for a later month. The suffix is appended after a full-width space.
+            drPrintData(DATA_COLUMN.PROC_DATE) = fncFormatYYYYM(txt_Year.Text & txt_Month.Text) & "度"
+            ' The header month is the month printed: the processing month for salary, the typed
+            ' month for a bonus. The suffix is appended after a full-width space.
             If m_csvKind = CSV_KIND.KYUYO Then     '給与
                 drPrintData(DATA_COLUMN.PROC_DATE) += "　給与"
             ElseIf m_csvKind = CSV_KIND.SYOUYO Then     '賞与

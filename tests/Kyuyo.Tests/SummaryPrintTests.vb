@@ -86,7 +86,7 @@ Public Class SummaryPrintTests
             Assert.Equal(1, dlg.Previews.Count)
             Dim rows = ParseReport(dlg.Previews(0))
             Assert.Equal({"409750", "490700"}, rows.Select(Function(r) r("TotalPayment")).ToArray())
-            Assert.EndsWith("度　賞与", rows(0)("ProcDate"))
+            Assert.Equal("2024年7月度　賞与", rows(0)("ProcDate"))
             Assert.Equal("07", Box(frm, "txt_Month").Text)
         End Using
     End Sub
