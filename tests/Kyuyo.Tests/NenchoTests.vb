@@ -131,9 +131,10 @@ Public Class NenchoTests
             Assert.Equal({"山田 太郎", "佐藤 花子"}, {f.txt_Name01.Text, f.txt_Name02.Text})
 
             Dim opened As String = Nothing
+            Dim emp As frm_Employee = Nothing
             Using t As New Timer With {.Interval = 100}
                 AddHandler t.Tick, Sub()
-                                       Dim emp As frm_Employee = Application.OpenForms.OfType(Of frm_Employee)().FirstOrDefault()
+                                       emp = Application.OpenForms.OfType(Of frm_Employee)().FirstOrDefault()
                                        If emp Is Nothing OrElse Not emp.Visible OrElse opened IsNot Nothing Then Return
                                        opened = emp.txt_No.Text & " " & emp.txt_Name.Text
                                        emp.txt_Taisyoku.Text = "20241031"
@@ -144,6 +145,8 @@ Public Class NenchoTests
                 t.Start()
                 f.cmd_Kojin02.PerformClick()
             End Using
+            ' A dialog closed after ShowDialog is only hidden; disposed here, not by a finalizer.
+            emp.Dispose()
 
             Assert.Equal("0002 佐藤 花子", opened)
             Assert.Equal({"山田 太郎", ""}, {f.txt_Name01.Text, f.txt_Name02.Text})
