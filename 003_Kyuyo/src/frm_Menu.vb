@@ -2,7 +2,6 @@ Imports Library.Common
 
 ''' <summary>
 ''' メインメニュー。ボタンごとに業務画面を開く。
-''' A button's handler stays commented out until its form joins the build.
 ''' </summary>
 Public Class frm_Menu
 
