@@ -470,8 +470,18 @@ Partial Public Class frm_Nencho
             Exit Sub
         End If
 
-        ' The screen shows the buffer, so it is rebuilt from the reloaded employees, as after 書込.
+        ' The screen shows the buffer, so it is rebuilt from the reloaded employees, as after 書込;
+        ' the annual taxes typed and not yet written are kept by employee code, with the change flag.
+        Dim l_dicTax As New Dictionary(Of String, String)
+        Dim l_blnChanged As Boolean = m_blnChanged
+        For l_intLoop As Integer = 0 To 49
+            If m_strData(l_intLoop, CSV_DATA.EMPLOYEE_CODE) <> String.Empty Then l_dicTax(m_strData(l_intLoop, CSV_DATA.EMPLOYEE_CODE)) = m_strData(l_intLoop, CSV_DATA.NEN_ZEIGAKU)
+        Next
         Call subReadCSVData(False)
+        For l_intLoop As Integer = 0 To 49
+            If l_dicTax.ContainsKey(m_strData(l_intLoop, CSV_DATA.EMPLOYEE_CODE) & "") Then m_strData(l_intLoop, CSV_DATA.NEN_ZEIGAKU) = l_dicTax(m_strData(l_intLoop, CSV_DATA.EMPLOYEE_CODE))
+        Next
+        m_blnChanged = l_blnChanged
         Call subShowCSVData()
         Call subInitDeleteFlg()
 

@@ -179,4 +179,41 @@ Public Class NenchoTests
         End Using
     End Sub
 
+    ''' <summary>Job 3. A tax typed and not yet written is still there after the 従業員 screen closes, and closing asks INF0004.</summary>
+    <Fact>
+    Public Sub EmployeeScreen_KeepsUnsavedTax()
+        ' The employee screen reads 預金種別 as a number: 0 (普通) is set as in the test above.
+        Dim sjis As Encoding = Encoding.GetEncoding("Shift_JIS")
+        Dim lines As String() = File.ReadAllLines(m_folder & "Jyugyoin.csv", sjis)
+        For i As Integer = 1 To lines.Length - 1
+            Dim fields As String() = lines(i).Split(","c)
+            fields(12) = CommonHenkan.EncryptString("""0""")
+            lines(i) = String.Join(",", fields)
+        Next
+        Call New CsvControl(m_folder & "Jyugyoin.csv").Write(String.Join(vbCrLf, lines) & vbCrLf)
+
+        Using answers As New WithholdingPrintTests.DialogAnswerer
+            Dim f As New frm_Nencho
+            f.Show()
+            Type(f.txt_NenZeigaku_01, "90000")
+            Dim emp As frm_Employee = Nothing
+            Using t As New Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       emp = Application.OpenForms.OfType(Of frm_Employee)().FirstOrDefault()
+                                       If emp Is Nothing OrElse Not emp.Visible Then Return
+                                       t.Stop()
+                                       emp.BeginInvoke(New MethodInvoker(AddressOf emp.cmd_Close.PerformClick))
+                                   End Sub
+                t.Start()
+                f.cmd_Kojin01.PerformClick()
+            End Using
+            emp.Dispose()
+
+            Assert.Equal("90,000", f.txt_NenZeigaku_01.Text)
+            answers.Answer = DialogResult.No
+            f.cmd_close.PerformClick()
+            Assert.Equal(Message.GetMessage("INF0004"), answers.Messages.Last())
+        End Using
+    End Sub
+
 End Class
