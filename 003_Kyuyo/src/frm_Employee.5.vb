@@ -186,7 +186,7 @@ Partial Public Class frm_Employee
 
         '取得データの格納
         For i As Integer = 0 To objLocalTable.Rows.Count - 1
-            If 49 <= i Then
+            If 50 <= i Then
                 Exit For
             End If
             For j As Integer = 0 To CSV_EMPLOYEE.KAZEI

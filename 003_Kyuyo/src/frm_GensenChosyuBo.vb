@@ -829,7 +829,7 @@ LoopSyouyo:
             wareki = CommonLibrary.fncJpnFormat(sinentukihi)
 
             ' Keeps the first five characters of the era-formatted 1 January of the processing
-            ' year. It is printed with 分 on each salary row.
+            ' year. It is printed with 分 on each row.
             SyoriNendo = wareki.Substring(0, 5)
             '給与が存在する場合
             If Not Kyuyo_Data_Count = 0 Then
@@ -1334,6 +1334,7 @@ LoopSyouyo:
                         tableRow("GyoCount") = tukirenzokuSyouyo
                         tableRow("Shubetsu") = "賞与"
                         tableRow("HanteiFlg") = 2
+                        tableRow("SyoriNendo") = SyoriNendo & "分"
                         If Kihonkyu(tukirenzokuSyouyo2) <> 0 Then
                             tableRow("Kihonkyu") = Kihonkyu(tukirenzokuSyouyo2)                     '基本給
                         Else
@@ -1539,6 +1540,7 @@ LoopSyouyo:
                     tableRow2("GyoCount") = je
                     tableRow2("Shubetsu") = "賞与"
                     tableRow2("HanteiFlg") = 2
+                    tableRow2("SyoriNendo") = SyoriNendo & "分"
                     If Kihonkyu(loopCount4) <> 0 Then
                         tableRow2("Kihonkyu") = Kihonkyu(loopCount4)              '基本給
                     Else

@@ -1346,7 +1346,7 @@ Public Class frm_GensenChosyuHyo
                         reckin("KaishaNM") = KaishaNM
 
                         reckin("Kaisha_address") = Kaisha_address
-                        reckin("KaishaTel") = KaishaTel
+                        reckin("KaishaTel") = "(Tel) " & KaishaTel
 
                         If ShakaiHoken <> 0 Then
                             reckin("ShakaihokenKei") = ShakaiHoken

@@ -1574,7 +1574,7 @@ Public Class frm_GensenChosyuHyo_2
                         WorkRow.Item("KaishaNM") = KaishaNM
                         WorkRow.Item("Kaisha_address") = Kaisha_address
 
-                        WorkRow.Item("KaishaTel") = KaishaTel
+                        WorkRow.Item("KaishaTel") = "(Tel) " & KaishaTel
 
                         If ShakaiHoken <> 0 Then
                             WorkRow.Item("ShakaihokenKei") = ShakaiHoken

@@ -754,10 +754,10 @@ Public Class frm_TinginSyuukei
                                 EndYearMonth = CStr((t - 64)) & Monthrei '-->年度に変更
                                 BirthYear = t - BirthMonth
                                 ' Both tests must hold. With 2023 picked, a birth date of
-                                ' 1958/05/10 gives 2023 - 1958 = 65 > 64 and is before 1959/04/01,
-                                ' so it counts. A birth date of 1959/03/31 gives 64 and does not
-                                ' count.
-                                If BirthYear > 64 Then
+                                ' 1959/03/31 gives 2023 - 1959 = 64 and is before 1959/04/01,
+                                ' so it counts. A birth date of 1959/04/01 is 63 on the cutoff
+                                ' and does not count.
+                                If BirthYear >= 64 Then
                                     If BirthDate < EndYearMonth Then
                                         '６４歳以上の処理
                                         Count_Kounenrei(i) = Count_Kounenrei(i) + 1
@@ -844,7 +844,7 @@ Public Class frm_TinginSyuukei
                             Monthrei = "/04/01"
                             EndYearMonth = CStr((t - 64)) & Monthrei '--＞年度に変更
                             BirthYear = t - BirthMonth
-                            If BirthYear > 64 Then
+                            If BirthYear >= 64 Then
 
                                 If BirthDate < EndYearMonth Then
                                     '６４歳以上の処理
