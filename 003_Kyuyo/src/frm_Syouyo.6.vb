@@ -424,14 +424,20 @@ Partial Public Class frm_Syouyo
                     Try
                         ' Row 0, column 44 holds year and month: characters 0–3 are the year, 4–5
                         ' the month. A shorter value or Nothing throws, and all three date boxes
-                        ' are blanked.
+                        ' are blanked and the month is free again. The restored month's file
+                        ' and period are set as the month entry sets them.
                         txt_Year.Text = m_strData(0, 44).Substring(0, 4)
                         txt_Month.Text = m_strData(0, 44).Substring(4, 2)
+                        m_strSyouyoFile = Library.CommonLibrary.GetCSVFileName(CSV_KIND.SYOUYO, CInt(Me.txt_Year.Text), CInt(Me.txt_Month.Text))
+                        m_inputDate = txt_Year.Text & txt_Month.Text
+                        m_blnDateValid = True
 
                     Catch ex As Exception
                         txt_Year.Text = String.Empty
                         txt_Month.Text = String.Empty
                         txtWareki.Text = String.Empty
+                        m_inputDate = ""
+                        m_blnDateValid = False
                     End Try
 
                     '// 画面情報を入力前の状態にして終了
