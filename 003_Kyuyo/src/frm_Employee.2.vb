@@ -359,9 +359,9 @@ Partial Public Class frm_Employee
 
                 '初期化チェック
         If fncInitCheck() = True Then
-            ' When the check returns True, the form is disposed inside Load, and neither the CSV
+            ' When the check returns True, the form closes inside Load, and neither the CSV
             ' read nor subInitialize runs.
-            Me.Dispose()
+            Me.Close()
             Return
         End If
 

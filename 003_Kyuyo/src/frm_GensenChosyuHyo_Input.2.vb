@@ -165,8 +165,8 @@ Partial Public Class frm_GensenChosyuHyo_Input
 
         If IsInitError() Then
             m_blnCriticalError = True
-            ' Return is needed so the remaining load steps do not run on a disposed form.
-            Me.Dispose()
+            ' Return is needed so the remaining load steps do not run on a closed form.
+            Me.Close()
             Return
         End If
 
@@ -174,7 +174,7 @@ Partial Public Class frm_GensenChosyuHyo_Input
         If ReadCompanyCSV() = False Then
             showMessage("ERR0018", Me.Text)
             m_blnCriticalError = True
-            Me.Dispose()
+            Me.Close()
             Return
         End If
 
@@ -182,14 +182,14 @@ Partial Public Class frm_GensenChosyuHyo_Input
         If ReadEmployeeCSV() = False Then
             showMessage("ERR0016", Me.Text)
             m_blnCriticalError = True
-            Me.Dispose()
+            Me.Close()
             Return
         End If
 
         If ShowCompany() = False Then
             showMessage("ERR0018", Me.Text)
             m_blnCriticalError = True
-            Me.Dispose()
+            Me.Close()
             Return
         End If
 
@@ -209,7 +209,7 @@ Partial Public Class frm_GensenChosyuHyo_Input
     'フォームクロージング
     '************************************************************
     Private Sub eveClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
-        ' Dispose during load raises FormClosing. This flag skips the save and confirm prompts for
+        ' Close during load raises FormClosing. This flag skips the save and confirm prompts for
         ' that close only, and is reset so later closes prompt again.
         If m_blnCriticalError Then
             m_blnCriticalError = False

@@ -261,9 +261,9 @@ Partial Public Class frm_Nencho
 
         '初期チェック
         If fncInitCheck() = True Then
-            ' The form is disposed from Load and Exit Sub stops all further loading; fncInitCheck
+            ' The form closes from Load and Exit Sub stops all further loading; fncInitCheck
             ' has already set ERR and shown the message.
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
 
@@ -275,7 +275,7 @@ Partial Public Class frm_Nencho
         'メイン画面の初期化
         Call subScreenClear()
         'データ読込
-        Call subInitReadData()
+        If Not subInitReadData() Then Exit Sub
         'データの表示
         Call subShowCSVData()
 

@@ -473,7 +473,7 @@ Partial Public Class frm_Nencho
     '/* [関数名]subInitReadData                                      */
     '/* [機能] 初期データ読込処理                                            */
     '/*+----------------------------------------------------------------------*/
-    Private Sub subInitReadData()
+    Private Function subInitReadData() As Boolean
 
         'バッファクリア
         subBufClear()
@@ -485,15 +485,15 @@ Partial Public Class frm_Nencho
 
             m_inputStatus = INPUT_STATUS.ERR
             showMessage("ERR0018", Me.Text)
-            Me.Dispose()
-            Exit Sub
+            Me.Close()
+            Return False
         End If
 
 
         subReadCSVData(False)
+        Return True
 
-
-    End Sub
+    End Function
 
     '/*+----------------------------------------------------------------------*/
     '/* [関数名]fncReadCSVCompany                                          */

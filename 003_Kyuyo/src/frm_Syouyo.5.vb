@@ -289,14 +289,17 @@ Partial Public Class frm_Syouyo
 #Region "Handles"
 
     ''' <summary>
-    ''' If fncInitCheck fails, the form is disposed and none of the setup below runs. m_inputStatus
+    ''' If fncInitCheck fails, the form closes and none of the setup below runs. m_inputStatus
     ''' stays ERR.
     ''' </summary>
     Private Sub eveFrmLoad(ByVal sender As Object, ByVal e As System.EventArgs)
         m_blnDateValid = False
+        ' The combos get their default first: a close validates every box, and a combo row
+        ' without its kind throws there.
+        Call subInitKojinCombo()
         'ビジネスロジックの初期化
         If fncInitCheck() Then
-            Me.Dispose()
+            Me.Close()
             Return
         End If
         m_inputStatus = INPUT_STATUS.INPUT
@@ -311,13 +314,13 @@ Partial Public Class frm_Syouyo
         ReDim m_strData(50, 46)
 
         Call subInitDeleteFlg()
-        Call subInitKojinCombo()
         Call subSwitchGridMask()
         Call subScreenClear()
         Dim intTopRowNo As Integer
 
         intTopRowNo = Me.hsb_input.Value
         Call subInitReadData()
+        If m_inputStatus = INPUT_STATUS.ERR Then Return
 
 
         ' The Japanese-era year is shown only when a year has been filled in.

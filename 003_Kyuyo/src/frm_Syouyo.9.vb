@@ -420,7 +420,7 @@ Partial Public Class frm_Syouyo
         If Not fncReadZeigakuData() Then
             ' The form closes when the calculators cannot be built, because no deduction can be
             ' computed without them.
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
 
@@ -764,6 +764,8 @@ Partial Public Class frm_Syouyo
     '-------------------------------------------------------------
     Private Function subReadPrintData(ByRef strPrint(,) As String) As Boolean
         Dim objReadFile As New Library.CsvControl(m_strDataDirectory & m_strSyouyoFile)
+        ' A month with no saved file gives no rows.
+        If Not My.Computer.FileSystem.FileExists(m_strDataDirectory & m_strSyouyoFile) Then Return False
         objReadFile.Read(strPrint, 2, 50)
     End Function
     '-------------------------------------------------------------
