@@ -209,6 +209,43 @@ Public Class BonusTests
         Assert.Contains("鈴木花子", shown(1))
     End Sub
 
+    ''' <summary>台帳, 振込一覧 and 明細 of a month with no saved file: ERR0012 each, nothing printed.</summary>
+    <Fact>
+    Public Sub Prints_OfUnsavedMonth_SayThereIsNoData()
+        OpenForm()
+        PressEnter("txt_Month", "12")
+        Dim shown As List(Of String) = Answering(Sub() Cmd("cmd_Daicho").PerformClick(), "OK")
+        shown.AddRange(Answering(Sub() Cmd("cmd_Furikomi").PerformClick(), "OK"))
+        shown.AddRange(Answering(Sub() Cmd("cmd_Meisai").PerformClick(), "OK"))
+        Assert.Equal(Enumerable.Repeat(Message.GetMessage("ERR0012"), 3), shown)
+        Assert.Empty(Directory.GetFiles(m_PrintDir))
+    End Sub
+
+    ''' <summary>
+    ''' 照会 and back to 入力: the month typed before comes back and is the one saved and printed; with
+    ''' no month typed before, the month is free to type.
+    ''' </summary>
+    <Fact>
+    Public Sub BackFromInquiry_RestoredMonthIsSavedAndPrinted()
+        WriteSyouyo(6, "20240610", {"0001", "400000", "400000", "19960", "36600", "2400", "30000", "88960", "311040", "山田太郎"})
+        OpenForm()
+        For Each before As String In {"", "12"}
+            If before <> "" Then PressEnter("txt_Month", before)
+            Cmd("cmd_inq").PerformClick()
+            PressEnter("txt_Year", "2024")
+            PressEnter("txt_Month", "06")
+            Cmd("cmd_inq").PerformClick()
+            Assert.Equal({before, CStr(before <> "")}, {Box("txt_Month").Text, CStr(Box("txt_Month").ReadOnly)})
+        Next
+        PressEnter("txt_Date", "20241210")
+        Leave("txt_Sikyu01_01", "500000")
+
+        Assert.Equal({Message.GetMessage("INF0002")}, Answering(Sub() Cmd("cmd_Save").PerformClick(), "OK").ToArray())
+        Assert.Equal({"20241210", "0001", "500000", "391480"}, Row(ReadSyouyo(12), 0, 1, 2, 3, 19))
+        Answering(Sub() Cmd("cmd_Furikomi").PerformClick(), "印刷")
+        Assert.Contains("12" & vbTab & "2024年12月10日" & vbTab & "テスト商事株式会社", File.ReadAllText(Path.Combine(m_PrintDir, "rep_Furikomi.txt")))
+    End Sub
+
     ''' <summary>Job 7: a month before 処理年月 (ERR0030), a month that is not a number (ERR0001); an amount that is not a number counts as nothing.</summary>
     <Fact>
     Public Sub Mistakes_MonthBeforeProcessingMonth_NonNumericEntries()

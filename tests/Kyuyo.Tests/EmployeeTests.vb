@@ -203,6 +203,25 @@ Public Class EmployeeTests
         Assert.Equal(New String() {"0001 山田太郎", "0002 佐藤花子"}, GridRows(OpenForm()))
     End Sub
 
+    ''' <summary>With the 50 employees the master holds, an edit of the first and 書込 keeps all 50 (the 50th too).</summary>
+    <Fact>
+    Public Sub FiftyEmployees_EditAndSave_KeepsAllFifty()
+        Dim fifty As String()() = Enumerable.Range(1, 50).Select(Function(n) Yamada.Select(Function(v, i) If(i = 0, n.ToString("0000"), v)).ToArray()).ToArray()
+        WriteEmployees(fifty)
+        Dim f As frm_Employee = OpenForm()
+        Assert.Equal(50, GridRows(f).Length)
+        Type(f, f.txt_No, "1")
+        f.txt_Yaku.Text = "部長"
+        f.cmd_Fix.PerformClick()
+        m_answers.Enqueue(DialogResult.OK)
+        f.cmd_Write.PerformClick()
+
+        Dim rows As List(Of String()) = ReadEmployees()
+        Assert.Equal(50, rows.Count)
+        Assert.Equal("部長", rows(0)(4))
+        Assert.Equal(fifty(49), rows(49))
+    End Sub
+
     ''' <summary>Job 3: 削除, the number, 確定 (INF0001), 書込: the employee is gone from the file and from the reopened grid.</summary>
     <Fact>
     Public Sub DeleteEmployee_GoneAfterSave()

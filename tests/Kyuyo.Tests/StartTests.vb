@@ -168,6 +168,32 @@ Public Class StartTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' With no company chosen, each form refused at opening shows ERR0011 and closes itself: the menu's
+    ''' ShowDialog returns, nothing is thrown, and the next button still opens its form (its Load runs).
+    ''' </summary>
+    <Fact>
+    Public Sub Menu_FormRefusedAtOpening_ReturnsToTheMenu()
+        Common.strCompanyCode = ""
+        Dim m As New frm_Menu
+        m.Show()
+        Try
+            Using answer As New Answerer(Sub(x) Return)
+                For Each b As Button In {m.cmd_Employee, m.cmd_Syouyo, m.cmd_Nencho, m.cmd_GensenChosyuHyo_Input}
+                    b.PerformClick()
+                Next
+                Assert.Equal(Enumerable.Repeat(Msg("ERR0011"), 4), answer.Seen.Where(Function(s) s.StartsWith("MSG:")))
+            End Using
+        Finally
+            m.Close()
+            ' the dialogs are only hidden: the next test gets new ones
+            Global.Kyuyo.My.MyProject.Forms.frm_Employee = Nothing
+            Global.Kyuyo.My.MyProject.Forms.frm_Syouyo = Nothing
+            Global.Kyuyo.My.MyProject.Forms.frm_Nencho = Nothing
+            Global.Kyuyo.My.MyProject.Forms.frm_GensenChosyuHyo_Input = Nothing
+        End Try
+    End Sub
+
     ''' <summary>The menu's backup button marks the caller and asks for the password.</summary>
     <Fact>
     Public Sub Menu_Backup_SetsCalledPassAndOpensPassword()

@@ -221,10 +221,11 @@ Public Class SummaryPrintTests
         End Using
         Assert.Equal({"2024年04月給与", "2024年05月給与", "2024年06月給与", "", "2024年06月賞与", "2024年07月賞与", "2024年12月賞与", ""},
                      rows.Select(Function(r) r("SyoriNengetsu")).ToArray())
-        ' 労災: 0001 常用, 0002 臨時, 0003 役員; 雇用: 0001 and 0002 被保険者, 0003 役員; 0002 is 高年齢者.
+        ' 労災: 0001 常用, 0002 臨時, 0003 役員; 雇用: 0001 and 0002 被保険者, 0003 役員; 高年齢者: 0002 (66) and
+        ' 0003 (64 on 1 April).
         Assert.Equal({"1", "320000", "1", "420000", "1", "250000", "3", "990000"},
                      Cells(rows(0), "JyouyoNinzu", "JyouyoKingaku", "YakuinNinzu", "YakuinKingaku", "RinjiNinzu", "RinjiKingaku", "R_TotalNinzu", "R_TotalKingaku"))
-        Assert.Equal({"2", "570000", "1", "420000", "3", "990000", "1", "250000"},
+        Assert.Equal({"2", "570000", "1", "420000", "3", "990000", "2", "670000"},
                      Cells(rows(0), "HihokenNinzu", "HihokenKingaku", "YakuinhokenNinzu", "YakuinhokenKingaku", "K_TotalNinzu", "K_TotalKingaku", "KoureishaNinzu", "KoureishaKingaku"))
         Assert.Equal("1010000", rows(2)("R_TotalKingaku"))
         Assert.Equal({"2", "500000"}, Cells(rows(4), "R_TotalNinzu", "R_TotalKingaku"))
@@ -426,7 +427,7 @@ Public Module SummaryData
     Private ReadOnly Employees As String()() = {
         New String() {"0001", "山田太郎", "0", "19800510", "", "", "", "300000", "0", "0"},
         New String() {"0002", "佐藤花子", "1", "19580615", "みずほ銀行", "新宿支店", "1234567", "240000", "2", "0"},
-        New String() {"0003", "鈴木一郎", "0", "19700101", "三井銀行", "", "", "410000", "1", "1"}}
+        New String() {"0003", "鈴木一郎", "0", "19600210", "三井銀行", "", "", "410000", "1", "1"}}
 
     ''' <summary>Makes the whole data folder (dataPath ends with a separator).</summary>
     Public Sub Make(ByVal dataPath As String, ByVal shippedDataPath As String)
