@@ -244,14 +244,16 @@ Public Class Report
 
             'Reportの設定値作成
             Dim m_rep_KyuyoDaicho As New rep_KyuyoDaicho
-            m_rep_KyuyoDaicho.SetDataSource(dsMeisai)
-            m_rep_KyuyoDaicho.PrintOptions.PrinterName = printer
-            ' This prints one copy, uncollated, and page bounds 0 and 0 mean all pages.
-            m_rep_KyuyoDaicho.PrintToPrinter(1, False, 0, 0)
-
-            'Dispose
-            dsMeisai.Dispose()
-            m_rep_KyuyoDaicho.Dispose()
+            Try
+                m_rep_KyuyoDaicho.SetDataSource(dsMeisai)
+                m_rep_KyuyoDaicho.PrintOptions.PrinterName = printer
+                ' This prints one copy, uncollated, and page bounds 0 and 0 mean all pages.
+                m_rep_KyuyoDaicho.PrintToPrinter(1, False, 0, 0)
+            Finally
+                'Dispose
+                dsMeisai.Dispose()
+                m_rep_KyuyoDaicho.Dispose()
+            End Try
 
             ' This stops as soon as the data is used up, so no blank trailing page is printed.
             ' With an empty data array, only one header-only page prints.
