@@ -11,16 +11,17 @@ Public Class MessageDialog
 
         ' Buttons whose text is empty are hidden. If all three are empty, the dialog can only be
         ' closed from the title bar.
-        Dim mdlg As New frmMsgDialog()
-        mdlg.Title = title
-        mdlg.Message = MsgText
-        mdlg.Button1Text = cmd1Text
-        mdlg.Button2Text = cmd2Text
-        mdlg.Button3Text = cmd3Text
-        mdlg.ShowDialog()
+        Using mdlg As New frmMsgDialog()
+            mdlg.Title = title
+            mdlg.Message = MsgText
+            mdlg.Button1Text = cmd1Text
+            mdlg.Button2Text = cmd2Text
+            mdlg.Button3Text = cmd3Text
+            mdlg.ShowDialog()
 
-        ' Returns CMD1 to CMD3 for a clicked button, otherwise CLOSED.
-        Return mdlg.GetPressButton
+            ' Returns CMD1 to CMD3 for a clicked button, otherwise CLOSED.
+            Return mdlg.GetPressButton
+        End Using
 
 
     End Function
