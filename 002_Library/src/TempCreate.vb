@@ -84,8 +84,8 @@ Public Class TempCreate
         Dim TempFilePass As String = FoldarPass & "TEMP.csv"
         Common.TempFilePass = TempFilePass
 
-        ' Write failures are ignored, so the caller gets no signal that the file is missing or
-        ' stale.
+        ' Write failures are passed on to the caller, so it does not go on with a missing or
+        ' stale file.
         Try
             'テンポラリファイルの削除
             If FileIO.FileSystem.FileExists(TempFilePass) Then
@@ -98,6 +98,7 @@ Public Class TempCreate
             'テンポラリファイルに書き込み
             My.Computer.FileSystem.WriteAllText(TempFilePass, WriteRow, False, System.Text.Encoding.GetEncoding("Shift_JIS"))
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
