@@ -122,17 +122,19 @@ Public Class frm_Backup
 
                 ' The whole data folder is copied into the new dated folder under the chosen path.
                 ' AllDialogs shows progress and asks before overwriting files of an earlier backup
-                ' made the same day. With DoNothing, cancelling raises no exception, so the
-                ' confirmation below still appears.
-                My.Computer.FileSystem.CopyDirectory(Foldar_Pass, Back_FilePath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                ' made the same day. With ThrowException, cancelling raises an exception, so the
+                ' confirmation below is skipped.
+                My.Computer.FileSystem.CopyDirectory(Foldar_Pass, Back_FilePath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.ThrowException)
 
                 'メッセージ表示
                 Call Message.showMessage("INF0010", Me.Text)
                 Close_flg = 1
                 Me.Close()
 
-            Catch ex As Exception
+            Catch ex As OperationCanceledException
 
+            Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
 
         End If
