@@ -53,6 +53,7 @@ Partial Public Class frm_Company
             Exit Sub
         End If
 
+        Dim TempFileReader As Microsoft.VisualBasic.FileIO.TextFieldParser = Nothing
         Try
 
             ''--------------------------
@@ -62,7 +63,7 @@ Partial Public Class frm_Company
             ' //テンポラリフォルダ生成 & csvデータ複写
 
             '一時保管フォルダよりデータ読み込み
-            Dim TempFileReader = New Microsoft.VisualBasic.FileIO.TextFieldParser(TempFilePass, System.Text.Encoding.GetEncoding("Shift_JIS"))
+            TempFileReader = New Microsoft.VisualBasic.FileIO.TextFieldParser(TempFilePass, System.Text.Encoding.GetEncoding("Shift_JIS"))
 
             ' strBuf has 40 slots, one more than the 39 grid columns, 0 to 38, filled below.
             ReDim strBuf(39)
@@ -207,6 +208,7 @@ Partial Public Class frm_Company
             ' This runs on every exit from the Try, including the Catch path, so the temporary
             ' copy is removed even when the load fails. The early Exit Sub before the Try returns
             ' before any copy is made.
+            If TempFileReader IsNot Nothing Then TempFileReader.Close()
             Library.TempCreate.TempDelete()
 
         End Try
