@@ -708,7 +708,7 @@ Partial Public Class frm_Company
     Private Sub eveDgv_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         ' Rows whose first cell is blank, or only spaces, are ignored.
-        If Not RTrim(dgv_Data.CurrentRow.Cells(0).Value) = "" Then
+        If dgv_Data.CurrentRow IsNot Nothing AndAlso Not RTrim(dgv_Data.CurrentRow.Cells(0).Value) = "" Then
 
             ' A row is loaded only in delete or update mode, and in both the input is masked after
             ' the load. In any other state only the code box gets focus.
