@@ -422,6 +422,8 @@ Partial Public Class frm_Company
         txt_abbrev.Enabled = False
     End Sub
 
+    Private m_dgvFont As Font
+
     Private Sub p_dgvInit()
 
         '// ***************************************************************************************
@@ -441,7 +443,8 @@ Partial Public Class frm_Company
         ' runs again.
         dgv_Data.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
 
-        dgv_Data.DefaultCellStyle.Font = New Font("ＭＳ ゴシック", 12)
+        If m_dgvFont Is Nothing Then m_dgvFont = New Font("ＭＳ ゴシック", 12)
+        dgv_Data.DefaultCellStyle.Font = m_dgvFont
 
     End Sub
 
