@@ -497,6 +497,9 @@ Partial Public Class frm_Employee
             Case dgv_Data.Name
                 ' The first cell holds the employee number. The row is treated as a confirmed key
                 ' without going through fncIsValidKey.
+                If dgv_Data.CurrentRow Is Nothing OrElse dgv_Data.CurrentRow.IsNewRow OrElse dgv_Data.CurrentRow.Cells(0).Value Is Nothing Then
+                    Return
+                End If
                 subShowData(dgv_Data.CurrentRow.Cells(0).Value.ToString)
                 m_blnValidKey = True
                 subSetMask()
