@@ -202,7 +202,9 @@ Public Class frm_GensenChosyuBo
             Jigyosho_Table = fc_GetJigyosho()
         Catch ex As Exception
             Message.showMessage("ERR0018", Me.Text)
+            OldbConnection.Dispose()
             Me.Close()
+            Exit Sub
         End Try
 
         '給与用コネクション作成
@@ -532,6 +534,7 @@ Public Class frm_GensenChosyuBo
                             ' Cancelling returns False before any printing, and the Finally block
                             ' still closes the dialog.
                             If .Canceled = True Then
+                                p_Hensu_Shokika()
                                 Return False
                             End If
                         End If
@@ -595,6 +598,7 @@ Public Class frm_GensenChosyuBo
         KyuyoTukiDate = CDate(txtSyoriNendo.Text & "/01")    '給与データ初期日付セット
         ReDim Kyuyo_table(11)                               '処理年数のテーブル初期化
         Dim i As Integer = 1
+        OldbConnection.Dispose()
         Call p_Connection_Kyuyo()                           '給与データコネクション作成
         LoopCount1 = 1
         'データセットの中，給与データファイルのみを取得
@@ -661,8 +665,9 @@ Public Class frm_GensenChosyuBo
 
                 Catch ex As Exception
                     ' A failed read is reported and that month is passed over. The count is not
-                    ' raised for it.
+                    ' raised for it, and its slot goes to the next month.
                     Message.showMessage("ERR0017", Me.Text)
+                    LoopCount1 = LoopCount1 - 1
                 Finally
                     ' TEMP.csv is removed in Finally whether or not the read succeeded, before the
                     ' next month's file is copied in.
@@ -755,6 +760,7 @@ LoopKyuyo:
 
                 Catch ex As Exception
                     Message.showMessage("ERR0020", Me.Text)
+                    q = q - 1
                 Finally
                     TempCreate.TempDelete()
                 End Try
@@ -1657,6 +1663,7 @@ LoopSyouyo:
         myPrint.SetDataSource(Work_Table)
         ' One copy, not collated. A start page and end page of 0 print all pages.
         myPrint.PrintToPrinter(1, False, 0, 0)
+        myPrint.Dispose()
         ' Cleared and reset as after a preview, so the next run builds a new table.
         Work_Table.Clear()
         Work_Table = Nothing
