@@ -215,11 +215,14 @@ Partial Public Class frm_GensenChosyuHyo_Input
             m_blnCriticalError = False
             Return
         End If
-        ' Yes saves and closes, No closes without saving, and Cancel keeps the form open.
+        ' Yes saves and closes, and keeps the form open if the check or the save fails. No closes
+        ' without saving, and Cancel keeps the form open.
         If m_blnTxtChanged Then
             Select Case showMessage("INF0004", Me.Text)
                 Case Windows.Forms.DialogResult.Yes
-                    WriteGensenCSV()
+                    If IsError() OrElse Not WriteGensenCSV() Then
+                        e.Cancel = True
+                    End If
                 Case Windows.Forms.DialogResult.No
                 Case Windows.Forms.DialogResult.Cancel
                     e.Cancel = True

@@ -260,6 +260,15 @@ Public Class WithholdingInputTests
         Assert.Equal(New String() {Msg("INF0002"), Msg("ERR0001")}, m_shown.ToArray())
         Assert.False(File.Exists(m_comDir & "G_2024.csv"))
 
+        ' Closing and answering Yes to saving checks the same way: the message, no file, the form stays.
+        m_shown.Clear()
+        m_answers.Enqueue(DialogResult.Yes)
+        m_answers.Enqueue(DialogResult.OK)
+        m_form.Close()
+        Assert.Equal(New String() {Msg("INF0004"), Msg("ERR0001")}, m_shown.ToArray())
+        Assert.False(File.Exists(m_comDir & "G_2024.csv"))
+        Assert.True(m_form.Visible)
+
         ' 前職: a wrong amount is reported and the dialog stays open with the input; then corrected.
         m_shown.Clear()
         Dim stillOpen As Boolean = False
