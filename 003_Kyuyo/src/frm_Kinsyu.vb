@@ -213,8 +213,8 @@ Public Class frm_Kinsyu
             If m_csvKind = CSV_KIND.SYOUYO Then
                 Select Case DirectCast(sender, System.Windows.Forms.Control).Name
 
-                    ' This, together with load, is the only place txtWareki is refreshed. The
-                    ' printed wareki is whatever was last shown here.
+                    ' Load, this and the print refresh txtWareki, so the printed wareki is the
+                    ' typed year's.
                     Case txt_Year.Name : If txt_Year.Text <> "" Then txtWareki.Text = Library.CommonLibrary.fncJpnFormat_Display(txt_Year.Text)
                         txt_Month.Focus()
                     Case txt_Month.Name : cmd_Print.Focus()
@@ -593,6 +593,7 @@ Public Class frm_Kinsyu
             ' 処理年月をセット
             If fncCheckYear() Then Return False
             If fncCheckMonth() Then Return False
+            txtWareki.Text = Library.CommonLibrary.fncJpnFormat_Display(txt_Year.Text)
 
         End If
 

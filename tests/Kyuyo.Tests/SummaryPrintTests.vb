@@ -87,6 +87,7 @@ Public Class SummaryPrintTests
             Dim rows = ParseReport(dlg.Previews(0))
             Assert.Equal({"409750", "490700"}, rows.Select(Function(r) r("TotalPayment")).ToArray())
             Assert.Equal("2024年7月度　賞与", rows(0)("ProcDate"))
+            Assert.Equal("令和06年", rows(0)("Wareki"))            ' the typed year, with no Enter pressed
             Assert.Equal("07", Box(frm, "txt_Month").Text)
         End Using
     End Sub
