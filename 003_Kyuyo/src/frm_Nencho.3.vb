@@ -706,11 +706,11 @@ Partial Public Class frm_Nencho
             Next
 
         Catch ex As Exception
-
+            Throw
         End Try
 
-        ' This runs even if the loop above threw. The empty Catch ends that pass with the rows
-        ' stored so far, and the second pass continues from p_intBufEmp.
+        ' This runs only when the loop above completed; an exception there is passed on to the
+        ' caller. The second pass continues from p_intBufEmp.
         Call subNotExistDataAdd(p_intBufEmp)
 
     End Sub
@@ -762,7 +762,7 @@ Partial Public Class frm_Nencho
             Next p_intBufEmp
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
