@@ -114,11 +114,15 @@ Public Class frm_Passward
                         showMessage("ERR0023", Me.Text)
                         txtpassward.Focus()
                         txtpassward.SelectAll()
+                        Exit Sub
                     End If
                 End If
 
 
             Next
+            showMessage("ERR0023", Me.Text)
+            txtpassward.Focus()
+            txtpassward.SelectAll()
 
         End If
 
@@ -192,9 +196,10 @@ Public Class frm_Passward
             Return Jigyosho_table
 
         Catch ex As Exception
-            Return Nothing
+            Return New DataTable
 
         Finally
+            OldbConnection.Dispose()
             Library.TempCreate.TempDelete()
         End Try
 
