@@ -153,44 +153,47 @@ Public Class frm_SelectCompany
         Dim ExpressionParser As New FileIO.TextFieldParser(Foldar_Pass & FileName, System.Text.Encoding.GetEncoding("Shift_JIS"))
         Dim currentRow As String()
         Dim strDGVRow As String()
+        Try
 
-        ' フィールドが固定長？それとも区切り文字付きか
-        ExpressionParser.TextFieldType = FileIO.FieldType.Delimited
-        ' 区切り文字にカンマを設定
-        ExpressionParser.SetDelimiters(",")
-        ' GridView Clear
-        dgv_Company.Rows.Clear()
+            ' フィールドが固定長？それとも区切り文字付きか
+            ExpressionParser.TextFieldType = FileIO.FieldType.Delimited
+            ' 区切り文字にカンマを設定
+            ExpressionParser.SetDelimiters(",")
+            ' GridView Clear
+            dgv_Company.Rows.Clear()
 
-        ' 1行目は読飛ばし(カラム名が書かれた行)
-        ExpressionParser.ReadFields()
-        ' 最終行まで
-        While Not ExpressionParser.EndOfData
-            ' 1行読込
-            currentRow = ExpressionParser.ReadFields()
+            ' 1行目は読飛ばし(カラム名が書かれた行)
+            ExpressionParser.ReadFields()
+            ' 最終行まで
+            While Not ExpressionParser.EndOfData
+                ' 1行読込
+                currentRow = ExpressionParser.ReadFields()
 
-            ' 念のため、領域を確保し直す
-            ReDim strDGVRow(DGV_COLUMN.MAX_ELEMENT)
+                ' 念のため、領域を確保し直す
+                ReDim strDGVRow(DGV_COLUMN.MAX_ELEMENT)
 
-            '----- Gridに出力する文字を編集する
+                '----- Gridに出力する文字を編集する
 
-            strDGVRow(DGV_COLUMN.CODE) = Library.CommonHenkan.DecryptString(currentRow(0))
-            ' Quotes are stripped after decryption, so quotes inside the decrypted text are
-            ' removed as well.
-            strDGVRow(DGV_COLUMN.CODE) = strDGVRow(DGV_COLUMN.CODE).Replace("""", "")
+                strDGVRow(DGV_COLUMN.CODE) = Library.CommonHenkan.DecryptString(currentRow(0))
+                ' Quotes are stripped after decryption, so quotes inside the decrypted text are
+                ' removed as well.
+                strDGVRow(DGV_COLUMN.CODE) = strDGVRow(DGV_COLUMN.CODE).Replace("""", "")
 
-            ' CSV field 0 holds the code, field 5 the name and field 6 the abbreviation. A data
-            ' row with fewer than seven fields throws here.
-            strDGVRow(DGV_COLUMN.NAME) = Library.CommonHenkan.DecryptString(currentRow(5))
-            strDGVRow(DGV_COLUMN.NAME) = strDGVRow(DGV_COLUMN.NAME).Replace("""", "")
+                ' CSV field 0 holds the code, field 5 the name and field 6 the abbreviation. A data
+                ' row with fewer than seven fields throws here.
+                strDGVRow(DGV_COLUMN.NAME) = Library.CommonHenkan.DecryptString(currentRow(5))
+                strDGVRow(DGV_COLUMN.NAME) = strDGVRow(DGV_COLUMN.NAME).Replace("""", "")
 
-            strDGVRow(DGV_COLUMN.ABBREV) = Library.CommonHenkan.DecryptString(currentRow(6))
-            strDGVRow(DGV_COLUMN.ABBREV) = strDGVRow(DGV_COLUMN.ABBREV).Replace("""", "")
-            '-- Gridに編集文字を出力
-            Me.dgv_Company.Rows.Add(strDGVRow)
+                strDGVRow(DGV_COLUMN.ABBREV) = Library.CommonHenkan.DecryptString(currentRow(6))
+                strDGVRow(DGV_COLUMN.ABBREV) = strDGVRow(DGV_COLUMN.ABBREV).Replace("""", "")
+                '-- Gridに編集文字を出力
+                Me.dgv_Company.Rows.Add(strDGVRow)
 
-        End While
-        ExpressionParser.Dispose()
-        ExpressionParser.Close()
+            End While
+        Finally
+            ExpressionParser.Dispose()
+            ExpressionParser.Close()
+        End Try
 
     End Sub
 
