@@ -602,7 +602,7 @@ Partial Public Class frm_Syouyo
             End If
 
             '   入力可能な次の列へフォーカスを移す
-            If m_ControlArray_Focus(p_intEmp_Cnt, p_intCnt + 1).Enabled And Not m_ControlArray_Focus(p_intEmp_Cnt, p_intCnt + 1).ReadOnly Then
+            If p_intCnt < p_intColMax AndAlso m_ControlArray_Focus(p_intEmp_Cnt, p_intCnt + 1).Enabled AndAlso Not m_ControlArray_Focus(p_intEmp_Cnt, p_intCnt + 1).ReadOnly Then
                 m_ControlArray_Focus(p_intEmp_Cnt, p_intCnt + 1).Focus()
                 m_ControlArray_Focus(p_intEmp_Cnt, p_intCnt + 1).SelectAll()
                 Exit Sub
