@@ -14,8 +14,8 @@ Partial Public Class frm_Syouyo
     ''' <param name="p_intEmp_Cnt">グリッド内のループの順番</param>
     ''' <remarks></remarks>
     Private Sub subDataMask(ByVal p_intEmp_Cnt As Integer)
-        ' For a record marked for deletion, neither branch below assigns these two, so p_blnEnable
-        ' stays False and p_colColor stays Color.Empty: the data cells lock while the delete box,
+        ' For a record marked for deletion, p_blnEnable is set False and p_colColor is set to
+        ' Control: the data cells lock while the delete box,
         ' button and combo stay enabled.
         Dim p_blnEnable As Boolean
         Dim p_colColor As System.Drawing.Color
@@ -35,6 +35,9 @@ Partial Public Class frm_Syouyo
             If m_blnDeleteFlg(CInt(hsb_input.Value) + p_intEmp_Cnt) = False Then
                 p_blnEnable = True
                 p_colColor = SystemColors.Window
+            Else
+                p_blnEnable = False
+                p_colColor = SystemColors.Control
             End If
         Else
             m_ChkDeleteGrid(p_intEmp_Cnt).Enabled = False       '・削除チェックボックス
