@@ -86,12 +86,12 @@ Partial Public Class frm_Syouyo
                 ' cleared and only employee data is loaded.
                 If My.Computer.FileSystem.FileExists(m_strDataDirectory & m_strSyouyoFile) Then
                     'データの読み込み
-                    Call fncReadCSVData(m_strDataDirectory & m_strSyouyoFile, False)
+                    If Not fncReadCSVData(m_strDataDirectory & m_strSyouyoFile, False) Then Exit Sub
                 Else
                     '空データの設定
                     Call subBufClear()
                     'データの読み込み
-                    Call fncReadCSVData(m_strDataDirectory & m_strSyouyoFile, True)
+                    If Not fncReadCSVData(m_strDataDirectory & m_strSyouyoFile, True) Then Exit Sub
                 End If
             Case INPUT_STATUS.INQUIRY
                 ' Inquiry needs an existing month file; without one, ERR0012 is shown and the
@@ -100,6 +100,7 @@ Partial Public Class frm_Syouyo
                     Library.Message.showMessage("ERR0012", Me.Text)
                     txt_Month.Focus()
                     txt_Month.SelectAll()
+                    Exit Sub
                 Else
                     '操作の切り替え
                     Call subSwitchGridMask()
@@ -411,7 +412,12 @@ Partial Public Class frm_Syouyo
     Private Sub subInitReadData()
 
         '会社基本データの読込
-        fncReadCSVCompany()
+        If Not fncReadCSVCompany() Then
+            m_inputStatus = INPUT_STATUS.ERR
+            Library.Message.showMessage("ERR0018", Me.Text)
+            Me.Close()
+            Exit Sub
+        End If
 
         '賞与データのファイル名を取得
         m_strSyouyoFile = Library.CommonLibrary.GetCSVFileName(CSV_KIND.SYOUYO, m_strTitle(36), m_strTitle(37))
@@ -563,9 +569,18 @@ Partial Public Class frm_Syouyo
         Try
             ' Both arrays have 51 rows. Only the first 50, from index 0 to 49, are used below.
             Call csvReadKojinFile.Read(strKojinDat, 2, 50)
+        Catch ex As Exception
+            Library.Message.showMessage("ERR0016", Me.Text)
+            Return False
+        End Try
+        Try
             Call csvReadSyouyoFile.Read(strSyouyoDat, 2, 50)
         Catch ex As Exception
-            fncReadCSVData = False
+            ' 個人データのみ読み込む場合は明細書ファイルが無くてもよい
+            If Not p_blnReadKojinOnly Then
+                Library.Message.showMessage("ERR0012", Me.Text)
+                Return False
+            End If
         End Try
 
         Call subSetData(strSyouyoDat, strKojinDat, p_blnReadKojinOnly)
@@ -613,10 +628,13 @@ Partial Public Class frm_Syouyo
                     m_NotExistCnt += 1
                 End If
             End If
-            Call subSetTekiyou(p_intKojin_index)
         Next
 
         Call subAddNotExistData(m_NewdataIndex, m_NotExistCnt, m_NotExistIndex, strKojin)
+
+        For i As Integer = 0 To 49
+            Call subSetTekiyou(i)
+        Next
 
     End Sub
     '-------------------------------------------------------------
@@ -767,6 +785,7 @@ Partial Public Class frm_Syouyo
         ' A month with no saved file gives no rows.
         If Not My.Computer.FileSystem.FileExists(m_strDataDirectory & m_strSyouyoFile) Then Return False
         objReadFile.Read(strPrint, 2, 50)
+        Return True
     End Function
     '-------------------------------------------------------------
     ' Name       : 半角コロン以降の文字列の抽出
