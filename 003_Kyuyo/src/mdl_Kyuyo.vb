@@ -136,7 +136,7 @@ Module mdl_Kyuyo
                     System.Windows.Forms.Application.Run(New frm_Menu)
                 End If
             Else
-                If Jigyosho_table.Rows.Count > 0 Then
+                If Jigyosho_table IsNot Nothing AndAlso Jigyosho_table.Rows.Count > 0 Then
                     '件数取得、件数の変数にセットする
                     NullHantei = IsDBNull(Jigyosho_table.Rows(0).Item("事業所名")) '//DB NULLは例外が発生するためIs False
                     If NullHantei = False Then
@@ -223,6 +223,7 @@ Module mdl_Kyuyo
         Catch ex As Exception
             Return Nothing
         Finally
+            OldbConnection.Dispose()
             ' TempDelete runs on success and on failure.
             Library.TempCreate.TempDelete()
         End Try
