@@ -553,6 +553,7 @@ Public Class frm_GensenChosyuHyo
         i = 1
 
         ' Each call replaces OldbConnection with a new connection on the company folder.
+        OldbConnection.Dispose()
         p_Connection_Kyuyo()
 
         kyuyo_index = 1
@@ -602,7 +603,7 @@ Public Class frm_GensenChosyuHyo
 
                 Catch ex As Exception
                     Call showMessage("ERR0017", Me.Text)
-
+                    kyuyo_index = kyuyo_index - 1
                 Finally
                     'Temp削除 
                     TempDelete()
@@ -697,6 +698,7 @@ Public Class frm_GensenChosyuHyo
 
                 Catch ex As Exception
                     Call showMessage("ERR0020", Me.Text)
+                    counter1 = counter1 - 1
                 Finally
                     'Temp削除 
                     TempDelete()
@@ -881,6 +883,7 @@ Public Class frm_GensenChosyuHyo
 
             ' Cancel is checked only after every selected employee has been processed.
             If frm.Canceled = True Then
+                Call p_Hensu_Shokika()
                 Return False
             End If
         Catch ex As System.Exception

@@ -147,7 +147,9 @@ Public Class frm_GensenChosyuHyo_2
         Catch ex As Exception
             showMessage("ERR0018", Me.Text)
             '事業所データが取得できなければ画面を閉じる
+            OldbConnection.Dispose()
             Me.Close()
+            Exit Sub
         End Try
         'Kyuyoフォルダ内の就業員txt DataTable紐付け
         '就業員データ取得
@@ -594,6 +596,7 @@ Public Class frm_GensenChosyuHyo_2
 
         ' Reconnects here because fc_GetGensenData disposed the connection after its read. The
         ' same connection serves both month loops.
+        OldbConnection.Dispose()
         Call p_Connection_Kyuyo()
         ' Tries the month files K_<year>_01.csv through K_<year>_12.csv in order and keeps only
         ' the months that hold rows for this employee. t is stepped back by one whenever a month
@@ -655,6 +658,7 @@ Public Class frm_GensenChosyuHyo_2
                 Catch ex As Exception
                     ' A read failure is reported and the loop goes on to the next month.
                     showMessage("ERR0017", Me.Text)
+                    t -= 1
                 Finally
                     ' Removes the temporary copy before the next month's csvRead writes a new one.
                     TempDelete()
@@ -738,6 +742,7 @@ Public Class frm_GensenChosyuHyo_2
                     End If
                 Catch ex As Exception
                     showMessage("ERR0020", Me.Text)
+                    s -= 1
                 Finally
                     TempDelete()
                 End Try
@@ -854,6 +859,7 @@ Public Class frm_GensenChosyuHyo_2
 
                 '中止ボタンが押下されていたら処理を中止する
                 If sb.Canceled = True Then
+                    p_Hensu_Shokika()
                     Return False
                 End If
             Catch ex As Exception
