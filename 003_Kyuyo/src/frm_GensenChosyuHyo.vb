@@ -1580,6 +1580,7 @@ Public Class frm_GensenChosyuHyo
 
         ' Prints one copy, not collated; start and end page 0 mean all pages.
         MikomikinReport.PrintToPrinter(1, False, 0, 0)
+        MikomikinReport.Dispose()
 
         ' Work_Table is rebuilt on the next run, so it is emptied and released here.
         Work_Table.Clear()

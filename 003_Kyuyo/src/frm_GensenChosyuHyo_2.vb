@@ -2279,6 +2279,7 @@ Public Class frm_GensenChosyuHyo_2
         RptDoc.SetDataSource(Work_Table)
         ' Prints one copy, uncollated. A start and end page of 0 prints every page.
         RptDoc.PrintToPrinter(1, False, 0, 0)
+        RptDoc.Dispose()
 
         ' After this Work_Table is Nothing. p_Hensu_Shokika must follow, because it sets UpdateFlg
         ' back to 0. With UpdateFlg still 1, the next fc_CreateWorkTable would call NewRow on

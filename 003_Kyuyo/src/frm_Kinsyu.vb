@@ -295,6 +295,7 @@ Public Class frm_Kinsyu
         Catch ex As Exception
             Message.showMessage("ERR0022", Me.Text)
         Finally
+            rep.Dispose()
             ' The print data is discarded after every print attempt, successful or not.
             m_dtPrintData.Clear()
             m_dtPrintData.Dispose()

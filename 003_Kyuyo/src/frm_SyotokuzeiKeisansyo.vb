@@ -1304,6 +1304,7 @@ Out_List:
         ' In Crystal Reports these arguments are copies, collate, start page and end page. Passing
         ' 0 and 0 prints every page.
         rpt.PrintToPrinter(1, False, 0, 0) '順に部数，ｶﾗｰ印刷，開始ページ番号，終了ページ番号
+        rpt.Dispose()
         'データセットの破棄とテーブルの開放
         Work_Table.Clear()
         Work_Table = Nothing

@@ -1405,6 +1405,7 @@ Public Class frm_TinginSyuukei
         rpt.SetDataSource(Work_Table)
         '-- 帳票印刷処理　印刷
         rpt.PrintToPrinter(1, False, 0, 0)
+        rpt.Dispose()
 
         '=== 後処理
         Work_Table.Clear()

@@ -304,6 +304,7 @@ Public Class frm_santeiKiso
         p_Rep.SetDataSource(m_dtPrintData)
         ' One copy, not collated; start and end page 0 print all pages.
         p_Rep.PrintToPrinter(1, False, 0, 0)
+        p_Rep.Dispose()
 
         m_dtPrintData.Clear()
         m_dtPrintData.Dispose()
