@@ -470,10 +470,10 @@ Partial Public Class frm_Nencho
 
 
     '/*+----------------------------------------------------------------------*/
-    '/* [関数名]subInitReadData                                      */
+    '/* [関数名]fncInitReadData                                      */
     '/* [機能] 初期データ読込処理                                            */
     '/*+----------------------------------------------------------------------*/
-    Private Function subInitReadData() As Boolean
+    Private Function fncInitReadData() As Boolean
 
         'バッファクリア
         subBufClear()

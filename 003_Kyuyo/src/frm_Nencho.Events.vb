@@ -275,7 +275,7 @@ Partial Public Class frm_Nencho
         'メイン画面の初期化
         Call subScreenClear()
         'データ読込
-        If Not subInitReadData() Then Exit Sub
+        If Not fncInitReadData() Then Exit Sub
         'データの表示
         Call subShowCSVData()
 

@@ -780,7 +780,7 @@ Partial Public Class frm_Syouyo
     ' Parameter  : strPrint    印刷用配列
     ' Return     : 成功:True 失敗:False
     '-------------------------------------------------------------
-    Private Function subReadPrintData(ByRef strPrint(,) As String) As Boolean
+    Private Function fncReadPrintData(ByRef strPrint(,) As String) As Boolean
         Dim objReadFile As New Library.CsvControl(m_strDataDirectory & m_strSyouyoFile)
         ' A month with no saved file gives no rows.
         If Not My.Computer.FileSystem.FileExists(m_strDataDirectory & m_strSyouyoFile) Then Return False

@@ -169,7 +169,7 @@ Partial Public Class frm_Syouyo
         Dim dlgResult As DialogResult
         Dim intCsvIndex As Integer = 0
 
-        Call subReadPrintData(strMasterRecord)
+        Call fncReadPrintData(strMasterRecord)
 
         For i = 0 To intRows - 1
 
@@ -475,7 +475,7 @@ Partial Public Class frm_Syouyo
         Dim i As Integer
 
         Dim strMasterRecord(50, 46) As String       'CSV__SYOUYOのレコード数-1(47-1)
-        Call subReadPrintData(strMasterRecord)
+        Call fncReadPrintData(strMasterRecord)
 
         For i = 0 To fncGetDataCount() - 1
 
@@ -572,12 +572,12 @@ Partial Public Class frm_Syouyo
         Kyuyo.Columns.Add("Sikyu_Name1", GetType(String))
 
         ' CSVファイル情報の取得
-        Call subReadPrintData(strMasterRecord)
+        Call fncReadPrintData(strMasterRecord)
 
         ' データ作成
         For i = 0 To fncGetDataCount() - 1
 
-            ' strMasterRecord is local to each builder and filled by its own subReadPrintData
+            ' strMasterRecord is local to each builder and filled by its own fncReadPrintData
             ' call, so this per-row step is repeated in all three reports.
             Call subKillNumericZero(strMasterRecord, i)
             ' 空行ならカウントしない
