@@ -35,7 +35,6 @@ Module mdl_Kyuyo
     Dim TempFilePass As String = Foldar_Pass & "TEMP_1.csv"
 
     Dim JigyoshoCount As Integer = 0
-    Dim test As String
     Dim NullHantei As Boolean
 
     <STAThread()>
@@ -52,8 +51,6 @@ Module mdl_Kyuyo
             If Foldar_Pass = "" Or Company_FileName = "" Or SysInf = "" Then
                 Return
             End If
-
-            test = fullpass.Remove(fullpass.LastIndexOf("\") + 1)
 
             ' SysInf must have at least 10 characters, and positions 0 to 3 and 9 must be
             ' digits. Otherwise Substring or CType throws here, before any form opens.
