@@ -55,15 +55,15 @@ Module mdl_Kyuyo
             ' SysInf must have at least 10 characters, and positions 0 to 3 and 9 must be
             ' digits. Otherwise Substring or CType throws here, before any form opens.
             ' Positions 4 to 8 are not read.
-            Dim SyukeiFG As Integer = CType(SysInf.Substring(0, 1), Integer)
-            Dim linkFG As Integer = CType(SysInf.Substring(1, 1), Integer)
-            Dim NentyoFG As Integer = CType(SysInf.Substring(2, 1), Integer)
-            Dim msgFG As Integer = CType(SysInf.Substring(3, 1), Integer)
+            Dim JigyoshoFG As Integer = CType(SysInf.Substring(0, 1), Integer)
+            Dim NentyoFG As Integer = CType(SysInf.Substring(1, 1), Integer)
+            Dim SyukeiFG As Integer = CType(SysInf.Substring(2, 1), Integer)
+            Dim LinkFG As Integer = CType(SysInf.Substring(3, 1), Integer)
             Dim SampleFG As Integer = CType(SysInf.Substring(9, 1), Integer)
 
-            Library.Common.IntSyukeiOption = NentyoFG
-            Library.Common.IntLinkOption = msgFG
-            Library.Common.IntNentyouOption = linkFG
+            Library.Common.IntSyukeiOption = SyukeiFG
+            Library.Common.IntLinkOption = LinkFG
+            Library.Common.IntNentyouOption = NentyoFG
             Library.Common.IntSampleOption = SampleFG
 
             'フォルダが存在しない場合はフォルダの作成
@@ -102,10 +102,10 @@ Module mdl_Kyuyo
 
             Jigyosho_table = fc_GetJigyosho()
 
-            ' With SyukeiFG = 1, several companies open the selection form, one company opens
+            ' With JigyoshoFG = 1, several companies open the selection form, one company opens
             ' the password form, and none opens the menu. Any other value sends the first row
             ' straight to the password form.
-            If SyukeiFG = 1 Then
+            If JigyoshoFG = 1 Then
                 If JigyoshoCount > 1 Then
                     System.Windows.Forms.Application.EnableVisualStyles()
                     System.Windows.Forms.Application.SetCompatibleTextRenderingDefault(False)
