@@ -52,7 +52,7 @@ Public Class BonusTests
 
 #Region "Jobs"
 
-    ''' <summary>Job 1: amounts for December; premiums, tax and totals computed; 書込 writes S_2024_12.csv; reopening shows it.</summary>
+    ''' <summary>Amounts for December; premiums, tax and totals computed; 書込 writes S_2024_12.csv; reopening shows it.</summary>
     <Fact>
     Public Sub EnterBonus_ComputesDeductions_SavesAndReopens()
         OpenForm()
@@ -87,7 +87,7 @@ Public Class BonusTests
                      Texts("txt_Date", "txt_Sikyu01_01", "txt_Koujyo04_01", "txt_Sikyu01_02", "txt_Sasihiki02"))
     End Sub
 
-    ''' <summary>Job 2: 照会 of an earlier month shows the saved amounts read only; a month without a file gives ERR0012.</summary>
+    ''' <summary>照会 of an earlier month shows the saved amounts read only; a month without a file gives ERR0012.</summary>
     <Fact>
     Public Sub Inquiry_ShowsSavedMonthReadOnly_AndMissingMonthSaysSo()
         WriteSyouyo(6, "20240610", {"0001", "400000", "400000", "19960", "36600", "2400", "30000", "88960", "311040", "山田太郎"})
@@ -108,7 +108,7 @@ Public Class BonusTests
         Assert.False(Cmd("cmd_Daicho").Enabled)
     End Sub
 
-    ''' <summary>Job 3: an employee marked 削除 is left out of the saved month.</summary>
+    ''' <summary>An employee marked 削除 is left out of the saved month.</summary>
     <Fact>
     Public Sub ExcludedEmployee_IsLeftOutOfTheFile()
         OpenForm()
@@ -127,7 +127,7 @@ Public Class BonusTests
     End Sub
 
     ''' <summary>
-    ''' Job 4: 従業員 opens frm_Employee for that employee with the group of the row's combo
+    ''' 従業員 opens frm_Employee for that employee with the group of the row's combo
     ''' (保険適用); a change made there (扶養 2 → 0) shows in the bonus form after it closes.
     ''' </summary>
     <Fact>
@@ -158,7 +158,7 @@ Public Class BonusTests
         Assert.Equal("10,348", Box("txt_Koujyo04_02").Text)
     End Sub
 
-    ''' <summary>Job 5: 賞与台帳出力 → print dialog → Report.subPrintKyuyoDaicho prints the saved month.</summary>
+    ''' <summary>賞与台帳出力 → print dialog → Report.subPrintKyuyoDaicho prints the saved month.</summary>
     <Fact>
     Public Sub Ledger_PrintsTheSavedMonth()
         WriteSavedDecember()
@@ -182,7 +182,7 @@ Public Class BonusTests
         Assert.Contains("当座", second)
     End Sub
 
-    ''' <summary>Job 6: 振込一覧 and 賞与明細: 印刷 prints through the report, プレビュー shows frm_Preview with the data.</summary>
+    ''' <summary>振込一覧 and 賞与明細: 印刷 prints through the report, プレビュー shows frm_Preview with the data.</summary>
     <Fact>
     Public Sub TransferListAndSlips_PrintAndPreview()
         WriteSavedDecember()
@@ -246,7 +246,7 @@ Public Class BonusTests
         Assert.Contains("12" & vbTab & "2024年12月10日" & vbTab & "テスト商事株式会社", File.ReadAllText(Path.Combine(m_PrintDir, "rep_Furikomi.txt")))
     End Sub
 
-    ''' <summary>Job 7: a month before 処理年月 (ERR0030), a month that is not a number (ERR0001); an amount that is not a number counts as nothing.</summary>
+    ''' <summary>A month before 処理年月 (ERR0030), a month that is not a number (ERR0001); an amount that is not a number counts as nothing.</summary>
     <Fact>
     Public Sub Mistakes_MonthBeforeProcessingMonth_NonNumericEntries()
         OpenForm()
@@ -403,7 +403,7 @@ Public Class BonusTests
         WriteFile(SyouyoFile(month), Common.CSV_SYOUYO_HEADER_DATA, lines.ToArray())
     End Sub
 
-    ''' <summary>December as job 1 saves it.</summary>
+    ''' <summary>December as EnterBonus_ComputesDeductions_SavesAndReopens saves it.</summary>
     Private Sub WriteSavedDecember()
         WriteSyouyo(12, "20241210",
                     {"0001", "500000", "500000", "24950", "45750", "3000", "34820", "108520", "391480", "山田太郎"},

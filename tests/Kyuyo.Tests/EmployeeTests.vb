@@ -149,7 +149,7 @@ Public Class EmployeeTests
         Return Message.GetMessage(code)
     End Function
 
-    ''' <summary>Job 1: two employees typed in with every field, 確定 each, 書込: the file holds them; reopening lists them.</summary>
+    ''' <summary>Two employees typed in with every field, 確定 each, 書込: the file holds them; reopening lists them.</summary>
     <Fact>
     Public Sub AddTwoEmployees_FileHoldsThemAndReopenedGridListsThem()
         Dim f As frm_Employee = OpenForm()
@@ -179,7 +179,7 @@ Public Class EmployeeTests
         Assert.Equal("300,000", again.dgv_Data.Rows(0).Cells(frm_Employee.CSV_EMPLOYEE.HOUSYU).Value)
     End Sub
 
-    ''' <summary>Job 2: the number of an existing employee loads it; the changed record replaces it (one record, not a second one).</summary>
+    ''' <summary>The number of an existing employee loads it; the changed record replaces it (one record, not a second one).</summary>
     <Fact>
     Public Sub UpdateEmployee_SameNumber_OneChangedRecord()
         WriteEmployees(Yamada, Sato)
@@ -222,7 +222,7 @@ Public Class EmployeeTests
         Assert.Equal(fifty(49), rows(49))
     End Sub
 
-    ''' <summary>Job 3: 削除, the number, 確定 (INF0001), 書込: the employee is gone from the file and from the reopened grid.</summary>
+    ''' <summary>削除, the number, 確定 (INF0001), 書込: the employee is gone from the file and from the reopened grid.</summary>
     <Fact>
     Public Sub DeleteEmployee_GoneAfterSave()
         WriteEmployees(Yamada, Sato)
@@ -242,7 +242,7 @@ Public Class EmployeeTests
         Assert.Equal(New String() {"0002 佐藤花子"}, GridRows(OpenForm()))
     End Sub
 
-    ''' <summary>Job 4: 従業員選択 lists the employees ("code   氏名"); the chosen one is loaded for editing.</summary>
+    ''' <summary>従業員選択 lists the employees ("code   氏名"); the chosen one is loaded for editing.</summary>
     <Fact>
     Public Sub SelectButton_ListsEmployeesAndLoadsTheChosenOne()
         WriteEmployees(Yamada, Sato)
@@ -261,7 +261,7 @@ Public Class EmployeeTests
         Assert.True(f.cmd_Fix.Enabled)
     End Sub
 
-    ''' <summary>Job 5: mistakes the form checks stop the entry with their message and change nothing.</summary>
+    ''' <summary>Mistakes the form checks stop the entry with their message and change nothing.</summary>
     <Fact>
     Public Sub InputMistakes_ShowTheirMessageAndChangeNothing()
         WriteEmployees(Yamada)

@@ -47,7 +47,7 @@ Public Class NenchoTests
     End Function
 
     ''' <summary>
-    ''' Job 1. Each active employee's year: pay, commuting (non-taxable), health + pension +
+    ''' Each active employee's year: pay, commuting (non-taxable), health + pension +
     ''' employment insurance and withheld tax of the K_ and S_ files; 0003 (retired) is left out.
     ''' A March bonus file holding only 0001 is added: 0002's July and December bonuses are still summed.
     ''' </summary>
@@ -81,7 +81,7 @@ Public Class NenchoTests
         End Using
     End Sub
 
-    ''' <summary>Job 2. 年税額 typed for two employees: 差引 follows; 書込 (OK) writes N_2024.csv; reopening shows the saved tax.</summary>
+    ''' <summary>年税額 typed for two employees: 差引 follows; 書込 (OK) writes N_2024.csv; reopening shows the saved tax.</summary>
     <Fact>
     Public Sub AnnualTax_EnteredForTwo_DifferenceFollows_SavedAndShownAgain()
         Using answers As New WithholdingPrintTests.DialogAnswerer
@@ -107,7 +107,7 @@ Public Class NenchoTests
     End Sub
 
     ''' <summary>
-    ''' Job 3. 0002 excluded and saved: N_2024.csv leaves her out. 従業員 opens frm_Employee for her;
+    ''' 0002 excluded and saved: N_2024.csv leaves her out. 従業員 opens frm_Employee for her;
     ''' there her retirement date is entered and written; after it closes she is no longer listed.
     ''' </summary>
     <Fact>
@@ -156,7 +156,7 @@ Public Class NenchoTests
         End Using
     End Sub
 
-    ''' <summary>Job 4. Closing with a changed tax asks INF0004: Cancel keeps the form and writes nothing, Yes saves and closes.</summary>
+    ''' <summary>Closing with a changed tax asks INF0004: Cancel keeps the form and writes nothing, Yes saves and closes.</summary>
     <Fact>
     Public Sub Close_WithUnsavedChange_AsksInf0004_CancelStays_YesSaves()
         Dim before As String() = SavedTaxes()
@@ -179,7 +179,7 @@ Public Class NenchoTests
         End Using
     End Sub
 
-    ''' <summary>Job 3. A tax typed and not yet written is still there after the 従業員 screen closes, and closing asks INF0004.</summary>
+    ''' <summary>A tax typed and not yet written is still there after the 従業員 screen closes, and closing asks INF0004.</summary>
     <Fact>
     Public Sub EmployeeScreen_KeepsUnsavedTax()
         ' The employee screen reads 預金種別 as a number: 0 (普通) is set as in the test above.
