@@ -432,17 +432,17 @@ Partial Public Class frm_Employee
     ''' Passes the first four characters of the birth date to fncJpnFormat_Display. Returns empty
     ''' when no birth date is entered.
     ''' </summary>
-    Private Function fncIsWareki() As String
+    Private Function fncGetWareki() As String
 
-        Dim IsWareki As String = ""
+        Dim strWareki As String = ""
 
         If txt_Birth.Text <> "" Then
 
-            IsWareki = fncJpnFormat_Display(txt_Birth.Text.Substring(0, 4))
-            Return IsWareki
+            strWareki = fncJpnFormat_Display(txt_Birth.Text.Substring(0, 4))
+            Return strWareki
         Else
-            IsWareki = ""
-            Return IsWareki
+            strWareki = ""
+            Return strWareki
         End If
 
     End Function

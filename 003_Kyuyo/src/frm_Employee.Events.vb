@@ -127,14 +127,14 @@ Partial Public Class frm_Employee
                         txt_Birth.SelectAll()
                     Else
                         If m_calledForm = CALLED_FORM.FRM_NENCHO Then
-                            txtWareki.Text = fncIsWareki()
+                            txtWareki.Text = fncGetWareki()
                             cmd_Fix.Focus()
                         ElseIf m_showGroup = KOJIN_KIND.KOJIN Then
-                            txtWareki.Text = fncIsWareki()
+                            txtWareki.Text = fncGetWareki()
                             txt_6Month.Focus()
                             txt_6Month.SelectAll()
                         Else
-                            txtWareki.Text = fncIsWareki()
+                            txtWareki.Text = fncGetWareki()
                             txt_bank.Focus()
                             txt_bank.SelectAll()
                         End If

@@ -1573,14 +1573,14 @@ Public Class frm_GensenChosyuHyo
 
     Private Sub p_Print()
 
-        Dim MikomikinReport As New rep_GensenChosyuHyo
+        Dim rptGensen As New rep_GensenChosyuHyo
 
 
-        MikomikinReport.SetDataSource(Work_Table)
+        rptGensen.SetDataSource(Work_Table)
 
         ' Prints one copy, not collated; start and end page 0 mean all pages.
-        MikomikinReport.PrintToPrinter(1, False, 0, 0)
-        MikomikinReport.Dispose()
+        rptGensen.PrintToPrinter(1, False, 0, 0)
+        rptGensen.Dispose()
 
         ' Work_Table is rebuilt on the next run, so it is emptied and released here.
         Work_Table.Clear()
@@ -1593,10 +1593,10 @@ Public Class frm_GensenChosyuHyo
     End Sub
     Private Sub p_Preview()
 
-        Dim MikomikinReport As New rep_GensenChosyuHyo
+        Dim rptGensen As New rep_GensenChosyuHyo
         Dim wFrmPreview As New frm_Preview
 
-        wFrmPreview.PREVIEW(Me, MikomikinReport, Work_Table)
+        wFrmPreview.PREVIEW(Me, rptGensen, Work_Table)
 
 
         Work_Table.Clear()

@@ -138,12 +138,12 @@ Partial Public Class frm_GensenChosyuHyo_Input
         '全ての金額要素をゼロクリア
         ClearCurrency()
 
-        Using accessDB As New csvReader(m_strDataDirectory)
+        Using csvDB As New csvReader(m_strDataDirectory)
 
             '---------------------------------------------------------------
             'データベースの接続
             '---------------------------------------------------------------
-            accessDB.Open()
+            csvDB.Open()
 
             Dim drMeisai As DataTable
             Dim strMeisaiFileName As String
@@ -166,7 +166,7 @@ Partial Public Class frm_GensenChosyuHyo_Input
                     TempCreate.csvRead(strReadFile, Me.m_strDataDirectory)
 
                     'データ読込
-                    drMeisai = accessDB.ExecuteReader("SELECT " & Me.SQL_MEISAI_COLUMN & " FROM TEMP.csv " & _
+                    drMeisai = csvDB.ExecuteReader("SELECT " & Me.SQL_MEISAI_COLUMN & " FROM TEMP.csv " & _
                                                       " ORDER BY 社員コード ASC")
 
                     'データをセット
@@ -189,7 +189,7 @@ Partial Public Class frm_GensenChosyuHyo_Input
                     TempCreate.csvRead(strReadFile, Me.m_strDataDirectory)
 
                     'データ読込
-                    drMeisai = accessDB.ExecuteReader("SELECT " & Me.SQL_MEISAI_COLUMN & " FROM TEMP.csv " & _
+                    drMeisai = csvDB.ExecuteReader("SELECT " & Me.SQL_MEISAI_COLUMN & " FROM TEMP.csv " & _
                                                       " ORDER BY 社員コード ASC")
 
                     'データをセット
@@ -213,7 +213,7 @@ Partial Public Class frm_GensenChosyuHyo_Input
     ''' </summary>
     Private Function WriteGensenCSV() As Boolean
 
-        Using accessDB As New csvReader(Me.m_strDataDirectory)
+        Using csvDB As New csvReader(Me.m_strDataDirectory)
             Try
 
                 'ワークテーブルの生成
@@ -285,7 +285,7 @@ Partial Public Class frm_GensenChosyuHyo_Input
                 ' header text below must list columns in CSV_GENSEN order.
                 If IsValidData(dtWriteTable) Then
                     'DBへの書込を実行
-                    accessDB.EncryptWrite(CommonLibrary.GetCSVFileName(CSV_KIND.GENSEN, Me.txt_Year.Text, 0), _
+                    csvDB.EncryptWrite(CommonLibrary.GetCSVFileName(CSV_KIND.GENSEN, Me.txt_Year.Text, 0), _
                                           dtWriteTable, _
                                           "" & _
                             """事業所コード"",""社員コード"",""年度"",""所得控除合計"",""源泉徴収税"",""控除対象配偶者有"",""控除対象配偶者無"",""控除対象配偶者従有"",""控除対象配偶者従無"",""控除対象配偶者老"",""配偶者特別控除"",""扶養特定"",""扶養特定従"",""扶養老人内"",""扶養老人"",""扶養老人従"",""扶養その他"",""扶養その他従"",""障害者特別内"",""障害者特別"",""障害者その他"",""社会保険料等"",""生命保険"",""地震保険"",""住宅借入特別控除"",""住宅借入特別可能"",""国民年金保険料"",""摘要1"",""摘要2"",""摘要3"",""配偶者合計所得"",""個人年金保険料"",""旧長期損害保険料"",""未成年者"",""乙欄者"",""本人障害者特別"",""本人障害者その他"",""寡婦一般"",""寡婦特別"",""寡夫"",""勤労学生"",""死亡退職"",""災害者"",""外国人"",""前勤務支払金額"",""前勤務社会保険料"",""前勤務徴収税額""")

@@ -793,16 +793,16 @@ Partial Public Class frm_Syouyo
     ' Parameter  : p_strBuf  String
     ' Return     : String
     '-------------------------------------------------------------
-    Private Function fncSubString_Semicolon(ByVal p_strBuf As String) As String
+    Private Function fncSubString_Colon(ByVal p_strBuf As String) As String
         Try
             ' InStr returns the 1-based position of the colon, which is the 0-based index of the
             ' character after it. "AB:CD" gives 3, so Substring(3) returns "CD". With no colon,
             ' InStr returns 0 and the whole string comes back. A Nothing argument throws and
             ' yields "".
-            fncSubString_Semicolon = p_strBuf.Substring(InStr(p_strBuf, ":"))
+            fncSubString_Colon = p_strBuf.Substring(InStr(p_strBuf, ":"))
 
         Catch ex As Exception
-            fncSubString_Semicolon = ""
+            fncSubString_Colon = ""
         End Try
     End Function
 End Class

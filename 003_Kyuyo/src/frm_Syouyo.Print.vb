@@ -211,19 +211,19 @@ Partial Public Class frm_Syouyo
             ' intCsvIndex is shared by the four lookups and overwritten by each one. When a code
             ' isn't found, the column stays empty.
             If IsFind(strSyakaiHoken_Data, DATA_KIND.ID, strMasterRecord(i, CSV_SYOUYO.SYAKAI), intCsvIndex) = True Then
-                strKyuyoDaicho(intIdx, 20) = fncSubString_Semicolon(strSyakaiHoken_Data(intCsvIndex, DATA_KIND.DATA))
+                strKyuyoDaicho(intIdx, 20) = fncSubString_Colon(strSyakaiHoken_Data(intCsvIndex, DATA_KIND.DATA))
             End If
 
             If IsFind(strKaigoHoken_Data, DATA_KIND.ID, strMasterRecord(i, CSV_SYOUYO.KAIGO), intCsvIndex) = True Then
-                strKyuyoDaicho(intIdx, 22) = fncSubString_Semicolon(strKaigoHoken_Data(intCsvIndex, DATA_KIND.DATA))
+                strKyuyoDaicho(intIdx, 22) = fncSubString_Colon(strKaigoHoken_Data(intCsvIndex, DATA_KIND.DATA))
             End If
 
             If IsFind(strKoyouHoken_Data, DATA_KIND.ID, strMasterRecord(i, CSV_SYOUYO.KOYOU), intCsvIndex) = True Then
-                strKyuyoDaicho(intIdx, 23) = fncSubString_Semicolon(strKoyouHoken_Data(intCsvIndex, DATA_KIND.DATA))
+                strKyuyoDaicho(intIdx, 23) = fncSubString_Colon(strKoyouHoken_Data(intCsvIndex, DATA_KIND.DATA))
             End If
 
             If IsFind(strGensenKind_Data, DATA_KIND.ID, strMasterRecord(i, CSV_SYOUYO.GENSEN), intCsvIndex) = True Then
-                strKyuyoDaicho(intIdx, 19) = fncSubString_Semicolon(strGensenKind_Data(intCsvIndex, DATA_KIND.DATA))
+                strKyuyoDaicho(intIdx, 19) = fncSubString_Colon(strGensenKind_Data(intCsvIndex, DATA_KIND.DATA))
             End If
 
             ' The deposit type is left blank only when bank, branch and account are all empty. One
@@ -236,9 +236,9 @@ Partial Public Class frm_Syouyo
                 ' Any deposit type other than 0 prints as the second label here. The transfer list
                 ' prints that label only for 1 and leaves other values blank.
                 If strMasterRecord(i, CSV_SYOUYO.YOKIN) = 0 Then
-                    strKyuyoDaicho(intIdx, 26) = fncSubString_Semicolon("0:普通")
+                    strKyuyoDaicho(intIdx, 26) = fncSubString_Colon("0:普通")
                 Else
-                    strKyuyoDaicho(intIdx, 26) = fncSubString_Semicolon("1:当座")
+                    strKyuyoDaicho(intIdx, 26) = fncSubString_Colon("1:当座")
                 End If
             End If
 
@@ -496,9 +496,9 @@ Partial Public Class frm_Syouyo
                 dt1.Rows(intDataCount).Item(5) = strMasterRecord(i, CSV_SYOUYO.NAME)
                 dt1.Rows(intDataCount).Item(6) = AddComma(strMasterRecord(i, CSV_SYOUYO.SASIHIKI_PAY))
                 If strMasterRecord(i, CSV_SYOUYO.YOKIN) = 0 Then
-                    dt1.Rows(intDataCount).Item(3) = fncSubString_Semicolon("0:普通")
+                    dt1.Rows(intDataCount).Item(3) = fncSubString_Colon("0:普通")
                 ElseIf strMasterRecord(i, CSV_SYOUYO.YOKIN) = 1 Then
-                    dt1.Rows(intDataCount).Item(3) = fncSubString_Semicolon("1:当座")
+                    dt1.Rows(intDataCount).Item(3) = fncSubString_Colon("1:当座")
                 Else
                     dt1.Rows(intDataCount).Item(3) = String.Empty
                 End If

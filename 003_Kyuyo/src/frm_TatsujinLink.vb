@@ -361,8 +361,8 @@ Public Class frm_TatsujinLink
                     Select Case Message.showMessage("INF0002", Me.Text)
                         Case Windows.Forms.DialogResult.OK
                             Me.m_strUserSelectDir = Me.fbd.SelectedPath + "\"
-                            Call fncCreateCSVTatsujin()
-                            ' m_strUserSelectDir is set only while fncCreateCSVTatsujin runs; the
+                            Call subCreateCSVTatsujin()
+                            ' m_strUserSelectDir is set only while subCreateCSVTatsujin runs; the
                             ' two CSV writers read it from there.
                             Me.m_strUserSelectDir = String.Empty
                             Me.fbd.SelectedPath = String.Empty
@@ -383,7 +383,7 @@ Public Class frm_TatsujinLink
     ''' Needs at least seven characters: "1234567" gives "123" and "4567", and anything after the
     ''' seventh is dropped. Shorter or empty codes fall back to "000" and "0000".
     ''' </summary>
-    Private Sub fncGetPostal(ByVal potstal_code As String, _
+    Private Sub subGetPostal(ByVal postal_code As String, _
                              ByRef postal_3digit As String, _
                              ByRef postal_4digit As String _
                              )
@@ -393,8 +393,8 @@ Public Class frm_TatsujinLink
 
 
         Try
-            postal_3digit = potstal_code.Substring(0, 3)
-            postal_4digit = potstal_code.Substring(3, 4)
+            postal_3digit = postal_code.Substring(0, 3)
+            postal_4digit = postal_code.Substring(3, 4)
         Catch ex As Exception
             postal_3digit = "000"
             postal_4digit = "0000"
@@ -495,7 +495,7 @@ Public Class frm_TatsujinLink
     ''' <history>
     ''' 
     ''' </history>
-    Private Sub fncCreateCSVTatsujin()
+    Private Sub subCreateCSVTatsujin()
 
         '//	達人リンクデータを作成し戻り値で処理を分岐する
         '//	達人リンク用社員データ作成
@@ -556,7 +556,7 @@ Public Class frm_TatsujinLink
             For empCnt = 0 To Me.m_dtEmployeeTable.Rows.Count - 1
 
                 ' Rows are addressed by empCnt, so the table must be empty on entry;
-                ' fncCreateCSVTatsujin clears it first.
+                ' subCreateCSVTatsujin clears it first.
                 Me.m_dtTatsujinEmployee.Rows.Add(Me.m_dtTatsujinEmployee.NewRow)
 
                 '// 性別編集
@@ -580,9 +580,9 @@ Public Class frm_TatsujinLink
                 End If
 
                 '郵便番号から３ケタ、４ケタを取得
-                fncGetPostal(Me.m_dtEmployeeTable.Rows(empCnt).Item(EMPLOYEE_CSV.POSTAL).ToString, postal_3digit, postal_4digit)
+                subGetPostal(Me.m_dtEmployeeTable.Rows(empCnt).Item(EMPLOYEE_CSV.POSTAL).ToString, postal_3digit, postal_4digit)
 
-                ' fncGetPostal catches its own errors, so both parts are always set, three and
+                ' subGetPostal catches its own errors, so both parts are always set, three and
                 ' four characters long.
                 Me.m_dtTatsujinEmployee.Rows(empCnt).Item(TATSUJIN_EMP_CSV.POSTAL1) = postal_3digit.ToString
                 Me.m_dtTatsujinEmployee.Rows(empCnt).Item(TATSUJIN_EMP_CSV.POSTAL2) = postal_4digit.ToString
@@ -1025,13 +1025,13 @@ Public Class frm_TatsujinLink
             ' Table i holds the file at list index i; subSetTatsujinMeisaiRow relies on this for
             ' the MONTH value.
             For MeisaiCntK As Integer = 0 To intMeisaiMaxK
-                Me.m_dsKyuyoMeisai.Tables.Add(Me.subOnReadCSVMeisai(Me.m_strKyuyoMeisaiList(MeisaiCntK), CSV_KIND.KYUYO))
+                Me.m_dsKyuyoMeisai.Tables.Add(Me.fncOnReadCSVMeisai(Me.m_strKyuyoMeisaiList(MeisaiCntK), CSV_KIND.KYUYO))
             Next
 
             '// 賞与データを取得する
             If Me.m_dsSyouyoMeisai IsNot Nothing Then Me.m_dsSyouyoMeisai.Tables.Clear()
             For MeisaiCntS As Integer = 0 To intMeisaiMaxS
-                Me.m_dsSyouyoMeisai.Tables.Add(Me.subOnReadCSVMeisai(Me.m_strSyouyoMeisaiList(MeisaiCntS), CSV_KIND.SYOUYO))
+                Me.m_dsSyouyoMeisai.Tables.Add(Me.fncOnReadCSVMeisai(Me.m_strSyouyoMeisaiList(MeisaiCntS), CSV_KIND.SYOUYO))
             Next
 
 
@@ -1043,7 +1043,7 @@ Public Class frm_TatsujinLink
 
     End Function
 
-    Private Function subOnReadCSVMeisai(ByVal filePath As String, ByVal kind As CSV_KIND) As DataTable
+    Private Function fncOnReadCSVMeisai(ByVal filePath As String, ByVal kind As CSV_KIND) As DataTable
 
         Using objCsv As New csvReader(Me.m_strDataDirectory)
             objCsv.Open()

@@ -314,7 +314,7 @@ Public Class frm_YayoiLink
                     Case Windows.Forms.DialogResult.OK
                         ' CSV出力処理
                         m_strUserSelectDir = fbd.SelectedPath & "\"
-                        fncCreateCSVYayoi()
+                        subCreateCSVYayoi()
                         m_strUserSelectDir = String.Empty
                         fbd.SelectedPath = String.Empty
                     Case Windows.Forms.DialogResult.Cancel
@@ -482,7 +482,7 @@ Public Class frm_YayoiLink
 
     End Function
 
-    Private Sub fncCreateCSVYayoi()
+    Private Sub subCreateCSVYayoi()
         '/*------------------------*/
         '/*  弥生用CSVファイルの作成 */
         '/*------------------------*/
@@ -530,7 +530,7 @@ Public Class frm_YayoiLink
         MsgBox("処理が完了しました。", MsgBoxStyle.Information, Me.Text)
 
     End Sub
-    Private Sub fncGetName(ByVal fullName As String, ByRef familyName As String, ByRef firstName As String)
+    Private Sub subGetName(ByVal fullName As String, ByRef familyName As String, ByRef firstName As String)
 
         Dim wkIdx As Integer
         familyName = String.Empty
@@ -577,12 +577,12 @@ Public Class frm_YayoiLink
                 m_dtYayoiEmployee.Rows.Add(m_dtYayoiEmployee.NewRow)
 
                 ' 氏名
-                fncGetName(m_dtEmployeeTable.Rows(intRow).Item(EMPLOYEE_CSV.NAME).ToString, wkFamily, wkFirst)
+                subGetName(m_dtEmployeeTable.Rows(intRow).Item(EMPLOYEE_CSV.NAME).ToString, wkFamily, wkFirst)
                 m_dtYayoiEmployee.Rows(intRow).Item(YAYOI_EMP_CSV.FAMILY_NAME) = wkFamily
                 m_dtYayoiEmployee.Rows(intRow).Item(YAYOI_EMP_CSV.FIRST_NAME) = wkFirst
 
                 ' フリガナ
-                fncGetName(m_dtEmployeeTable.Rows(intRow).Item(EMPLOYEE_CSV.FURIGANA).ToString, wkFamily, wkFirst)
+                subGetName(m_dtEmployeeTable.Rows(intRow).Item(EMPLOYEE_CSV.FURIGANA).ToString, wkFamily, wkFirst)
                 m_dtYayoiEmployee.Rows(intRow).Item(YAYOI_EMP_CSV.FAMILY_FURIGANA) = wkFamily
                 m_dtYayoiEmployee.Rows(intRow).Item(YAYOI_EMP_CSV.FIRST_FURIGANA) = wkFirst
 

@@ -141,7 +141,7 @@ Public Class frm_santeiKiso
     ''' <summary>
     ''' If the startup checks fail, the form closes itself before any CSV is read.
     ''' </summary>
-    Private Sub frm_Kinsyu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_santeiKiso_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         If fncInitCheck() Then
             m_blnErr = True
@@ -203,7 +203,7 @@ Public Class frm_santeiKiso
         End Select
     End Sub
 
-    Private Sub frm_Kinsyu_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frm_santeiKiso_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         If m_dtEmployeeTable IsNot Nothing Then
             m_dtEmployeeTable.Dispose()
