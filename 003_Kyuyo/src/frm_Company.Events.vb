@@ -227,7 +227,7 @@ Partial Public Class frm_Company
                         End If
 
                         '桁数チェック
-                        If LenB(CStr(txtSyoriYYYY.Text)) > 4 Then
+                        If LenB(txtSyoriYYYY.Text) > 4 Then
                             Library.Message.showMessage("ERR0010", Me.Text)
                             Exit Sub
                         End If
@@ -266,7 +266,7 @@ Partial Public Class frm_Company
                         End If
 
                         '桁数チェック
-                        If LenB(CStr(txtSyoriMM.Text)) > 2 Then
+                        If LenB(txtSyoriMM.Text) > 2 Then
                             Library.Message.showMessage("ERR0010", Me.Text)
                             Exit Sub
                         End If
@@ -400,7 +400,7 @@ Partial Public Class frm_Company
                         End If
 
                         '最大文字数
-                        If LenB(CStr(txt_kouzaNo.Text)) > 7 Then
+                        If LenB(txt_kouzaNo.Text) > 7 Then
                             Library.Message.showMessage("ERR0009", Me.Text)
                             Exit Sub
                         End If

@@ -489,9 +489,9 @@ Partial Public Class frm_Employee
         m_strData(index, CSV_EMPLOYEE.KOYOU_KUBUN) = CStr(cmb_KoyouKubun.SelectedValue)
         m_strData(index, CSV_EMPLOYEE.ROUSAI_KUBUN) = CStr(cmb_RousaiKubun.SelectedValue)
         m_strData(index, CSV_EMPLOYEE.FUYOU) = txt_Fuyou.Text
-        m_strData(index, CSV_EMPLOYEE.HOUSYU) = CStr(AddComma(txt_Housyu.Text))
-        m_strData(index, CSV_EMPLOYEE.SIX_MONTH) = CStr(AddComma(txt_6Month.Text))
-        m_strData(index, CSV_EMPLOYEE.NOT_SIX_MONTH) = CStr(AddComma(txt_Not6Month.Text))
+        m_strData(index, CSV_EMPLOYEE.HOUSYU) = AddComma(txt_Housyu.Text)
+        m_strData(index, CSV_EMPLOYEE.SIX_MONTH) = AddComma(txt_6Month.Text)
+        m_strData(index, CSV_EMPLOYEE.NOT_SIX_MONTH) = AddComma(txt_Not6Month.Text)
         ' The postal code is stored without its hyphen, e.g. "123-4567" -> "1234567". The grid
         ' adds it back only for 7 characters.
         Dim tmpStr As String = KillSpace(txt_Postal.Text.Replace("-", String.Empty))
@@ -515,7 +515,7 @@ Partial Public Class frm_Employee
         Else
             m_strData(index, CSV_EMPLOYEE.TAISYOKU) = tmpStr
         End If
-        m_strData(index, CSV_EMPLOYEE.KAZEI) = CStr(AddComma(txt_Kazei.Text))
+        m_strData(index, CSV_EMPLOYEE.KAZEI) = AddComma(txt_Kazei.Text)
 
 
         ' 画面に入力されたデータをgrid cntrlに設定する
@@ -733,25 +733,25 @@ Partial Public Class frm_Employee
         If String.IsNullOrEmpty(m_strData(index, CSV_EMPLOYEE.KAZEI)) Then
             txt_Kazei.Text = CStr(0D)
         Else
-            txt_Kazei.Text = CStr(AddComma(m_strData(index, CSV_EMPLOYEE.KAZEI)))
+            txt_Kazei.Text = AddComma(m_strData(index, CSV_EMPLOYEE.KAZEI))
         End If
 
         If String.IsNullOrEmpty(m_strData(index, CSV_EMPLOYEE.HOUSYU)) Then
             txt_Housyu.Text = CStr(0D)
         Else
-            txt_Housyu.Text = CStr(AddComma(m_strData(index, CSV_EMPLOYEE.HOUSYU)))
+            txt_Housyu.Text = AddComma(m_strData(index, CSV_EMPLOYEE.HOUSYU))
         End If
 
         If String.IsNullOrEmpty(m_strData(index, CSV_EMPLOYEE.SIX_MONTH)) Then
             txt_6Month.Text = CStr(0D)
         Else
-            txt_6Month.Text = CStr(AddComma(m_strData(index, CSV_EMPLOYEE.SIX_MONTH)))
+            txt_6Month.Text = AddComma(m_strData(index, CSV_EMPLOYEE.SIX_MONTH))
         End If
 
         If String.IsNullOrEmpty(m_strData(index, CSV_EMPLOYEE.NOT_SIX_MONTH)) Then
             txt_Not6Month.Text = CStr(0D)
         Else
-            txt_Not6Month.Text = CStr(AddComma(m_strData(index, CSV_EMPLOYEE.NOT_SIX_MONTH)))
+            txt_Not6Month.Text = AddComma(m_strData(index, CSV_EMPLOYEE.NOT_SIX_MONTH))
         End If
 
         ' A found record counts as a valid key, so subSetMask will allow editing.

@@ -21,7 +21,7 @@ Partial Public Class frm_Syouyo
         Dim p_colColor As System.Drawing.Color
         Dim intCol As Integer
         'レコードがある場合
-        If String.IsNullOrEmpty(m_strData(CInt(hsb_input.Value) + p_intEmp_Cnt, 2)) = False Then
+        If String.IsNullOrEmpty(m_strData(hsb_input.Value + p_intEmp_Cnt, 2)) = False Then
 
             ' The data row is hsb_input.Value plus the grid row, because the scroll value is the
             ' index of the first visible record; with Value 3, grid row 2 shows record 5.
@@ -32,7 +32,7 @@ Partial Public Class frm_Syouyo
             m_CmbKojinKindGrid(p_intEmp_Cnt).Enabled = True
 
             '削除対象のデータでない場合
-            If m_blnDeleteFlg(CInt(hsb_input.Value) + p_intEmp_Cnt) = False Then
+            If m_blnDeleteFlg(hsb_input.Value + p_intEmp_Cnt) = False Then
                 p_blnEnable = True
                 p_colColor = SystemColors.Window
             Else
@@ -164,7 +164,7 @@ Partial Public Class frm_Syouyo
     ''' <remarks></remarks>
     Public Sub subSetSyakaiMask(ByVal p_intEmp_Cnt As Integer)
 
-        Select Case m_strData(CInt(hsb_input.Value) + p_intEmp_Cnt, 33)
+        Select Case m_strData(hsb_input.Value + p_intEmp_Cnt, 33)
             Case Common.strSyakaiHoken_Data(2, 0)             '社保区分　入力可
                 m_KoujyoDataGrid(p_intEmp_Cnt, 0).TabStop = True             '項目名　マスク解除時
                 m_KoujyoDataGrid(p_intEmp_Cnt, 0).Enabled = True             '項目名　マスク解除時
@@ -210,7 +210,7 @@ Partial Public Class frm_Syouyo
     Private Sub subSetGensenMask(ByVal p_intEmp_Cnt As Integer)
 
         '減免区分が１：有の場合
-        If m_strData(CInt(hsb_input.Value) + p_intEmp_Cnt, 38) = Common.strGensenKind_Data(2, 0) Then
+        If m_strData(hsb_input.Value + p_intEmp_Cnt, 38) = Common.strGensenKind_Data(2, 0) Then
             ' Only ReadOnly, TabStop and colour change here; Enabled stays as subDataMask left it.
             m_KoujyoDataGrid(p_intEmp_Cnt, 3).TabStop = True              '減額率入力項目　マスク解除
             m_KoujyoDataGrid(p_intEmp_Cnt, 3).ReadOnly = False            '減額率入力項目　マスク解除
@@ -221,7 +221,7 @@ Partial Public Class frm_Syouyo
             ' The stored reduction value is cleared on every mask pass for a row whose category is
             ' not the "has reduction" value, including a pass caused by scrolling, so it is lost
             ' without any user edit.
-            m_strData(CInt(hsb_input.Value) + p_intEmp_Cnt, 14) = String.Empty           '減額入力値　初期化
+            m_strData(hsb_input.Value + p_intEmp_Cnt, 14) = String.Empty           '減額入力値　初期化
 
             m_KoujyoDataGrid(p_intEmp_Cnt, 3).TabStop = False             '減額率入力項目
             m_KoujyoDataGrid(p_intEmp_Cnt, 3).ReadOnly = True             '減額率入力項目
@@ -239,7 +239,7 @@ Partial Public Class frm_Syouyo
 
         '雇用保険区分
         '１：雇用保険加入者
-        Select Case m_strData(CInt(hsb_input.Value) + p_intEmp_Cnt, 36)
+        Select Case m_strData(hsb_input.Value + p_intEmp_Cnt, 36)
 
             Case Common.strKoyouHoken_Data(2, 0)
                 m_KoujyoDataGrid(p_intEmp_Cnt, 2).Enabled = True            '雇用保険入力項目　入力可設定

@@ -315,7 +315,7 @@ Partial Public Class frm_Syouyo
 
         For i = 0 To 5
             ' Zero amounts are shown blank; other values go through AddComma.
-            strValue = CStr(AddComma(String.Format("{0:0}", m_strData(intIdx, i + 4))))
+            strValue = AddComma(String.Format("{0:0}", m_strData(intIdx, i + 4)))
             If "0" <> strValue Then
                 m_SikyuDataGrid(p_intEmp_Cnt, i).Text = strValue
             Else
@@ -324,7 +324,7 @@ Partial Public Class frm_Syouyo
         Next
 
         For j = 0 To 6
-            strValue = CStr(AddComma(String.Format("{0:0}", m_strData(intIdx, j + 11))))
+            strValue = AddComma(String.Format("{0:0}", m_strData(intIdx, j + 11)))
             If "0" <> strValue Then
                 m_KoujyoDataGrid(p_intEmp_Cnt, j).Text = strValue
             Else
@@ -334,21 +334,21 @@ Partial Public Class frm_Syouyo
 
         m_MasterDataGrid(p_intEmp_Cnt, 0).Text = m_strData(intIdx, 20)
 
-        strValue = CStr(AddComma(String.Format("{0:0}", m_strData(intIdx, 3))))
+        strValue = AddComma(String.Format("{0:0}", m_strData(intIdx, 3)))
         If "0" <> strValue Then
             m_MasterDataGrid(p_intEmp_Cnt, 1).Text = strValue
         Else
             m_MasterDataGrid(p_intEmp_Cnt, 1).Text = String.Empty
         End If
 
-        strValue = CStr(AddComma(String.Format("{0:0}", m_strData(intIdx, 18))))
+        strValue = AddComma(String.Format("{0:0}", m_strData(intIdx, 18)))
         If "0" <> strValue Then
             m_MasterDataGrid(p_intEmp_Cnt, 2).Text = strValue
         Else
             m_MasterDataGrid(p_intEmp_Cnt, 2).Text = String.Empty
         End If
 
-        strValue = CStr(AddComma(String.Format("{0:0}", m_strData(intIdx, 19))))
+        strValue = AddComma(String.Format("{0:0}", m_strData(intIdx, 19)))
         If "0" <> strValue Then
             m_MasterDataGrid(p_intEmp_Cnt, 3).Text = strValue
         Else

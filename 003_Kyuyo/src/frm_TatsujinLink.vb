@@ -242,7 +242,7 @@ Public Class frm_TatsujinLink
         End If
 
         ' Must run after fncReadCSVCompany, which fills txt_Year.
-        txtWareki.Text = CommonLibrary.fncJpnFormat_Display(CStr(txt_Year.Text))
+        txtWareki.Text = CommonLibrary.fncJpnFormat_Display(txt_Year.Text)
 
         Me.ActiveControl = Me.cmd_Write
 
