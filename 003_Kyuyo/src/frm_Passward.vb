@@ -13,7 +13,6 @@ Public Class frm_Passward
     Private ALL_Passward As String
     Private Jigyosho_option As Integer
     Private JigyoshoPass As String
-    Private TempFilePass As String
 
     Private Sub frm_Passward_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 #Region "変数定義"
@@ -24,7 +23,6 @@ Public Class frm_Passward
             SysInf = Library.xmlEdit.ReadConfig("SysInf")
             fullpass = Foldar_Pass & Company_FileName
             ALL_Passward = Library.xmlEdit.ReadConfig("ALL_Passward")
-            TempFilePass = Foldar_Pass & "TEMP_1" & ".csv"
             Jigyosho_option = CType(SysInf.Substring(0, 1), Integer)
         Catch ex As Exception
             showMessage("ERR0011", Text)
@@ -171,7 +169,6 @@ Public Class frm_Passward
     Private Function fc_GetJigyosho() As DataTable
 
         Try
-            Dim OldbAdapter As New OleDb.OleDbDataAdapter
             Dim OLDCmd As New OleDb.OleDbCommand
 
             Call Library.TempCreate.csvRead(fullpass, Foldar_Pass)

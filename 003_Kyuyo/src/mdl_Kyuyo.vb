@@ -32,8 +32,6 @@ Module mdl_Kyuyo
     ''' </summary>
     Dim fullpass As String = Foldar_Pass & Company_FileName                 '//フルパス保持
 
-    Dim TempFilePass As String = Foldar_Pass & "TEMP_1.csv"
-
     Dim JigyoshoCount As Integer = 0
     Dim NullHantei As Boolean
 
@@ -192,7 +190,6 @@ Module mdl_Kyuyo
         Try
 
             'csv->table
-            Dim oleAdapter As New OleDbDataAdapter
             Dim cmd As New OleDbCommand
 
             Library.TempCreate.csvRead(fullpass, Foldar_Pass)
@@ -202,11 +199,11 @@ Module mdl_Kyuyo
             ' first. The ORDER BY makes row 0 the lowest code.
             cmd.CommandText = "SELECT * FROM TEMP.csv ORDER BY 事業所コード "
 
-            Dim cmb1 As New OleDbDataAdapter(cmd.CommandText, OldbConnection)
+            Dim oleAdapter As New OleDbDataAdapter(cmd.CommandText, OldbConnection)
             Dim Dset As New DataSet("Jigyosho_Table")
 
-            cmb1.SelectCommand = cmd
-            cmb1.Fill(Dset, "Jigyosho_Table")
+            oleAdapter.SelectCommand = cmd
+            oleAdapter.Fill(Dset, "Jigyosho_Table")
 
             Jigyosho_table = Dset.Tables("Jigyosho_Table")
             Dset.Dispose()
