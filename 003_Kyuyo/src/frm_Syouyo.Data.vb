@@ -42,7 +42,7 @@ Partial Public Class frm_Syouyo
         Select Case m_inputStatus
             Case INPUT_STATUS.INPUT
                 '処理年月より前の年月が入力された場合はエラーとする
-                If CInt(m_strTitle(36) & m_strTitle(37)) > CInt(txt_Year.Text & txt_Month.Text) Then
+                If CInt(m_strTitle(CSV_TITLE.YEAR) & m_strTitle(CSV_TITLE.MONTH)) > CInt(txt_Year.Text & txt_Month.Text) Then
                     Library.Message.showMessage("ERR0010", Me.Text)
                     txt_Month.Focus()
                     txt_Month.SelectAll()
@@ -420,7 +420,7 @@ Partial Public Class frm_Syouyo
         End If
 
         '賞与データのファイル名を取得
-        m_strSyouyoFile = Library.CommonLibrary.GetCSVFileName(CSV_KIND.SYOUYO, m_strTitle(36), m_strTitle(37))
+        m_strSyouyoFile = Library.CommonLibrary.GetCSVFileName(CSV_KIND.SYOUYO, m_strTitle(CSV_TITLE.YEAR), m_strTitle(CSV_TITLE.MONTH))
 
         '計算クラスを生成する
         If Not fncReadZeigakuData() Then
@@ -444,7 +444,7 @@ Partial Public Class frm_Syouyo
 
         Try
             '計算クラスの生成
-            m_SyakaiCalc = New Library.SyakaiHoken_Calc(CDec(m_strTitle(15)), CDec(m_strTitle(17)), CDec(m_strTitle(19)), CDec(m_strTitle(20)))
+            m_SyakaiCalc = New Library.SyakaiHoken_Calc(CDec(m_strTitle(CSV_TITLE.SYOUYO_KOUSEI_RATE)), CDec(m_strTitle(CSV_TITLE.SYOUYO_KENKO_RATE)), CDec(m_strTitle(CSV_TITLE.SYOUYO_KAIGO_RATE)), CDec(m_strTitle(CSV_TITLE.KOYOU_RATE)))
             m_HousyuCalc = New Library.Housyu_Calc()
             m_GensenCalc = New Library.SyouyoGensen_Calc()
 
@@ -538,9 +538,9 @@ Partial Public Class frm_Syouyo
                 txt_Year.Text = dt.Rows(0).Item(36).ToString.Substring(0, 4)
 
                 '処理年
-                m_strTitle(36) = dt.Rows(0).Item(36).ToString.Substring(0, 4)
+                m_strTitle(CSV_TITLE.YEAR) = dt.Rows(0).Item(36).ToString.Substring(0, 4)
                 '処理月
-                m_strTitle(37) = dt.Rows(0).Item(36).ToString.Substring(4, 2)
+                m_strTitle(CSV_TITLE.MONTH) = dt.Rows(0).Item(36).ToString.Substring(4, 2)
 
             Catch ex As Exception
                 Return False

@@ -88,8 +88,8 @@ Partial Public Class frm_Syouyo
     End Enum
 
     ''' <summary>
-    ''' Column positions of one bonus record in strMasterRecord. MAX_ELEMENT (47) is the column
-    ''' count those arrays are sized to.
+    ''' Column positions of one bonus record in strMasterRecord. MAX_ELEMENT (46) is the last
+    ''' column index those arrays are sized to.
     ''' </summary>
     Private Enum CSV_SYOUYO As Integer
         COMPANY_CODE = 0
@@ -159,8 +159,8 @@ Partial Public Class frm_Syouyo
         Dim strKyuyoDaicho(intRows, 30) As String
         Dim intIdx As Integer = 0
         Dim blnDataExist As Boolean = False         'データの有無
-        ' Fixed at 51 rows by 47 columns, and 47 is CSV_SYOUYO.MAX_ELEMENT. The loop below indexes
-        ' rows up to fncGetDataCount() - 1, so the count must stay at 51 or below.
+        ' Fixed at 51 rows by 47 columns, the last being CSV_SYOUYO.MAX_ELEMENT (46). The loop
+        ' below indexes rows up to fncGetDataCount() - 1, so the count must stay at 51 or below.
         Dim strMasterRecord(50, 46) As String       'CSV__SYOUYOのレコード数-1(47-1)
         Dim strTextBox() As String
         Dim intSikyuSum As Decimal

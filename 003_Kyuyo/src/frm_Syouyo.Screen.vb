@@ -16,7 +16,7 @@ Partial Public Class frm_Syouyo
         txt_Year.ReadOnly = True
         txt_Year.TabStop = False
         txt_Year.BackColor = SystemColors.Control
-        txt_Year.Text = m_strTitle(36)
+        txt_Year.Text = m_strTitle(CSV_TITLE.YEAR)
         If m_blnDateValid Then
             txt_Month.ReadOnly = True
             txt_Month.TabStop = False
@@ -439,7 +439,7 @@ Partial Public Class frm_Syouyo
                 ' Year and month are joined into one number before comparing. For example, "2024"
                 ' & "03" gives 202403. This works only because the month has just been padded to
                 ' two digits.
-                If CInt(m_strTitle(36) & m_strTitle(37)) > CInt(txt_Year.Text & txt_Month.Text) Then
+                If CInt(m_strTitle(CSV_TITLE.YEAR) & m_strTitle(CSV_TITLE.MONTH)) > CInt(txt_Year.Text & txt_Month.Text) Then
                     showMessage("ERR0030", Me.Text)
                     txt_Month.Focus()
                     txt_Month.SelectAll()
@@ -453,7 +453,7 @@ Partial Public Class frm_Syouyo
             Case INPUT_STATUS.INQUIRY
                 ' Inquiry mirrors input: only periods strictly before the current processing
                 ' period can be opened.
-                If CInt(m_strTitle(36) & m_strTitle(37)) <= CInt(txt_Year.Text & txt_Month.Text) Then
+                If CInt(m_strTitle(CSV_TITLE.YEAR) & m_strTitle(CSV_TITLE.MONTH)) <= CInt(txt_Year.Text & txt_Month.Text) Then
                     showMessage("ERR0029", Me.Text)
                     txt_Month.Focus()
                     txt_Month.SelectAll()
