@@ -331,7 +331,7 @@ Partial Public Class frm_Nencho
         End If
 
         '画面クリア配列再構成
-        ReDim m_strData(50, 11)
+        ReDim m_strData(50, CSV_DATA.MAX_ELEMENT)
         ' This runs only when the close is not cancelled; the ReDim above throws away all loaded
         ' rows and leaves 51 by 12 empty slots.
         Call subScreenClear()

@@ -481,8 +481,6 @@ Partial Public Class frm_Syouyo
 
         m_csvReadFile = New Library.CsvControl(m_strDataDirectory & strFileName)
 
-        Dim strData(50, 46) As String
-
         Try
             '基本データを読み込む
             Call m_csvReadFile.Read(m_strData, 2, 50)
@@ -562,7 +560,7 @@ Partial Public Class frm_Syouyo
 
         fncReadCSVData = True
         Dim strKojinDat(50, 27) As String
-        Dim strSyouyoDat(50, 46) As String
+        Dim strSyouyoDat(50, CSV_SYOUYO.MAX_ELEMENT) As String
         Dim csvReadKojinFile As New Library.CsvControl(m_strDataDirectory & m_strEmployeeFile)
         Dim csvReadSyouyoFile As New Library.CsvControl(p_strFileName)
 

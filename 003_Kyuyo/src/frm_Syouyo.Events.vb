@@ -426,8 +426,8 @@ Partial Public Class frm_Syouyo
                         ' the month. A shorter value or Nothing throws, and all three date boxes
                         ' are blanked and the month is free again. The restored month's file
                         ' and period are set as the month entry sets them.
-                        txt_Year.Text = m_strData(0, 44).Substring(0, 4)
-                        txt_Month.Text = m_strData(0, 44).Substring(4, 2)
+                        txt_Year.Text = m_strData(0, CSV_SYOUYO.SYORI_DATE).Substring(0, 4)
+                        txt_Month.Text = m_strData(0, CSV_SYOUYO.SYORI_DATE).Substring(4, 2)
                         m_strSyouyoFile = Library.CommonLibrary.GetCSVFileName(CSV_KIND.SYOUYO, CInt(Me.txt_Year.Text), CInt(Me.txt_Month.Text))
                         m_inputDate = txt_Year.Text & txt_Month.Text
                         m_blnDateValid = True

@@ -71,15 +71,15 @@ Partial Public Class frm_Syouyo
     ''' <summary>
     ''' An upper bound of 38 gives 39 title slots.
     ''' </summary>
-    Private m_strTitle(38) As String
+    Private m_strTitle(CSV_TITLE.MAX_ELEMENT) As String
     ''' <summary>
     ''' These are upper bounds, not sizes: 51 rows by 47 columns, 2,397 cells in all.
     ''' </summary>
-    Private m_strData(50, 46) As String
+    Private m_strData(50, CSV_SYOUYO.MAX_ELEMENT) As String
     ''' <summary>
     ''' This has the same bounds as m_strData, so the two can be compared or copied cell for cell.
     ''' </summary>
-    Private m_strSavedData(50, 46) As String
+    Private m_strSavedData(50, CSV_SYOUYO.MAX_ELEMENT) As String
     ''' <summary>
     ''' There is one flag per row index, 0 to 50, matching the first dimension of m_strData.
     ''' </summary>

@@ -310,8 +310,8 @@ Partial Public Class frm_Syouyo
         Me.txt_Month.Text = ""
 
         ' ReDim takes upper bounds, so this gives 39 titles (0 to 38) and a 51 by 47 data table.
-        ReDim m_strTitle(38)
-        ReDim m_strData(50, 46)
+        ReDim m_strTitle(CSV_TITLE.MAX_ELEMENT)
+        ReDim m_strData(50, CSV_SYOUYO.MAX_ELEMENT)
 
         Call subInitDeleteFlg()
         Call subSwitchGridMask()

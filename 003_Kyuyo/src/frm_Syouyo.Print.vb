@@ -161,7 +161,7 @@ Partial Public Class frm_Syouyo
         Dim blnDataExist As Boolean = False         'データの有無
         ' Fixed at 51 rows by 47 columns, the last being CSV_SYOUYO.MAX_ELEMENT (46). The loop
         ' below indexes rows up to fncGetDataCount() - 1, so the count must stay at 51 or below.
-        Dim strMasterRecord(50, 46) As String       'CSV__SYOUYOのレコード数-1(47-1)
+        Dim strMasterRecord(50, CSV_SYOUYO.MAX_ELEMENT) As String       'CSV__SYOUYOのレコード数-1(47-1)
         Dim strTextBox() As String
         Dim intSikyuSum As Decimal
         Dim intKoujyoSum As Decimal
@@ -245,15 +245,13 @@ Partial Public Class frm_Syouyo
 
             ' 手当・賞与の合計値
             For m = 0 To UBound(intSikyuRowCount)
-                ' m runs 0 to 5, and m + 4 hits CSV_SYOUYO.SIKYU_01 through SIKYU_06 (columns 4 to
-                ' 9). SIKYU_07 therefore never enters the column totals. Inserting an enum member
-                ' before SIKYU_01 would shift this offset without any error.
-                intSikyuRowCount(m) = intSikyuRowCount(m) + ToDecimal(strMasterRecord(i, m + 4))
+                ' m runs 0 to 5, so SIKYU_01 through SIKYU_06 (columns 4 to 9) are totalled and
+                ' SIKYU_07 never enters the column totals.
+                intSikyuRowCount(m) = intSikyuRowCount(m) + ToDecimal(strMasterRecord(i, CSV_SYOUYO.SIKYU_01 + m))
             Next
             For n = 0 To UBound(intKoujyoRowCount)
-                ' n runs 0 to 6, and n + 11 hits KOUJYO_01 through KOUJYO_07 (columns 11 to 17).
-                ' This offset depends on the CSV_SYOUYO order, just like the one above.
-                intKoujyoRowCount(n) = intKoujyoRowCount(n) + ToDecimal(strMasterRecord(i, n + 11))
+                ' n runs 0 to 6, over KOUJYO_01 through KOUJYO_07 (columns 11 to 17).
+                intKoujyoRowCount(n) = intKoujyoRowCount(n) + ToDecimal(strMasterRecord(i, CSV_SYOUYO.KOUJYO_01 + n))
             Next
 
             intSasihikiPayCount = intSasihikiPayCount + ToDecimal(strMasterRecord(i, CSV_SYOUYO.SASIHIKI_PAY))
@@ -474,7 +472,7 @@ Partial Public Class frm_Syouyo
 
         Dim i As Integer
 
-        Dim strMasterRecord(50, 46) As String       'CSV__SYOUYOのレコード数-1(47-1)
+        Dim strMasterRecord(50, CSV_SYOUYO.MAX_ELEMENT) As String       'CSV__SYOUYOのレコード数-1(47-1)
         Call fncReadPrintData(strMasterRecord)
 
         For i = 0 To fncGetDataCount() - 1
@@ -534,7 +532,7 @@ Partial Public Class frm_Syouyo
         Dim Kyuyo As New DataTable
 
         Dim intIdx As Integer = 0                                                      ' カウンタ変数
-        Dim strMasterRecord(50, 46) As String       'CSV__SYOUYOのレコード数-1(47-1)
+        Dim strMasterRecord(50, CSV_SYOUYO.MAX_ELEMENT) As String       'CSV__SYOUYOのレコード数-1(47-1)
         Dim i As Integer
 
         ' Values are later set by ordinal, not by name, so this Add order is the index map.
