@@ -145,10 +145,10 @@ Partial Public Class frm_GensenChosyuHyo_Input
             '---------------------------------------------------------------
             csvDB.Open()
 
-            Dim drMeisai As DataTable
-            Dim strMeisaiFileName As String
-            Dim strTukiFileName As String
-            ' Each month reads two files, the payroll file and then the monthly file. A missing
+            Dim dtMeisai As DataTable
+            Dim strKyuyoFileName As String
+            Dim strSyouyoFileName As String
+            ' Each month reads two files, the salary file and then the bonus file. A missing
             ' file is skipped but still advances the progress bar, so the bar moves 24 steps per
             ' year. Totals accumulate across all reads because ClearCurrency ran only once.
             For intMonth As Integer = 1 To 12
@@ -156,21 +156,21 @@ Partial Public Class frm_GensenChosyuHyo_Input
                 '----------------------------------
                 '明細データファイルの存在チェック
                 '----------------------------------
-                strMeisaiFileName = CommonLibrary.GetCSVFileName(CSV_KIND.KYUYO, txt_Year.Text, intMonth)
+                strKyuyoFileName = CommonLibrary.GetCSVFileName(CSV_KIND.KYUYO, txt_Year.Text, intMonth)
 
-                If My.Computer.FileSystem.FileExists(Me.m_strDataDirectory + strMeisaiFileName) Then
+                If My.Computer.FileSystem.FileExists(Me.m_strDataDirectory + strKyuyoFileName) Then
 
-                    Dim strReadFile As String = Me.m_strDataDirectory + strMeisaiFileName
+                    Dim strReadFile As String = Me.m_strDataDirectory + strKyuyoFileName
                     ' The query reads TEMP.csv rather than the month file, so csvRead must run
                     ' first and TempDelete must run before the next file.
                     TempCreate.csvRead(strReadFile, Me.m_strDataDirectory)
 
                     'データ読込
-                    drMeisai = csvDB.ExecuteReader("SELECT " & Me.SQL_MEISAI_COLUMN & " FROM TEMP.csv " & _
+                    dtMeisai = csvDB.ExecuteReader("SELECT " & Me.SQL_MEISAI_COLUMN & " FROM TEMP.csv " & _
                                                       " ORDER BY 社員コード ASC")
 
                     'データをセット
-                    SummingCurrency(drMeisai)
+                    SummingCurrency(dtMeisai)
 
                     TempCreate.TempDelete()
                 End If
@@ -181,19 +181,19 @@ Partial Public Class frm_GensenChosyuHyo_Input
                 '-----------------------------------
                 '月次データファイルの存在チェック
                 '-----------------------------------
-                strTukiFileName = CommonLibrary.GetCSVFileName(CSV_KIND.SYOUYO, txt_Year.Text, intMonth)
+                strSyouyoFileName = CommonLibrary.GetCSVFileName(CSV_KIND.SYOUYO, txt_Year.Text, intMonth)
 
-                If My.Computer.FileSystem.FileExists(Me.m_strDataDirectory + strTukiFileName) Then
+                If My.Computer.FileSystem.FileExists(Me.m_strDataDirectory + strSyouyoFileName) Then
 
-                    Dim strReadFile As String = Me.m_strDataDirectory + strTukiFileName
+                    Dim strReadFile As String = Me.m_strDataDirectory + strSyouyoFileName
                     TempCreate.csvRead(strReadFile, Me.m_strDataDirectory)
 
                     'データ読込
-                    drMeisai = csvDB.ExecuteReader("SELECT " & Me.SQL_MEISAI_COLUMN & " FROM TEMP.csv " & _
+                    dtMeisai = csvDB.ExecuteReader("SELECT " & Me.SQL_MEISAI_COLUMN & " FROM TEMP.csv " & _
                                                       " ORDER BY 社員コード ASC")
 
                     'データをセット
-                    SummingCurrency(drMeisai)
+                    SummingCurrency(dtMeisai)
 
                     TempCreate.TempDelete()
                 End If

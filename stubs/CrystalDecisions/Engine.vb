@@ -42,9 +42,9 @@ Namespace CrystalReports.Engine
         Public Sub PrintToPrinter(ByVal nCopies As Integer, ByVal collated As Boolean, ByVal startPageN As Integer, ByVal endPageN As Integer)
             Dim folder As String = Environment.GetEnvironmentVariable("REPORT_PRINT_DIR")
             If String.IsNullOrEmpty(folder) Then folder = Path.GetTempPath()
-            Dim file As String = Path.Combine(folder, Me.GetType().Name & ".txt")
+            Dim filePath As String = Path.Combine(folder, Me.GetType().Name & ".txt")
             For i As Integer = 1 To nCopies
-                System.IO.File.AppendAllText(file, ToText(), New UTF8Encoding(False))
+                File.AppendAllText(filePath, ToText(), New UTF8Encoding(False))
             Next
         End Sub
 

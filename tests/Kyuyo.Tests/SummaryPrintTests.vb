@@ -367,12 +367,12 @@ Public Class SummaryPrintTests
     End Sub
 
     Private Shared Function LoadedConfiguration() As Configuration
-        Dim dummy = ConfigurationManager.AppSettings
+        Dim loadedSettings = ConfigurationManager.AppSettings    ' read so that the configuration is loaded
         For Each f In GetType(ConfigurationManager).GetFields(BindingFlags.NonPublic Or BindingFlags.Static)
-            Dim system = f.GetValue(Nothing)
-            If system Is Nothing Then Continue For
-            For Each g In system.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
-                If GetType(Configuration).IsAssignableFrom(g.FieldType) Then Return DirectCast(g.GetValue(system), Configuration)
+            Dim configSystem = f.GetValue(Nothing)
+            If configSystem Is Nothing Then Continue For
+            For Each g In configSystem.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+                If GetType(Configuration).IsAssignableFrom(g.FieldType) Then Return DirectCast(g.GetValue(configSystem), Configuration)
             Next
         Next
         Throw New InvalidOperationException("appSettings not found")
