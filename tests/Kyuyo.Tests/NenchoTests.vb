@@ -134,8 +134,10 @@ Public Class NenchoTests
             Dim emp As frm_Employee = Nothing
             Using t As New Timer With {.Interval = 100}
                 AddHandler t.Tick, Sub()
-                                       emp = Application.OpenForms.OfType(Of frm_Employee)().FirstOrDefault()
-                                       If emp Is Nothing OrElse Not emp.Visible OrElse opened IsNot Nothing Then Return
+                                       ' Kept once found: the closed dialog may leave OpenForms before ShowDialog returns.
+                                       Dim shown As frm_Employee = Application.OpenForms.OfType(Of frm_Employee)().FirstOrDefault()
+                                       If shown Is Nothing OrElse Not shown.Visible OrElse opened IsNot Nothing Then Return
+                                       emp = shown
                                        opened = emp.txt_No.Text & " " & emp.txt_Name.Text
                                        emp.txt_Taisyoku.Text = "20241031"
                                        emp.cmd_Fix.PerformClick()
