@@ -173,10 +173,15 @@ Partial Public Class frm_Employee
             objRreader.Open()
             'CSVからローカルへ
             Library.TempCreate.csvRead(m_strDirectory & m_strFileName, m_strDirectory)
-            ' Any error here leaves objLocalTable empty, so the grid is shown with no rows.
             objLocalTable = objRreader.ExecuteReader("SELECT * FROM TEMP.CSV ORDER BY 社員コード")
         Catch ex As Exception
-
+            ' No file yet leaves the grid empty. A file that cannot be read closes the screen, so
+            ' that no save writes the empty grid over the employees in it.
+            If My.Computer.FileSystem.FileExists(m_strDirectory & m_strFileName) Then
+                m_blnError = True
+                showMessage("ERR0016", Me.Text)
+                Me.Close()
+            End If
         Finally
             '一時ファイル削除
             Library.TempCreate.TempDelete()

@@ -375,6 +375,8 @@ Partial Public Class frm_Employee
         If m_calledForm = CALLED_FORM.FRM_MENU Then
                     '職員データＣＳＶ読込
             subReadCSVData()
+            ' A file that cannot be read has closed the form.
+            If Me.IsDisposed Then Return
         End If
 
                 'コントロール初期設定

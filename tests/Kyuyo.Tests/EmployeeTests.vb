@@ -324,4 +324,14 @@ Public Class EmployeeTests
         Assert.Equal(New String()() {Yamada, changed}, ReadEmployees().ToArray())
     End Sub
 
+    ''' <summary>An employee file that cannot be read (no 社員コード column): ERR0016, the form closes, the file stays.</summary>
+    <Fact>
+    Public Sub UnreadableFile_ShowsERR0016AndClosesWithoutTouchingIt()
+        File.WriteAllText(m_employeeFile, "x" & vbCrLf & "1" & vbCrLf)
+        Dim f As frm_Employee = OpenForm()
+        Assert.Equal(New String() {Msg("ERR0016")}, m_shown.ToArray())
+        Assert.True(f.IsDisposed)
+        Assert.Equal("x" & vbCrLf & "1" & vbCrLf, File.ReadAllText(m_employeeFile))
+    End Sub
+
 End Class
