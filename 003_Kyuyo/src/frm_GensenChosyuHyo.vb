@@ -326,7 +326,7 @@ Public Class frm_GensenChosyuHyo
     End Function
 
     ''' <summary>
-    ''' Clears the per-run counters and UpdateFlg and disposes the current connection.
+    ''' Clears the per-run counters, running totals and UpdateFlg, and disposes the connection.
     ''' </summary>
     Private Sub p_Hensu_Shokika()
 
@@ -338,6 +338,9 @@ Public Class frm_GensenChosyuHyo
 
         UpdateFlg = 0
         KyuyoData_nothingCount = 0
+        ShiharaiKin = 0
+        Syotokuzei = 0
+        ShakaiHoken = 0
 
         OldbConnection.Dispose()
     End Sub
@@ -769,7 +772,9 @@ Public Class frm_GensenChosyuHyo
                     adapter.Dispose()
 
                 Catch ex As Exception
-
+                    ' A year-end file that cannot be read ends the run (ERR0019 in fc_Mainsyori),
+                    ' so no slip prints without its year-end tax.
+                    Throw
                 Finally
                     'Temp削除 
                     TempDelete()
@@ -851,6 +856,11 @@ Public Class frm_GensenChosyuHyo
                         p_DataJyunbi()
 
                         Work_Table = fc_CreateWorkTable()
+                        ' fc_CreateWorkTable has shown ERR0019 and returned Nothing.
+                        If Work_Table Is Nothing Then
+                            Call p_Hensu_Shokika()
+                            Return False
+                        End If
 
                         ' Counters are reset only after fc_CreateWorkTable, because that method
                         ' reads Kyuyo_Data_Count and Syouyo_DataCount to choose between a salary
@@ -889,6 +899,7 @@ Public Class frm_GensenChosyuHyo
         Catch ex As System.Exception
 
             Call showMessage("ERR0019", Me.Text)
+            Call p_Hensu_Shokika()
             Return False
 
         Finally

@@ -305,8 +305,8 @@ Public Class frm_GensenChosyuHyo_2
     End Function
 
     ''' <summary>
-    ''' Returns the screen to its pre-run state. The counters go to zero, UpdateFlg goes to 0 so
-    ''' fc_CreateWorkTable starts a new table, and the connection is released.
+    ''' Returns the screen to its pre-run state. The counters and running totals go to zero,
+    ''' UpdateFlg goes to 0 so fc_CreateWorkTable starts a new table, and the connection is released.
     ''' </summary>
     Private Sub p_Hensu_Shokika()
         Kyuyo_Data_Count = 0
@@ -315,6 +315,9 @@ Public Class frm_GensenChosyuHyo_2
         WorkTableCount = 0
         UpdateFlg = 0
         KyuyoData_nothingCount = 0
+        ShiharaiKin = 0
+        Syotokuzei = 0
+        ShakaiHoken = 0
         OldbConnection.Dispose()
     End Sub
 
@@ -835,6 +838,9 @@ Public Class frm_GensenChosyuHyo_2
 
                             Else
                                 Work_Table = fc_CreateWorkTable()
+                                If Work_Table Is Nothing Then
+                                    Throw New Exception
+                                End If
                                 Kyuyo_Data_Count = 0
                                 Syouyo_DataCount = 0
                                 KyuyoData_nothingCount = 0
@@ -946,9 +952,9 @@ Public Class frm_GensenChosyuHyo_2
                             KouseiNenkin = CLng(Kyuyo_table(K).Rows(W).Item("厚生年金"))
                             Koyouhoken = CLng(Kyuyo_table(K).Rows(W).Item("雇用保険"))
                             ' ShakaiHoken, Syotokuzei and ShiharaiKin keep adding across every
-                            ' month and row, bonuses included. They are only zeroed in
-                            ' fc_Mainsyori after this employee's row is built, and the next
-                            ' employee depends on that reset.
+                            ' month and row, bonuses included. They are zeroed in fc_Mainsyori
+                            ' after this employee's row is built, and by p_Hensu_Shokika when a
+                            ' run ends; the next employee depends on that reset.
                             ShakaiHoken = Kenkohoken + KouseiNenkin + Koyouhoken + ShakaiHoken
                             Syotokuzei = CLng(Kyuyo_table(K).Rows(W).Item("所得税") + Syotokuzei)
                             ' Commuting pay is left out of the paid amount. Example: gross 300,000
