@@ -31,8 +31,8 @@ Public Class frm_SyotokuzeiKeisansyo
     Private Kyuyo_table() As System.Data.DataTable                                      '給与資料台帳テーブル
     Private Syouyo_table() As System.Data.DataTable                                     '賞与資料台帳テーブル
     ''' <summary>
-    ''' This counts months whose file was found. It is reset only in p_Hensu_Shokika, after a print
-    ''' or preview.
+    ''' This counts months whose file was found. It is reset in fc_GetData before each read, and in
+    ''' p_Hensu_Shokika after a print or preview.
     ''' </summary>
     Private Kyuyo_DataCount As Integer = 0                                              '給与Dataテーブル行数
     Private Syouyo_DataCount As Integer = 0                                             '賞与Dataテーブル行数
@@ -735,6 +735,8 @@ Public Class frm_SyotokuzeiKeisansyo
             End If
         End If
         '指定された年月日現在の給与、賞与データの取得
+        Kyuyo_DataCount = 0
+        Syouyo_DataCount = 0
         If fc_GetKyuyoShouyo() = False Then               '給与、賞与データの取得、取得されなかった場合
             ' This order matters: input is checked and padded first, because file names are built
             ' from the padded text.
@@ -1283,8 +1285,7 @@ Out_List:
         'データセットの破棄とテーブルの開放
         Work_Table.Clear()
         Work_Table = Nothing
-        ' Resetting the counts lets the next run start from zero. Without it, found-file counts
-        ' would add to the previous run's counts.
+        ' Resets the counts and releases the connection once the preview is done.
         Call p_Hensu_Shokika()
     End Sub
     '------------------------------------------------------------------------------------------------------------------------------------------

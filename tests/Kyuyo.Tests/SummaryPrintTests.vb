@@ -202,6 +202,16 @@ Public Class SummaryPrintTests
             Click(frm, "cmd_Preview")
             Assert.Equal({Message.GetMessage("ERR0010"), Message.GetMessage("ERR0014")}, dlg.Messages.ToArray())
             Assert.Empty(dlg.Previews)
+
+            ' June's bonus file cannot be read: that run stops, and May's run after it counts only its own files.
+            File.WriteAllText(m_company & "S_2024_06.csv", "")
+            dlg.Messages.Clear()
+            Box(frm, "TxtTannenMM").Text = "06"
+            Click(frm, "cmd_Preview")
+            Box(frm, "TxtTannenMM").Text = "05"
+            Click(frm, "cmd_Preview")
+            Assert.Empty(dlg.Messages)
+            Assert.Equal("970000", ParseReport(dlg.Previews.Single())(0)("KazeiShikyugaku"))
         End Using
     End Sub
 
