@@ -560,11 +560,10 @@ Public Class frm_TatsujinLink
                 Me.m_dtTatsujinEmployee.Rows.Add(Me.m_dtTatsujinEmployee.NewRow)
 
                 '// 性別編集
-                If CDbl(Me.m_dtEmployeeTable.Rows(empCnt).Item(EMPLOYEE_CSV.GENDER).ToString) = GENDER_KIND.MALE Then
-                    ' A blank or non-numeric gender makes CDbl throw, and the Catch then fails the
-                    ' whole export. Numbers other than the two constants leave the gender empty.
+                If Me.m_dtEmployeeTable.Rows(empCnt).Item(EMPLOYEE_CSV.GENDER).ToString = CStr(GENDER_KIND.MALE) Then
+                    ' Any value other than the two constants, a blank one too, leaves the gender empty.
                     Me.m_dtTatsujinEmployee.Rows(empCnt).Item(TATSUJIN_EMP_CSV.GENDER) = "男性"
-                ElseIf CDbl(Me.m_dtEmployeeTable.Rows(empCnt).Item(EMPLOYEE_CSV.GENDER).ToString) = GENDER_KIND.FEMALE Then
+                ElseIf Me.m_dtEmployeeTable.Rows(empCnt).Item(EMPLOYEE_CSV.GENDER).ToString = CStr(GENDER_KIND.FEMALE) Then
                     Me.m_dtTatsujinEmployee.Rows(empCnt).Item(TATSUJIN_EMP_CSV.GENDER) = "女性"
                 Else
                     Me.m_dtTatsujinEmployee.Rows(empCnt).Item(TATSUJIN_EMP_CSV.GENDER) = String.Empty

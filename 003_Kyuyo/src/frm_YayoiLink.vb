@@ -587,9 +587,9 @@ Public Class frm_YayoiLink
                 m_dtYayoiEmployee.Rows(intRow).Item(YAYOI_EMP_CSV.FIRST_FURIGANA) = wkFirst
 
                 '性別
-                If m_dtEmployeeTable.Rows(intRow).Item(EMPLOYEE_CSV.GENDER).ToString = 0 Then
+                If m_dtEmployeeTable.Rows(intRow).Item(EMPLOYEE_CSV.GENDER).ToString = "0" Then
                     m_dtYayoiEmployee.Rows(intRow).Item(YAYOI_EMP_CSV.GENDER) = "男"
-                ElseIf m_dtEmployeeTable.Rows(intRow).Item(EMPLOYEE_CSV.GENDER).ToString = 1 Then
+                ElseIf m_dtEmployeeTable.Rows(intRow).Item(EMPLOYEE_CSV.GENDER).ToString = "1" Then
                     m_dtYayoiEmployee.Rows(intRow).Item(YAYOI_EMP_CSV.GENDER) = "女"
                 Else
                     m_dtYayoiEmployee.Rows(intRow).Item(YAYOI_EMP_CSV.GENDER) = String.Empty

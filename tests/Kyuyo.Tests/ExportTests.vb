@@ -57,8 +57,8 @@ Public Class ExportTests
         Return r.ToArray()
     End Function
 
-    ''' <summary>Company 0001 (処理年月 as given, password pass01), its employee file and K_2024_04, K_2024_05, S_2024_07.</summary>
-    Public Shared Sub WriteData(ByVal dataDir As String, ByVal syoriNengetsu As String)
+    ''' <summary>Company 0001 (処理年月 as given, password pass01), its employee file (佐藤's 性別 as given) and K_2024_04, K_2024_05, S_2024_07.</summary>
+    Public Shared Sub WriteData(ByVal dataDir As String, ByVal syoriNengetsu As String, Optional ByVal satoGender As String = "1")
         Dim company(37) As String
         For i As Integer = 0 To 37
             company(i) = ""
@@ -71,7 +71,7 @@ Public Class ExportTests
         ' 住民税6月分, 住民税6月以外, 退職年月日, 前月課税対象額
         Dim yamada As String() = {"0001", "山田 太郎", "ヤマダ タロウ", "総務部", "部長", "1000001", "東京都千代田区1-1", "ビル2F", "0", "19800401",
                                   "みずほ銀行", "本店", "0", "1234567", "0", "320000", "1", "0", "2", "0", "0", "0", "15000", "15000", "", "0"}
-        Dim sato As String() = {"0002", "佐藤　花子", "サトウ　ハナコ", "営業部", "", "5300001", "大阪府大阪市北区2-2", "", "1", "19900915",
+        Dim sato As String() = {"0002", "佐藤　花子", "サトウ　ハナコ", "営業部", "", "5300001", "大阪府大阪市北区2-2", "", satoGender, "19900915",
                                 "", "", "0", "", "0", "220000", "0", "0", "0", "0", "0", "0", "9000", "9000", "20240531", "0"}
         Dim dir As String = dataDir & "0001" & Path.DirectorySeparatorChar
         EncryptWrite(dir, xmlEdit.ReadConfig("Employee_FileName"), Common.CSV_EMPLOYEE_HEADER, {yamada, sato})
@@ -176,6 +176,17 @@ Public Class ExportTests
             """1"",""4"",""0000000000"",""営業部"",""0002"",""佐藤　花子"",""228000"",""32498"",""0"",""4770""",
             """1"",""5"",""0000000000"",""営業部"",""0002"",""佐藤　花子"",""228000"",""32498"",""0"",""4770"""},
             ReadOut("Tatsujin_Meisai.csv"))
+
+        ' a blank 性別 is written blank and the export goes on
+        WriteData(DataDir, "202404", "")
+        f = New frm_TatsujinLink
+        f.Show()
+        Using answer As New Answerer(m_out)
+            f.cmd_Write.PerformClick()
+            Assert.Equal(New String() {"FOLDER", Msg("INF0002"), "MSG:処理が完了しました。"}, answer.Seen.ToArray())
+        End Using
+        f.Close()
+        Assert.Contains(""",""19900915"","""",""530"",""", ReadOut("Tatsujin_Employee.csv")(1))
     End Sub
 
     ''' <summary>
@@ -216,6 +227,17 @@ Public Class ExportTests
         Finally
             f.Close()
         End Try
+
+        ' a blank 性別 is written blank and the export goes on
+        WriteData(DataDir, "202404", "")
+        f = New frm_YayoiLink
+        f.Show()
+        Using answer As New Answerer(m_out)
+            f.cmd_Write.PerformClick()
+            Assert.Equal(New String() {"FOLDER", Msg("INF0002"), "MSG:処理が完了しました。"}, answer.Seen.ToArray())
+        End Using
+        f.Close()
+        Assert.Equal("""佐藤"",""花子"",""サトウ"",""ハナコ"",""0002"","""",""1990/09/15"","""","""","""",""5300001"",""大阪府大阪市北区2-2""", ReadOut("Yayoi_Employee.csv")(1))
     End Sub
 
     ''' <summary>Backup: the chosen folder gets yyyy_MM_dd_DATA, a copy of the data folder; INF0010, and the form closes.</summary>
