@@ -1205,7 +1205,7 @@ Public Class frm_GensenChosyuHyo
             ' With UpdateFlg at 0, the table and its columns are created for the first employee
             ' with data. Later employees are appended to Work_Table, so all selected employees end
             ' up in one table with one row each. p_Hensu_Shokika sets the flag back to 0 after
-            ' printing or preview.
+            ' printing, preview, a cancel or a failed run.
             If UpdateFlg = 0 Then
 
                 dt = New DataTable

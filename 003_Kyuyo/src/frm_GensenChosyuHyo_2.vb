@@ -1217,7 +1217,7 @@ Public Class frm_GensenChosyuHyo_2
             ' UpdateFlg 0 means no table exists yet in this run. This branch builds the schema,
             ' adds the first row and returns the new table, which fc_Mainsyori stores in
             ' Work_Table. UpdateFlg then becomes 1 and later calls append to Work_Table.
-            ' p_Hensu_Shokika sets it back to 0 after printing or previewing.
+            ' p_Hensu_Shokika sets it back to 0 after printing, previewing, a cancel or a failed run.
             If UpdateFlg = 0 Then
                 '源泉徴収票データ確保テーブル作成
                 w_Table = New DataTable
