@@ -134,8 +134,9 @@ Public Class NenchoTests
             Dim emp As frm_Employee = Nothing
             Using t As New Timer With {.Interval = 100}
                 AddHandler t.Tick, Sub()
-                                       ' Kept once found: the closed dialog may leave OpenForms before ShowDialog returns.
-                                       Dim shown As frm_Employee = Application.OpenForms.OfType(Of frm_Employee)().FirstOrDefault()
+                                       ' Kept once found: the closed dialog may leave OpenForms before ShowDialog returns. Under Mono a
+                                       ' form closed in its own Load stays listed, disposed, so only live ones are looked at.
+                                       Dim shown As frm_Employee = Application.OpenForms.OfType(Of frm_Employee)().FirstOrDefault(Function(x) Not x.IsDisposed)
                                        If shown Is Nothing OrElse Not shown.Visible OrElse opened IsNot Nothing Then Return
                                        emp = shown
                                        opened = emp.txt_No.Text & " " & emp.txt_Name.Text
@@ -201,7 +202,7 @@ Public Class NenchoTests
             Dim emp As frm_Employee = Nothing
             Using t As New Timer With {.Interval = 100}
                 AddHandler t.Tick, Sub()
-                                       emp = Application.OpenForms.OfType(Of frm_Employee)().FirstOrDefault()
+                                       emp = Application.OpenForms.OfType(Of frm_Employee)().FirstOrDefault(Function(x) Not x.IsDisposed)
                                        If emp Is Nothing OrElse Not emp.Visible Then Return
                                        t.Stop()
                                        emp.BeginInvoke(New MethodInvoker(AddressOf emp.cmd_Close.PerformClick))
