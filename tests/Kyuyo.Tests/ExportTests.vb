@@ -91,6 +91,17 @@ Public Class ExportTests
         Return File.ReadAllLines(Path.Combine(m_out, fileName), SJIS)
     End Function
 
+    ''' <summary>With 佐藤's 性別 made blank, opens the link form and writes as a user does: folder, INF0002, done.</summary>
+    Private Sub WriteWithBlankGender(ByVal f As Form, ByVal write As Button)
+        WriteData(DataDir, "202404", "")
+        f.Show()
+        Using answer As New Answerer(m_out)
+            write.PerformClick()
+            Assert.Equal(New String() {"FOLDER", Msg("INF0002"), "MSG:処理が完了しました。"}, answer.Seen.ToArray())
+        End Using
+        f.Close()
+    End Sub
+
     Private Shared Function Msg(ByVal code As String) As String
         Return "MSG:" & Message.GetMessage(code)
     End Function
@@ -178,14 +189,8 @@ Public Class ExportTests
             ReadOut("Tatsujin_Meisai.csv"))
 
         ' a blank 性別 is written blank and the export goes on
-        WriteData(DataDir, "202404", "")
         f = New frm_TatsujinLink
-        f.Show()
-        Using answer As New Answerer(m_out)
-            f.cmd_Write.PerformClick()
-            Assert.Equal(New String() {"FOLDER", Msg("INF0002"), "MSG:処理が完了しました。"}, answer.Seen.ToArray())
-        End Using
-        f.Close()
+        WriteWithBlankGender(f, f.cmd_Write)
         Assert.Contains(""",""19900915"","""",""530"",""", ReadOut("Tatsujin_Employee.csv")(1))
     End Sub
 
@@ -229,14 +234,8 @@ Public Class ExportTests
         End Try
 
         ' a blank 性別 is written blank and the export goes on
-        WriteData(DataDir, "202404", "")
         f = New frm_YayoiLink
-        f.Show()
-        Using answer As New Answerer(m_out)
-            f.cmd_Write.PerformClick()
-            Assert.Equal(New String() {"FOLDER", Msg("INF0002"), "MSG:処理が完了しました。"}, answer.Seen.ToArray())
-        End Using
-        f.Close()
+        WriteWithBlankGender(f, f.cmd_Write)
         Assert.Equal("""佐藤"",""花子"",""サトウ"",""ハナコ"",""0002"","""",""1990/09/15"","""","""","""",""5300001"",""大阪府大阪市北区2-2""", ReadOut("Yayoi_Employee.csv")(1))
     End Sub
 
